@@ -1,0 +1,51 @@
+Partial Class frmTabCal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C007 As TabControl
+    Friend WithEvents Tab_P070 As TabPage
+    Friend WithEvents Gpb_gm0920 As GroupBox
+    Friend WithEvents Opt_gm0936 As RadioButton
+    Friend WithEvents Opt_gm0935 As RadioButton
+    Friend WithEvents Gpb_gm0913 As GroupBox
+    Friend WithEvents Opt_gm0917 As RadioButton
+    Friend WithEvents Opt_gm0916 As RadioButton
+    Friend WithEvents Gpb_gm0914 As GroupBox
+    Friend WithEvents Gpb_gm0919 As GroupBox
+    Friend WithEvents Opt_gm0926 As RadioButton
+    Friend WithEvents Opt_gm0924 As RadioButton
+    Friend WithEvents Opt_gm0925 As RadioButton
+    Friend WithEvents Gpb_gm0011 As GroupBox
+    Friend WithEvents Gpb_gm0918 As GroupBox
+    Friend WithEvents Opt_gm0019 As RadioButton
+    Friend WithEvents Opt_gm0020 As RadioButton
+    Friend WithEvents Gpb_gm0502 As GroupBox
+    Friend WithEvents Opt_gm0934 As RadioButton
+    Friend WithEvents Opt_gm0929 As RadioButton
+    Friend WithEvents Opt_gm0927 As RadioButton
+    Friend WithEvents Opt_gm0928 As RadioButton
+    Friend WithEvents Gpb_gm0010 As GroupBox
+    Friend WithEvents Opt_gm0016 As RadioButton
+    Friend WithEvents Opt_gm0015 As RadioButton
+    Friend WithEvents Gpb_gm0021 As GroupBox
+    Friend WithEvents Opt_gm0024 As RadioButton
+    Friend WithEvents Opt_gm0023 As RadioButton
+    Friend WithEvents Gpb_gm0916 As GroupBox
+    Friend WithEvents Opt_gm0919 As RadioButton
+    Friend WithEvents Opt_gm0918 As RadioButton
+    Friend WithEvents Gpb_gm0504 As GroupBox
+    Friend WithEvents Opt_gm0508 As RadioButton
+    Friend WithEvents Opt_gm0507 As RadioButton
+    Friend WithEvents Gpb_gm0900 As GroupBox
+    Friend WithEvents Opt_gm0901 As RadioButton
+    Friend WithEvents Opt_gm0900 As RadioButton
+    Friend WithEvents Gpb_gm0905 As GroupBox
+    Friend WithEvents GridofD_Pos As GARDENIA_GRID
+    Friend WithEvents Bt_Help090 As Button
+    Friend WithEvents Gpb_gm0911 As GroupBox
+    Friend WithEvents GridofCalJoken As GARDENIA_GRID
+    Friend WithEvents Tab_P071 As TabPage
+    Friend WithEvents Bt_Help091 As Button
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Gpb_gm0904 As GroupBox
+    Friend WithEvents Txt_gm0901 As TextBox
+End Class

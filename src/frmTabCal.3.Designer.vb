@@ -1,0 +1,55 @@
+Partial Class frmTabCal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0900 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0903 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0907 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0906 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0917 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0921 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0920 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0901 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0903 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0902 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0902 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0904 As System.Windows.Forms.CheckBox
+    Friend WithEvents Opt_gm0905 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0904 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P072 As System.Windows.Forms.TabPage
+    Friend WithEvents GridofKuiSeko As VELNONIA.AEC_GRID
+    Friend WithEvents Gpb_gm0503 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0931 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0933 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0932 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0930 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0915 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0923 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0922 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help092 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0501 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0525 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0524 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0523 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0522 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0521 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0520 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0500 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0504 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0502 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0501 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0503 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0500 As System.Windows.Forms.RadioButton
+End Class

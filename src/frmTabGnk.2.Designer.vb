@@ -1,0 +1,53 @@
+Partial Class frmTabGnk
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C008 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P080 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help100 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm1050 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm1054 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm1022 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm1053 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm1020 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm1021 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm1052 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm1010 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm1011 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm1051 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm1000 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm1001 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm1012 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm1005 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm1040 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1039 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1038 As System.Windows.Forms.TextBox
+    Friend WithEvents Label318 As System.Windows.Forms.Label
+    Friend WithEvents Label317 As System.Windows.Forms.Label
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents Panel88 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm1006 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0822 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0823 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0821 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0820 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0817 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm1001 As GroupBox
+    Friend WithEvents Lbl_gm1015 As Label
+    Friend WithEvents Lbl_gm1014 As Label
+    Friend WithEvents Txt_gm1029 As TextBox
+    Friend WithEvents Txt_gm1032 As TextBox
+    Friend WithEvents Txt_gm1033 As TextBox
+    Friend WithEvents Label197 As Label
+    Friend WithEvents Txt_gm1031 As TextBox
+    Friend WithEvents Txt_gm1030 As TextBox
+    Friend WithEvents Txt_gm1028 As TextBox
+    Friend WithEvents Label194 As Label
+    Friend WithEvents Txt_gm1027 As TextBox
+    Friend WithEvents Txt_gm1026 As TextBox
+    Friend WithEvents Gpb_gm1000 As GroupBox
+    Friend WithEvents Lbl_gm1011 As Label
+    Friend WithEvents Lbl_gm1010 As Label
+    Friend WithEvents Pnl_gm1002 As Panel
+    Friend WithEvents Lbl_gm0802 As Label
+    Friend WithEvents Txt_gm1003 As TextBox
+End Class

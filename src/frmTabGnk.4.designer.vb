@@ -1,0 +1,57 @@
+Partial Class frmTabGnk
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0904 As System.Windows.Forms.TextBox
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm1003 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_gm1013 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1012 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm1005 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0832 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1022 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1025 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm1004 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0831 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1021 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1024 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm1003 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0830 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1020 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1023 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0806 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0805 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm1002 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_gm1017 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1016 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1037 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1036 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1035 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1034 As System.Windows.Forms.TextBox
+    Friend WithEvents Tab_P081 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm1011 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm1009 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm1008 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm1010 As System.Windows.Forms.Panel
+    Friend WithEvents Panel38 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gd0800 As System.Windows.Forms.Label
+    Friend WithEvents Panel39 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm1003 As System.Windows.Forms.Label
+    Friend WithEvents Panel44 As System.Windows.Forms.Panel
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Panel60 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm1002 As System.Windows.Forms.Label
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gd0801 As System.Windows.Forms.Label
+    Friend WithEvents Panel63 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm1001 As System.Windows.Forms.Label
+    Friend WithEvents Panel64 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gd0802 As System.Windows.Forms.Label
+    Friend WithEvents Panel65 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm1000 As System.Windows.Forms.Label
+    Friend WithEvents Panel66 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gd0803 As System.Windows.Forms.Label
+    Friend WithEvents Panel67 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gd0804 As System.Windows.Forms.Label
+    Friend WithEvents Bt_Help101 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm1010 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmTabGnk
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel86 As System.Windows.Forms.Panel
+    Friend WithEvents Label579 As System.Windows.Forms.Label
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Label578 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1053 As System.Windows.Forms.TextBox
+    Friend WithEvents Label577 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1052 As System.Windows.Forms.TextBox
+    Friend WithEvents Label582 As System.Windows.Forms.Label
+    Friend WithEvents Label581 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1051 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1050 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm1020 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm1020 As System.Windows.Forms.Panel
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1054 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents Opt_gm1011 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm1010 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm1023 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel83 As System.Windows.Forms.Panel
+    Friend WithEvents Label291 As System.Windows.Forms.Label
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents Panel82 As System.Windows.Forms.Panel
+    Friend WithEvents Label289 As System.Windows.Forms.Label
+    Friend WithEvents Label290 As System.Windows.Forms.Label
+    Friend WithEvents Panel81 As System.Windows.Forms.Panel
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label590 As System.Windows.Forms.Label
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1066 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm1026 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel84 As System.Windows.Forms.Panel
+    Friend WithEvents Label293 As System.Windows.Forms.Label
+    Friend WithEvents Label294 As System.Windows.Forms.Label
+    Friend WithEvents Label589 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm1065 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1064 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm1063 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm1007 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm1006 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm1025 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm1005 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm1004 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm1024 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm1003 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm1002 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label562 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmTabKui
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0412 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0413 As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_gm0400 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0415 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb_gm0414 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_gm0401 As System.Windows.Forms.Button
+    Friend WithEvents Cmb_gm0413 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0415 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0437 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0416 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt_gm0421 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0422 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0420 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm0412 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb_gm0406 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0411 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0405 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0410 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0407 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0408 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0409 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0409 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0408 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0410 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0411 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm0400 As System.Windows.Forms.Panel
+    Friend WithEvents Label301 As System.Windows.Forms.Label
+    Friend WithEvents Label249 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0401 As System.Windows.Forms.Panel
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+End Class
