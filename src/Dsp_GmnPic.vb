@@ -679,7 +679,7 @@ Module Dsp_GmnPic
     '   機能説明    :杭の断面力図の描画
     '   備考        :
     '---------------------------------------------------------------------------------------------
-    Public Sub Draw_Kui_Tkj(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal m As Integer, ByVal sw As Integer)
+    Public Sub Draw_Kui_Tkj(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal m As Integer, ByVal sw As Integer)
 
         ' Draws the superstructure, the piles, their ground lines and the section-force diagrams
         ' for up to three piles on one vertical level scale. Pile sw takes its diagram from Grid.
@@ -1003,7 +1003,7 @@ line740:
     '   機能説明    :
     '   備考        :
     '---------------------------------------------------------------------------------------------
-    Public Sub Draw_JBK(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID)
+    Public Sub Draw_JBK(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID)
 
         ' Plots the coordinate pairs from Grid as a closed polygon over a grid with a pitch of dh
         ' pixels per input unit. Points are numbered from 1.
@@ -2076,7 +2076,7 @@ line740:
     '   機能説明    :
     '   備考        :
     '---------------------------------------------------------------------------------------------
-    Public Sub Draw_Kui_Juten(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal leng As Double)
+    Public Sub Draw_Kui_Juten(ByVal Pic_bm As Drawing.Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal leng As Double)
 
         ' Draws the pile filling sections. The top of the scale is midway between lv(0) and lv(1)
         ' and the bottom is leng below it. Grid rows give each section's top level and whether it

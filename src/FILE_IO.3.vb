@@ -616,7 +616,7 @@ FileNee:
             Call OpenFile_ws3(Name)
         ElseIf Microsoft.VisualBasic.Right(Name, 3) = "ws2" Then
             Call OpenFile_ws2(Name)
-        ElseIf Microsoft.VisualBasic.Right(Name, 3) = "eltenia" Then
+        ElseIf Microsoft.VisualBasic.Right(Name, 7) = "eltenia" Then
             OpenFile_eltenia(Name, 0)
         Else
             Call OpenFile_cw2(Name)

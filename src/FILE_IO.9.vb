@@ -793,21 +793,21 @@ Partial Module FILE_IO
                 ' during those steps.
                 rd.Close()
                 '
-                If Eltenia.ELTENIA_SW(0) = 0 Then
+                If ELTENIA_SW(0) = 0 Then
                     Eltenia.cwl.Tr_sw = 0 : Eltenia.cwl.ly_cw = 0 : Eltenia.cwl.B_Ritsu = 0 : Eltenia.cwl.Mr_Atsu = 0
                     For i = 0 To 1
                         Eltenia.cwl.yPit(i) = 0 : Eltenia.cwl.yKab(i) = 0
                     Next
                     Eltenia.cwl.Lyds = 0
                 End If
-                If Eltenia.ELTENIA_SW(1) = 0 Then
+                If ELTENIA_SW(1) = 0 Then
                     Eltenia.cwl.cl_kbr = 0 : Eltenia.cwl.sw_kbr = 0
                     Eltenia.cwl.st_kbr(0) = 0 : Eltenia.cwl.st_kbr(1) = 0
                 End If
-                If Eltenia.ELTENIA_SW(3) = 0 Then
+                If ELTENIA_SW(3) = 0 Then
                     Eltenia.cal.sw_Jbk_G = 0
                 End If
-                If Eltenia.ELTENIA_SW(7) = 0 Then
+                If ELTENIA_SW(7) = 0 Then
                     Eltenia.cal.sw_Kui_Spc = 0
                 Else
                     Eltenia.cal.sw_Kui_Spc = 1

@@ -7,16 +7,10 @@ Option Compare Text
 ''' </summary>
 Module HaspChk
     '   Hask Declare
-    Public Declare Function HaspLogIn Lib "AECHSP32.DLL" Alias "HaspLogIn" (ByVal SeedCode As Integer, ByVal _
-     ProgramNum As Integer, ByVal pass1 As Integer, ByVal pass2 As Integer, ByVal RetValue1 As Integer, ByVal RetValue2 As Integer, ByVal _
-     RetValue3 As Integer, ByVal RetValue4 As Integer) As Integer
-
-    Declare Function HaspLogOut Lib "AECHSP32.DLL" Alias "HaspLogOut" (ByVal SeedCode As Integer, ByVal _
-     ProgramNum As Integer, ByVal pass1 As Integer, ByVal pass2 As Integer, ByVal RetValue1 As Integer, ByVal RetValue2 As Integer, ByVal _
-     RetValue3 As Integer, ByVal RetValue4 As Integer, ByVal LoginMode As Integer) As Integer
 
     '  const
 
+    Public Const HaspType As Integer = 1    ' 1: ソフトウェア型
     Public Const ProgramNum = 204
     Public Const ProgramNum_old = 204
 

@@ -25,18 +25,6 @@ Module Include
     Public ELTENIA_BPATH As String
     Public ELTENIA_BTitle As String
     ''-------------------------------------------------
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
-    ''' <summary>
-    ''' Bound to the ANSI entry point, so the strings are marshalled as ANSI. Characters outside the
-    ''' system code page cannot be passed unchanged.
-    ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias _
-                        "ShellExecuteA" (ByVal hWnd As Integer, _
-                        ByVal lpOperation As String, _
-                        ByVal lpFile As String, _
-                        ByVal lpParameters As String, _
-                        ByVal lpDirectory As String, _
-                        ByVal nShowCmd As Integer) As Integer
     ''-------------------------------------------------
 
     '-------------------------------------------------

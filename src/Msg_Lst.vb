@@ -31,9 +31,6 @@ Module Msg_Lst
     Public HlpPrstErrNm() As String
 
     ' ヘルプファイル（タイトル、EXE）
-    <System.Runtime.InteropServices.DllImport("shell32.dll", EntryPoint:="FindExecutable")>
-    Private Function FindExecutable(ByVal lpFile As String, ByVal lpDirectory As String, ByVal lpResult As System.Text.StringBuilder) As Integer
-    End Function
     ''' <summary>
     ''' Returns the full path of the program Windows associates with fileName, or an empty string
     ''' when there is no association or the lookup fails.
@@ -293,7 +290,7 @@ Module Msg_Lst
             ' SubIndex 5 is produced only by a Button, even though the handlers label their case 5
             ' as a label.
             SubIndex = 5
-        ElseIf TypeOf sender Is GARDENIA_GRID Then
+        ElseIf TypeOf sender Is AEC_GRID Then
             SubIndex = 6
         End If
 

@@ -167,7 +167,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub MenuItem_Input_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem_Input000.Click, MenuItem_Input001.Click, MenuItem_Input002.Click, MenuItem_Input003.Click, MenuItem_Input004.Click, MenuItem_Input005.Click, MenuItem_Input006.Click, MenuItem_Input007.Click, MenuItem_Input008.Click, MenuItem_Input009.Click, MenuItem_Input010.Click
+    Private Sub MenuItem_Input_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem_Input000.Click, MenuItem_Input001.Click, MenuItem_Input002.Click, MenuItem_Input003.Click, MenuItem_Input004.Click, MenuItem_Input005.Click, MenuItem_Input006.Click, MenuItem_Input007.Click, MenuItem_Input008.Click, MenuItem_Input009.Click, MenuItem_Input010.Click, MenuItem_Input011.Click
         Dim Nn As Integer
         Nn = Val(Mid(sender.name, 16))
         ToolBt(Nn).Checked = True

@@ -39,10 +39,10 @@ Partial Class frmTabCal
     Friend WithEvents Opt_gm0901 As RadioButton
     Friend WithEvents Opt_gm0900 As RadioButton
     Friend WithEvents Gpb_gm0905 As GroupBox
-    Friend WithEvents GridofD_Pos As GARDENIA_GRID
+    Friend WithEvents GridofD_Pos As AEC_GRID
     Friend WithEvents Bt_Help090 As Button
     Friend WithEvents Gpb_gm0911 As GroupBox
-    Friend WithEvents GridofCalJoken As GARDENIA_GRID
+    Friend WithEvents GridofCalJoken As AEC_GRID
     Friend WithEvents Tab_P071 As TabPage
     Friend WithEvents Bt_Help091 As Button
     Friend WithEvents GroupBox3 As GroupBox

@@ -108,7 +108,7 @@ Partial Public Class frmTabHoka
         End If
 
         '=== (変動波浪)ディレクトリーとファイルの検索 =============================	
-        ERR_No = Set_Hko_WPow(1)
+        Call Set_Hko_WPow(1)
         'チェックボックス初期設定
         For i = 0 To 1                             '0:背面 1:前面
             For j = 0 To 3                         '0:変動 1:水中(剛体) 2:浮上 3:まさつ(剛体)

@@ -1,0 +1,3 @@
+Public Class frmMsgSaveChk
+    Inherits Form
+End Class
