@@ -12,7 +12,7 @@ Public Class frmSplash
         Lbl.Dock = DockStyle.Fill
         Lbl.TextAlign = ContentAlignment.MiddleCenter
         Lbl.Font = New Font("MS UI Gothic", 14.25!)
-        Lbl.Text = "鋼管式防波堤の設計計算" & vbCrLf & "Ver" & SYSTEM_VER
+        Lbl.Text = "鋼管式防波堤4" & vbCrLf & "Ver" & SYSTEM_VER
         Me.Controls.Add(Lbl)
     End Sub
 End Class

@@ -1,0 +1,6 @@
+' PLACEHOLDER (being written): stand-in for PirERES.exe.
+Module Program
+    Function Main() As Integer
+        Return 0
+    End Function
+End Module
