@@ -105,11 +105,11 @@ Public Class frmChkPrstCase
         ReDim Bmp_cwl(4)                                                                        'ビットマップイメージ作成
         ' All five files must exist in ELTENIA_PATH. The Bitmap constructor throws if one is missing,
         ' and that stops Load.
-        Bmp_cwl(0) = New Bitmap(ELTENIA_PATH & "\" & "cwl1.PNG")
-        Bmp_cwl(1) = New Bitmap(ELTENIA_PATH & "\" & "cwl2.PNG")
-        Bmp_cwl(2) = New Bitmap(ELTENIA_PATH & "\" & "cwl3.PNG")
-        Bmp_cwl(3) = New Bitmap(ELTENIA_PATH & "\" & "cwl4.PNG")
-        Bmp_cwl(4) = New Bitmap(ELTENIA_PATH & "\" & "cwl5.PNG")
+        Bmp_cwl(0) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "cwl1.PNG"))
+        Bmp_cwl(1) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "cwl2.PNG"))
+        Bmp_cwl(2) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "cwl3.PNG"))
+        Bmp_cwl(3) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "cwl4.PNG"))
+        Bmp_cwl(4) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "cwl5.PNG"))
         ' Eltenia.cwl.tp is 1-based and must be 1 to 5; for example, tp = 3 draws cwl3.PNG from
         ' Bmp_cwl(2). The image is drawn at its own pixel size, not scaled to the 245 x 169 box.
         ' It is drawn even when the curtain-wall group is hidden.

@@ -105,7 +105,7 @@ Public Class frmTabKaten
         ' The files are numbered from 1, so Bmp_cwl(0) is cwl1.PNG for Type-1. A missing file
         ' throws here and the lines below do not run.
         For i = 0 To 4
-            Bmp_cwl(i) = New Drawing.Bitmap(Include.ELTENIA_PATH & "\cwl" & i + 1 & ".PNG")
+            Bmp_cwl(i) = New Drawing.Bitmap(IO.Path.Combine(Include.ELTENIA_PATH, "cwl" & i + 1 & ".PNG"))
         Next
 
         ' The rebar strength boxes Txt_gm0310 and Txt_gm0311 stay hidden, and neither

@@ -76,11 +76,11 @@ Public Class frmTabPara
 
         ReDim Bmp_prcwl(4)
         ' New Bitmap throws if the file is missing from ELTENIA_PATH.
-        Bmp_prcwl(0) = New Bitmap(ELTENIA_PATH & "\prcwl12.png")    'プレテン版1自動調節図
-        Bmp_prcwl(1) = New Bitmap(ELTENIA_PATH & "\prcwl12.png")    'プレテン版1自動調節図
-        Bmp_prcwl(2) = New Bitmap(ELTENIA_PATH & "\prcwl3.png")     'プレテン版3自動調節図
-        Bmp_prcwl(3) = New Bitmap(ELTENIA_PATH & "\prcwl4.png")     'プレテン版4自動調節図
-        Bmp_prcwl(4) = New Bitmap(ELTENIA_PATH & "\prcwl5.png")     'プレテン版5自動調節図
+        Bmp_prcwl(0) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl12.png"))    'プレテン版1自動調節図
+        Bmp_prcwl(1) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl12.png"))    'プレテン版1自動調節図
+        Bmp_prcwl(2) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl3.png"))     'プレテン版3自動調節図
+        Bmp_prcwl(3) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl4.png"))     'プレテン版4自動調節図
+        Bmp_prcwl(4) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl5.png"))     'プレテン版5自動調節図
 
     End Sub
 
