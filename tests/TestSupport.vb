@@ -9,13 +9,20 @@ Public Module TestSupport
         End Get
     End Property
 
+    ''' <summary>最初の起動で開いた画面（メッセージボックスなど）。</summary>
+    Public StartDialogs As List(Of String)
+
     ''' <summary>起動と同じ手順でメイン画面を作り、Load まで実行する（作業フォルダ = 出力フォルダ）。</summary>
     Public Function StartMain() As frmMain
         Directory.SetCurrentDirectory(OutDir)
-        Dim f As frmMain = Global.VELNONIA.My.MyProject.Forms.frmMain
-        If Not f.Visible Then f.Show()
-        Application.DoEvents()
-        Return f
+        If StartDialogs IsNot Nothing Then Return Global.VELNONIA.My.MyProject.Forms.frmMain
+        Using w As New DialogWatcher()
+            Dim f As frmMain = Global.VELNONIA.My.MyProject.Forms.frmMain
+            f.Show()
+            Application.DoEvents()
+            StartDialogs = w.Seen
+            Return f
+        End Using
     End Function
 End Module
 
