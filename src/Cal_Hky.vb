@@ -1317,7 +1317,7 @@ EXIT_SUB:
 
         ' The limit scales with cover c and is rounded to 3 places. A result above 1 for w / wlim
         ' fails this bar size in the search.
-        Wlim = Math.Round(Cal_CWL.CWL.Wlim * c, 3)
+        Wlim = Math.Round(HkyKhn.Wlim * c, 3)
 
         '------------------------------------------------
         '   ひび割れ幅の照査

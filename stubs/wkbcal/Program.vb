@@ -23,7 +23,7 @@ Module Program
     Dim jbkW, cwW, cwWs, tcw, gmc0, gmc1 As Double   ' 上部工重量、カーテン版重量（空中・水中の単位体積重量）
     Dim Tr_sw, ccl, sw_TK, TK0, TK1 As Integer
     Dim pit(1), kab(1), kkd(1) As Double
-    Dim knk, Xb0 As Double, nre_sw As Integer
+    Dim knk, Xb0, kyh(1) As Double, nre_sw As Integer
     Dim fyk, fuk, Ga_s, Gb_s, Gc_s, Std_Kyd As Double
     Dim Gmc(2), Gms(2), Gba(3), Gbb(3), Gia(3) As Double
     Dim GNmWl As Double, GNmH(), GNmN() As Double
@@ -132,7 +132,7 @@ Module Program
         If HasCwl() Then cwW = gmc0 * tcw * (lv(1) - lv(2)) Else cwW = 0
         ' 杭
         p = Find("$鋼管杭・矢板・Ｈ鋼寸法")
-        knk = V(p + 1, 1, 8)
+        knk = V(p + 1, 1, 8) : kyh(0) = V(p + 6, 9, 8) : kyh(1) = V(p + 6, 17, 8)
         nre_sw = V(p + 7, 1, 8) : Xb0 = Nz(V(p + 7, 17, 8), 3) : Std_Kyd = Nz(V(p + 7, 33, 8), 235)
         ReDim tp(k_n - 1), sb(k_n - 1), sc(k_n - 1), sg(k_n - 1), sd(k_n - 1), ta(k_n - 1), xk(k_n - 1), teig(k_n - 1)
         ReDim HH(k_n - 1), BB(k_n - 1), T1(k_n - 1), T2(k_n - 1), sHk(k_n - 1)
@@ -368,7 +368,7 @@ Module Program
         hni.AppendLine("HNI")
         For i As Integer = 0 To Cs.Count - 1
             Dim c = Cs(i)
-            Dim khi As Double = hF(0)   ' 許容変位 (cm) = 突出長の 1/100
+            Dim khi As Double = kyh(c.HGsw)   ' 上部工の許容変位量 (cm)、0 は照査なし
             kek.AppendLine("CASE " & (i + 1)).AppendLine(TideName(c.ST)).AppendLine(S(wtl(c.ST)) & " " & c.HGsw & " " & c.YTsw)
             For k As Integer = 0 To k_n - 1
                 kek.AppendLine(If(c.N(k) < 0, "1 ", "0 ") & S(c.sig(k)) & " " & S(c.allow(k)) & " " & S(c.sig(k)) & " " & S(c.allow(k)))
