@@ -20,7 +20,7 @@ Module Program
     Dim Ksw(3), sw2(3) As Integer
     Dim wnm As String
     Dim sw_snd As Integer, khData As Double
-    Dim jbkW, cwW, cwWs, tcw, gmc0, gmc1 As Double   ' 上部工重量、カーテン版重量（空中・水中の単位体積重量）
+    Dim jbkW, tcw, gmc0, gmc1 As Double   ' 上部工重量 (kN/m)、カーテン版の厚さ、単位体積重量（空中・水中）
     Dim Tr_sw, ccl, sw_TK, TK0, TK1 As Integer
     Dim pit(1), kab(1), kkd(1) As Double
     Dim knk, Xb0, kyh(1) As Double, nre_sw As Integer
@@ -121,7 +121,9 @@ Module Program
         jbkW = Math.Abs(a) / 2 * V(Find("$上部工単位体積重量") + 1, 1, 8)
         ' カーテン版
         p = Find("$カーテン版")
-        Tr_sw = V(p + 1, 25, 8) : tcw = Nz(V(p + 4, 1, 8), 0.5)
+        ' 断面で見た厚さ：a（タイプ 3）、a + b（1, 2, 4）、a + b + c（5）。模式図（Dsp_Msk.vb）と同じ
+        Dim ctp As Integer = V(p + 1, 1, 8)
+        Tr_sw = V(p + 1, 25, 8) : tcw = Nz(V(p + 2, 1, 8) + If(ctp <> 3, V(p + 3, 1, 8), 0) + If(ctp = 5, V(p + 4, 1, 8), 0), 0.5)
         gmc0 = V(p + 9, 1, 8) : gmc1 = V(p + 9, 9, 8)
         For i = 0 To 1
             pit(i) = Nz(V(p + 10, 1 + i * 16, 8), 125) : kab(i) = Nz(V(p + 10, 9 + i * 16, 8), 100)
@@ -129,7 +131,6 @@ Module Program
         Next
         ccl = V(p + 10, 33, 8)
         sw_TK = V(p + 11, 21, 10) : TK0 = V(p + 11, 31, 10) : TK1 = V(p + 11, 41, 10)
-        If HasCwl() Then cwW = gmc0 * tcw * (lv(1) - lv(2)) Else cwW = 0
         ' 杭
         p = Find("$鋼管杭・矢板・Ｈ鋼寸法")
         knk = V(p + 1, 1, 8) : kyh(0) = V(p + 6, 9, 8) : kyh(1) = V(p + 6, 17, 8)
