@@ -89,6 +89,47 @@ Partial Public Class frmTabCal
 		Tab_C007.TabPages.Remove(Tab_P074)
 	End Sub
 
+	''' <summary>
+	''' 設計震度 1行 × 11列。列0 は使わない、列1 は杭本数指定の画像（チェック）、列2 は杭本数の画面を開くボタン。
+	''' 鋼管系（ssw = 2）は列3～5、他は列6～10 を Set_Grid_CalJoken_Data が表示する。
+	''' </summary>
+	Private Sub Set_Grid_CalJoken(ByVal Grid As AEC_GRID)
+		Grid.ColumnHeadersHeight = 44
+		Set_Grid_Cols(Grid, {"", "杭本数の指定", "杭本数", "設計水平震度", "kh", "設計震度の算定", "設計震度", "kh", "地域別震度", "地盤種別係数", "重要度係数"},
+					  {20, 60, 80, 230, 95, 122, 127, 80}, {"", "", "", "", "#0.000", "", "", "#0.000"}, 1, 26)
+		Grid.Set_GridofCol_Image(1)
+		Grid.Set_GridofCol_Button(2, "杭本数")
+		Grid.Set_GridofCol_ComboBox(3, "直接入力|加速度応答スペクトルより計算")
+		Grid.Set_GridofCol_Button(5, "算定")
+		Grid.Set_GridofCol_ComboBox(6, "直接入力|係数より計算")
+		Grid.RowHeadersVisible = False
+		Grid.AEC_LineMenuFlag = True
+	End Sub
+
+	''' <summary>支持力の施工条件 11行 × 3列（杭列）。表示する行は打設工法で決まる（3引数の Set_Grid_KuiSeko）。</summary>
+	Private Sub Set_Grid_KuiSeko(ByVal Grid As AEC_GRID)
+		Grid.RowHeadersWidth = 230
+		Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {75}, {""}, 11, 21,
+					  {"杭先端のN値 N1", "平均N値 N2", "補正係数", "係数 a", "先端N値 N", "先端N値（砂層）", "先端N値（砂礫層）",
+					   "一軸圧縮強さ qu", "補正係数", "先端N値", "先端N値"})
+		Grid.AEC_LineMenuFlag = True
+	End Sub
+
+	''' <summary>杭頭部 11行 × 3列（杭列）。行0（杭長）は表示しない。</summary>
+	Private Sub Set_Grid_KuiTob(ByVal Grid As AEC_GRID)
+		Grid.RowHeadersWidth = 235
+		Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {75}, {""}, 11, 21,
+					  {"杭長(埋込長含む)(m)", "押し込み有効高(m)", "引き抜き有効高(m)", "押し抜き鉄筋比", "引き抜き鉄筋比", "鉄筋比",
+					   "有効高さ", "せん断抵抗面積", "リブ枚数", "プレート長", "プレート幅"})
+		Grid.AEC_LineMenuFlag = True
+	End Sub
+
+	''' <summary>断面力算出位置 11行（pD.Dp）× 3列（杭列）。行番号は Set_Grid_D_Pos_Data が付ける。</summary>
+	Private Sub Set_Grid_D_Pos(ByVal Grid As AEC_GRID)
+		Grid.RowHeadersWidth = 45
+		Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {75}, {"#0.000"}, 11, 18)
+	End Sub
+
 	Private Sub Set_Grid_KuiSeko(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)
 
 		Dim gh As Single

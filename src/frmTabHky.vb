@@ -44,6 +44,22 @@ Public Class frmTabHky
     End Sub
 
     ''' <summary>
+    ''' 杭補強補修の一覧 16行 × 3列（杭列、k_n 列を表示）。行0 は「設定」ボタン（Btn_Kui）の段、
+    ''' 行1～15 の名前と列見出し左の「杭列」は Panel5 のラベルが行見出しの上に重なって示す。
+    ''' </summary>
+    Private Sub Set_Grid_Hkyo_Check(ByVal Grid As AEC_GRID, ByVal k_n As Integer)
+        Grid.RowHeadersWidth = 220
+        Grid.ColumnHeadersHeight = 24
+        Grid.EnableHeadersVisualStyles = False
+        Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {85}, {""}, 16, 20)
+        Grid.Rows(0).Height = 23
+        For j As Integer = k_n To 2
+            Grid.Columns(j).Visible = False
+        Next
+        Grid.AEC_LineMenuFlag = True
+    End Sub
+
+    ''' <summary>
     ''' 杭補強補修制約チェックグリッド表示
     ''' </summary>
     Public Sub Set_Grid_HkyChk_Data(ByVal Grid As GARDENIA_GRID)

@@ -320,6 +320,23 @@ Public Class frmTabHky_Kui
         Call Set_Grid_Hkyo_S_Data(GridofSlit, HKYKUINO)
 
     End Sub
+    ''' <summary>スタッド 4行 × 2列（上部・下部）。パネルの高さもグリッドに合わせる。</summary>
+    Private Sub Set_Grid_Hkyo_C(ByVal Grid As AEC_GRID)
+        Set_Grid_Hkyo_UpDw(Grid, {"スタッド段数", "1段当たり本数", "スタッド上限", "スタッド下限"})
+    End Sub
+    ''' <summary>スリット 3行 × 2列（上部・下部）。</summary>
+    Private Sub Set_Grid_Hkyo_S(ByVal Grid As AEC_GRID)
+        Set_Grid_Hkyo_UpDw(Grid, {"スリット数", "スリット長(mm)", "スリット幅(mm)"})
+    End Sub
+    Private Sub Set_Grid_Hkyo_UpDw(ByVal Grid As AEC_GRID, ByVal rowHeads() As String)
+        Grid.RowHeadersWidth = 154
+        Grid.ColumnHeadersHeight = 22
+        Set_Grid_Cols(Grid, {"上部", "下部"}, {60}, {"##0"}, rowHeads.Length, 20, rowHeads)
+        Grid.AEC_LineMenuFlag = True
+        Grid.Height = 24 + 20 * rowHeads.Length
+        Grid.Parent.Height = Grid.Height + 8
+    End Sub
+
     '鉄筋配置（上段）
     Private Sub Set_Grid_Hkyo_C_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer)
 

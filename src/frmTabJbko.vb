@@ -14,6 +14,12 @@ Public Class frmTabJbko
 
         Set_Grid_Jbk(GridofJbk)                                                     '格子設定
     End Sub
+    ''' <summary>上部工の構成点（X, Y）50行、行番号付き。</summary>
+    Private Sub Set_Grid_Jbk(ByVal Grid As AEC_GRID)
+        Grid.RowHeadersWidth = 45
+        Set_Grid_Cols(Grid, {"X(m)", "Y(m)"}, {67}, {"#0.000"}, 50, 21)
+        Grid.AEC_LineNoFlag = True
+    End Sub
     Public Sub Set_Grid_Jbk_Data(ByVal Grid As AEC_GRID)
 
         Dim I As Integer

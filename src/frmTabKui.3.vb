@@ -378,6 +378,18 @@ Partial Public Class frmTabKui
         Cmb.Items.Add("SM520")
     End Sub
 
+    ''' <summary>
+    ''' 腐食速度 9行（Fsk2 の配列）× 3列（上限標高、腐食速度、防食）、行番号付き。
+    ''' sw = 0 は補強・補修の腐食量（現状）、1 は杭寸法の腐食（耐用期間）のグリッド。どちらも同じ並び。
+    ''' </summary>
+    Public Sub Set_Grid_Fsk(ByVal Grid As AEC_GRID, ByVal sw As Integer)
+        Grid.RowHeadersWidth = 40
+        Grid.ColumnHeadersHeight = 39
+        Set_Grid_Cols(Grid, {"上限標高 (m)", "腐食速度 (mm/年)", "防食"}, {75, 75, 71}, {"#0.000", "#0.000", ""}, 9, 18)
+        Grid.Set_GridofCol_ComboBox(2, "防食なし|電気防食")
+        Grid.AEC_LineNoFlag = True
+    End Sub
+
     '******************************************************************************
     '　荷重条件Gridデータをセットする　　2014/07/29
     '******************************************************************************
