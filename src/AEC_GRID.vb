@@ -224,6 +224,12 @@ Public Class AEC_GRID
         If Not Fit_RowHeight(e.Row) Then MyBase.OnRowHeightChanged(e)
     End Sub
 
+    ''' <summary>行を表示・非表示にした後、表示する行を計算し直す（Mono は大きさが変わった時にしか計算しない）。</summary>
+    Protected Overrides Sub OnRowStateChanged(ByVal rowIndex As Integer, ByVal e As DataGridViewRowStateChangedEventArgs)
+        MyBase.OnRowStateChanged(rowIndex, e)
+        If e.StateChanged = DataGridViewElementStates.Visible Then OnResize(EventArgs.Empty)
+    End Sub
+
     ''' <summary>行の高さを文字の高さ＋4 以上にする（Mono では、それより低い行のセルに文字が描かれない）。</summary>
     Private Function Fit_RowHeight(ByVal r As DataGridViewRow) As Boolean
         Dim h As Integer = If(DefaultCellStyle.Font, Font).Height + 4

@@ -94,9 +94,9 @@ Partial Public Class frmTabCal
 	''' 鋼管系（ssw = 2）は列3～5、他は列6～10 を Set_Grid_CalJoken_Data が表示する。
 	''' </summary>
 	Private Sub Set_Grid_CalJoken(ByVal Grid As AEC_GRID)
-		Grid.ColumnHeadersHeight = 44
 		Set_Grid_Cols(Grid, {"", "杭本数の指定", "杭本数", "設計水平震度", "kh", "設計震度の算定", "設計震度", "kh", "地域別震度", "地盤種別係数", "重要度係数"},
 					  {20, 60, 80, 230, 95, 122, 127, 80}, {"", "", "", "", "#0.000", "", "", "#0.000"}, 1, 26)
+		Grid.ColumnHeadersHeight = 44
 		Grid.Set_GridofCol_Image(1)
 		Grid.Set_GridofCol_Button(2, "杭本数")
 		Grid.Set_GridofCol_ComboBox(3, "直接入力|加速度応答スペクトルより計算")

@@ -57,9 +57,9 @@ Public Class frmTabDos
     ''' <summary>土層 16行（jib の配列）× 8列。列4 は Kh の計算方法の番号 1～7（下の凡例）。</summary>
     Private Sub Set_Grid_Doso(ByVal Grid As AEC_GRID)
         Grid.RowHeadersWidth = 40
-        Grid.ColumnHeadersHeight = 39
         Set_Grid_Cols(Grid, {"上限標高 (m)", "粘着力C0 (kN/m2)", "勾配K (kN/m3)", "周面の考え方", "Kh計算方法", "N値", "Kh値 (kN/m3)", "E0値 (kN/m2)"},
                       {80, 80, 80, 96, 70}, {"##0.000", "##0.000", "##0.000", "", "0", "##0.0"}, 16, 20)
+        Grid.ColumnHeadersHeight = 40
         Grid.Set_GridofCol_ComboBox(3, "支○負×|支○負○|支持地盤|支×負×|支×負○")
         Grid.AEC_LineNoFlag = True
     End Sub

@@ -49,9 +49,9 @@ Public Class frmTabHky
     ''' </summary>
     Private Sub Set_Grid_Hkyo_Check(ByVal Grid As AEC_GRID, ByVal k_n As Integer)
         Grid.RowHeadersWidth = 220
-        Grid.ColumnHeadersHeight = 24
         Grid.EnableHeadersVisualStyles = False
         Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {85}, {""}, 16, 20)
+        Grid.ColumnHeadersHeight = 24
         Grid.Rows(0).Height = 23
         For j As Integer = k_n To 2
             Grid.Columns(j).Visible = False

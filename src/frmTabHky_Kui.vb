@@ -330,8 +330,8 @@ Public Class frmTabHky_Kui
     End Sub
     Private Sub Set_Grid_Hkyo_UpDw(ByVal Grid As AEC_GRID, ByVal rowHeads() As String)
         Grid.RowHeadersWidth = 154
-        Grid.ColumnHeadersHeight = 22
         Set_Grid_Cols(Grid, {"上部", "下部"}, {60}, {"##0"}, rowHeads.Length, 20, rowHeads)
+        Grid.ColumnHeadersHeight = 22
         Grid.AEC_LineMenuFlag = True
         Grid.Height = 24 + 20 * rowHeads.Length
         Grid.Parent.Height = Grid.Height + 8

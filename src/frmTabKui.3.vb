@@ -384,8 +384,8 @@ Partial Public Class frmTabKui
     ''' </summary>
     Public Sub Set_Grid_Fsk(ByVal Grid As AEC_GRID, ByVal sw As Integer)
         Grid.RowHeadersWidth = 40
-        Grid.ColumnHeadersHeight = 39
         Set_Grid_Cols(Grid, {"上限標高 (m)", "腐食速度 (mm/年)", "防食"}, {75, 75, 71}, {"#0.000", "#0.000", ""}, 9, 18)
+        Grid.ColumnHeadersHeight = 40
         Grid.Set_GridofCol_ComboBox(2, "防食なし|電気防食")
         Grid.AEC_LineNoFlag = True
     End Sub
