@@ -45,14 +45,16 @@ Public Class frmTabHky
 
     ''' <summary>
     ''' 杭補強補修の一覧 16行 × 3列（杭列、k_n 列を表示）。行0 は「設定」ボタン（Btn_Kui）の段、
-    ''' 行1～15 の名前と列見出し左の「杭列」は Panel5 のラベルが行見出しの上に重なって示す。
+    ''' 行1～15 の名前と列見出し左の「杭列」は Panel5 のラベルが行見出しの上に重なって示すので、
+    ''' 升目はボタンとラベルの位置から決める（220 + 3×85、24 + 23 + 15×20）。
     ''' </summary>
     Private Sub Set_Grid_Hkyo_Check(ByVal Grid As AEC_GRID, ByVal k_n As Integer)
-        Grid.RowHeadersWidth = 220
+        Grid.RowHeadersWidth = Btn_Kui0.Left - Grid.Left
         Grid.EnableHeadersVisualStyles = False
-        Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {85}, {""}, 16, 20)
-        Grid.ColumnHeadersHeight = 24
-        Grid.Rows(0).Height = 23
+        Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {Btn_Kui1.Left - Btn_Kui0.Left}, {""}, 16, Panel8.Top - Panel7.Top)
+        Grid.ColumnHeadersHeight = Btn_Kui0.Top - Grid.Top
+        Grid.Rows(0).Height = Btn_Kui0.Height + 1
+        Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height + 15 * Grid.Rows(1).Height
         For j As Integer = k_n To 2
             Grid.Columns(j).Visible = False
         Next
