@@ -333,7 +333,7 @@ Public Class frmTabHky_Kui
         Set_Grid_Cols(Grid, {"上部", "下部"}, {60}, {"##0"}, rowHeads.Length, 20, rowHeads)
         Grid.ColumnHeadersHeight = 22
         Grid.AEC_LineMenuFlag = True
-        Grid.Height = 24 + 20 * rowHeads.Length
+        Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * rowHeads.Length + 2
         Grid.Parent.Height = Grid.Height + 8
     End Sub
 
