@@ -58,8 +58,8 @@ Module Msg_Lst
         ' assigned below.
         ReDim HlpNm(13, 4)
 
-        HlpPathM = "file:\\\" & Include.ELTENIA_PATH & "\操作説明.pdf"
-        HlpPathN = "file:\\\" & Include.ELTENIA_PATH & "\商品概説.pdf"
+        HlpPathM = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/操作説明.pdf"
+        HlpPathN = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/商品概説.pdf"
         ' Only spaces are escaped. A space left in the file URI would cut the link short when it
         ' is opened.
         HlpPathM = HlpPathM.Replace(" ", "%20")
@@ -125,8 +125,8 @@ Module Msg_Lst
         ' below.
         ReDim HlpErrNm(1000)
 
-        HlpPathM = "file:\\\" & Include.ELTENIA_PATH & "\操作説明.pdf"
-        HlpPathN = "file:\\\" & Include.ELTENIA_PATH & "\商品概説.pdf"
+        HlpPathM = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/操作説明.pdf"
+        HlpPathN = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/商品概説.pdf"
         HlpPathM = HlpPathM.Replace(" ", "%20")
         HlpPathN = HlpPathN.Replace(" ", "%20")
 
@@ -180,7 +180,7 @@ Module Msg_Lst
         ' ReDim discards whatever Set_HelpPrstRlst or an earlier call left in this array.
         ReDim HlpPrstErrNm(1000)
 
-        HlpPathM = "file:\\\" & Include.ELTENIA_PATH & "\操作説明.pdf"
+        HlpPathM = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/操作説明.pdf"
         HlpPathM = HlpPathM.Replace(" ", "%20")
 
         ChDrive(Include.ELTENIA_PATH)
@@ -227,7 +227,7 @@ Module Msg_Lst
         ' are gone after this call.
         ReDim HlpPrstErrNm(1000)
 
-        HlpPathM = "file:\\\" & Include.ELTENIA_PATH & "\操作説明.pdf"
+        HlpPathM = "file:///" & Include.ELTENIA_PATH.Replace("\", "/").TrimStart("/"c) & "/操作説明.pdf"
         HlpPathM = HlpPathM.Replace(" ", "%20")
 
         ChDrive(Include.ELTENIA_PATH)
