@@ -8,10 +8,10 @@ Partial Module FILE_IO
         Dim i As Integer
 
         If Len(Moji) <= 0 Then : FPath = "" : FName = "" : Exit Sub : End If
-        ' Scans backward for the last "\". If none is found, i ends at 0, so FPath is "" and FName
-        ' is the whole string.
+        ' Scans backward for the last "\" or "/". If none is found, i ends at 0, so FPath is "" and
+        ' FName is the whole string.
         For i = Len(Moji) To 1 Step -1
-            If Mid(Moji, i, 1) = "\" Then Exit For
+            If Mid(Moji, i, 1) = "\" Or Mid(Moji, i, 1) = "/" Then Exit For
         Next
         ' For "C:\a\b.txt", i = 5, so FPath = "C:\a\" and FName = "b.txt".
         FPath = Mid(Moji, 1, i)

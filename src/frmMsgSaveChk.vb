@@ -12,6 +12,11 @@ Public Class frmMsgSaveChk
         Me.Location = New Point(frmMain.Location.X + (frmMain.Width - Me.Width) \ 2, frmMain.Location.Y + (frmMain.Height - Me.Height) \ 2)
     End Sub
 
+    ' 他の閉じ方（Alt+F4 など）はキャンセル。次に開く時は Load からやり直す。
+    Private Sub frmMsgSaveChk_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.Dispose()
+    End Sub
+
     Private Sub CB_Yes_Click(sender As Object, e As EventArgs) Handles CB_Yes.Click
         hozon.Yes = True
         Me.Dispose()
