@@ -24,7 +24,7 @@ Public Class FileTests
             FState.Dirty = -1
             SaveFileAs(Path.Combine(d, "a.ws4"), 0)
             Assert.Equal(0, FState.Dirty)      ' 途中で失敗すると Dirty は残る
-            Assert.EndsWith(" - a", frmMain.Text)
+            Assert.EndsWith(" - a", StartMain().Text)
 
             Eltenia.Init()
             OpenFile_ws4(Path.Combine(d, "a.ws4"))

@@ -49,14 +49,15 @@ Public Class LicenceTests
     Public Sub About_ShowsEvaluationMode_AndOpensRegistration()
         StartMain()
         Using w As New DialogWatcher("キャンセル")
-            frmAbout.Show()
+            Dim a As frmAbout = Global.VELNONIA.My.MyProject.Forms.frmAbout
+            a.Show()
             Try
-                Assert.Equal("評価版", frmAbout.Lbl_License.Text)
-                Assert.Contains(SYSTEM_VER, frmAbout.Lbl_Ver.Text)
-                frmAbout.Btn_Srial.PerformClick()
+                Assert.Equal("評価版", a.Lbl_License.Text)
+                Assert.Contains(SYSTEM_VER, a.Lbl_Ver.Text)
+                a.Btn_Srial.PerformClick()
                 Assert.Contains(w.Seen, Function(s) s.StartsWith("ユーザー登録"))
             Finally
-                frmAbout.Close()
+                a.Close()
             End Try
         End Using
     End Sub
@@ -67,7 +68,7 @@ Public Class LicenceTests
         Try
             For Each mode In {1, 2, 3, 4}
                 Using w As New DialogWatcher()
-                    Dim s As FrmSrial = FrmSrial
+                    Dim s As FrmSrial = Global.VELNONIA.My.MyProject.Forms.FrmSrial
                     s.Show()
                     s.TxtSrial.Text = "WPTB41234567"
                     CType(s.GrpMode.Controls("RdoMode" & mode), RadioButton).Checked = True
@@ -90,7 +91,7 @@ Public Class LicenceTests
         StartMain()
         File.Delete(KeyFile)
         Using w As New DialogWatcher()
-            Dim s As FrmSrial = FrmSrial
+            Dim s As FrmSrial = Global.VELNONIA.My.MyProject.Forms.FrmSrial
             s.Show()
             s.TxtSrial.Text = "WPTB4"
             s.RdoMode4.Checked = True
