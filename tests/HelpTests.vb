@@ -46,7 +46,16 @@ Public Class HelpTests
         Assert.Equal(Path.Combine(OutDir, "操作説明.pdf"), Opened(Sub() f.MenuItem_HelpM.PerformClick()))
         Assert.Equal(Path.Combine(OutDir, "商品概説.pdf"), Opened(Sub() f.MenuItem_HelpN.PerformClick()))
         Assert.Equal("https://www.vendor.example/products/k17/faq.htm", Opened(Sub() f.MenuItem_QandA.PerformClick()))
-        Assert.Equal("https://license.vendor.example/user/login.jsp", Opened(Sub() f.MenuItem_UserPage.PerformClick()))
+        Dim user = {g_UserID, g_UserPass}
+        Try
+            g_UserID = "" : g_UserPass = ""
+            Assert.Equal("https://license.vendor.example/user/login.jsp", Opened(Sub() f.MenuItem_UserPage.PerformClick()))
+            g_UserID = "u1" : g_UserPass = "p1"     ' 登録で入力した ID とパスワード（レジストリ）
+            Assert.Equal("https://license.vendor.example/user/login.jsp?imp_Login_ID=u1&imp_PassWord=p1&auto",
+                         Opened(Sub() f.MenuItem_UserPage.PerformClick()))
+        Finally
+            g_UserID = user(0) : g_UserPass = user(1)
+        End Try
     End Sub
 
     Private Shared Iterator Function HelpButtons(ByVal p As Control) As IEnumerable(Of Button)

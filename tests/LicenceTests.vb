@@ -48,7 +48,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub About_ShowsEvaluationMode_AndOpensRegistration()
         StartMain()
-        Using w As New DialogWatcher("キャンセル")
+        Using w As New DialogWatcher()
             Dim a As frmAbout = Global.VELNONIA.My.MyProject.Forms.frmAbout
             a.Show()
             Try
@@ -65,6 +65,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub Registration_EachMode_EndsInEvaluationMode()
         StartMain()
+        Dim user = {g_UserName, g_UserID, g_UserPass, Srial_No}
         Try
             For Each mode In {1, 2, 3, 4}
                 Using w As New DialogWatcher()
@@ -83,6 +84,7 @@ Public Class LicenceTests
             Next
         Finally
             File.Delete(KeyFile)
+            g_UserName = user(0) : g_UserID = user(1) : g_UserPass = user(2) : Srial_No = user(3)
         End Try
     End Sub
 
