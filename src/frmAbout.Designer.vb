@@ -79,9 +79,9 @@ Partial Class frmAbout
         'frmAbout
         '
         Me.AcceptButton = Me.Btn_OK
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.Btn_OK
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ClientSize = New System.Drawing.Size(384, 164)
         Me.Controls.Add(Me.Pic_Icon)
         Me.Controls.Add(Me.Lbl_Name)
@@ -90,7 +90,6 @@ Partial Class frmAbout
         Me.Controls.Add(Me.Btn_Srial)
         Me.Controls.Add(Me.Btn_OK)
         Me.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmAbout"

@@ -70,9 +70,9 @@ Partial Class frmMsgSaveChk
         '
         'frmMsgSaveChk
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.CB_Cancel
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ClientSize = New System.Drawing.Size(344, 120)
         Me.ControlBox = False
         Me.Controls.Add(Me.CB_Yes)
@@ -81,7 +81,6 @@ Partial Class frmMsgSaveChk
         Me.Controls.Add(Me.Lbl_gm)
         Me.Controls.Add(Me.Pic_gm01)
         Me.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmMsgSaveChk"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
