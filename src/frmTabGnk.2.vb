@@ -140,6 +140,26 @@ Partial Public Class frmTabGnk
         Panel86.Visible = False
         Panel86.Enabled = False
     End Sub
+    ' 列は Set_/Get_Grid_Wsg_Data_*（使用限界、4潮位）と Set_/Get_Grid_Whg_Data_*（疲労限界、np段）の順。
+    ' Wsg の R0～R2 は Whg の λ0～λ2 と同じ位置の補正係数。
+    Private Sub Set_Grid_Wsg_Goda(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "sw4 hd sw1 tt ll bt hb ram0 ram1 ram2")
+    End Sub
+    Private Sub Set_Grid_Wsg_KroHro(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "hy hd sw1 tt ll bt")
+    End Sub
+    Private Sub Set_Grid_Wsg_OkiNami(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "hy hd sw1 tt ll")
+    End Sub
+    Private Sub Set_Grid_Whg_Goda(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "hd sw4 sw1 tt ll bt hb ram0 ram1 ram2 ni")
+    End Sub
+    Private Sub Set_Grid_Whg_KroHro(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "hd hy sw1 tt ll bt ni")
+    End Sub
+    Private Sub Set_Grid_Whg_OkiNami(ByVal Grid As AEC_GRID)
+        frmTabNami.Set_Grid_Wave_Clm(Grid, "hd hy sw1 tt ll ni")
+    End Sub
     Private Sub Set_Grid_Wsg(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Grid.BorderStyle = BorderStyle.None
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing

@@ -81,6 +81,47 @@ Partial Public Class frmTabHoka
     End Sub
 
     '===================================================================
+    '　処理内容：分布(波圧)のグリッドの表示設定
+    '　　8行（潮位×波の山/谷）× 6列（名称, 鉛直力の作用位置・作用力, 水平力の作用位置・作用力,
+    '　　隠し列5 = 行の使用 "0"/"1"）。見出しは Panel62 のラベル（グリッドの外）
+    '===================================================================
+    Private Sub Set_Grid_GPow(ByVal Grid As AEC_GRID)
+        Grid.AEC_LineMenuFlag = True                  '行の挿入・削除メニューなし
+        Grid.Set_GridofRowCount_TxtAll(6)
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersVisible = False
+        Grid.BorderStyle = BorderStyle.None
+        Grid.Columns(0).HeaderText = "名称"
+        Grid.Columns(1).HeaderText = "鉛直力 作用位置(m)"
+        Grid.Columns(2).HeaderText = "鉛直力 作用力(kN/m)"
+        Grid.Columns(3).HeaderText = "水平力 作用位置(m)"
+        Grid.Columns(4).HeaderText = "水平力 作用力(kN/m)"
+        Grid.Columns(0).Width = 133
+        For i As Integer = 1 To 4
+            Grid.Columns(i).Width = 114
+            Grid.Set_KetaMoji(i, "##0.000", True)
+        Next
+        Grid.Columns(5).Visible = False
+        For i As Integer = 0 To 4
+            Grid.Set_CellTVal(i, 5, "0")              '使わない行は入力不可
+        Next
+        Grid.RowCount = 8
+        For i As Integer = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 22
+        Next
+        ' 133 + 4 × 114 + 1 = 590, 8 × 22 + 1 = 177（左・上のラベルの升目に合わせる）
+        Grid.Width = 590
+        Grid.Height = 177
+        Grid.AEC_EnterFlg = True
+        Try
+            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell.Selected = False
+            Grid.CurrentRow.Selected = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    '===================================================================
     '　処理内容：表示データを表示タブにセット
     '===================================================================
     Public Sub SetTabData_Gyk()

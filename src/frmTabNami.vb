@@ -88,6 +88,93 @@ Public Class frmTabNami
         Set_Grid_WPow(GridofWPow)
     End Sub
 
+    Private Sub Set_Grid_Wave_Goda(ByVal Grid As AEC_GRID)         '合田式
+        Set_Grid_Wave_Clm(Grid, "sw4 hd sw1 tt ll bt sw2 sw3 hb ram0 ram12 ram1 ram2 Ho")
+    End Sub
+
+    Private Sub Set_Grid_Wave_KroHro(ByVal Grid As AEC_GRID)       '黒田/広井式
+        Set_Grid_Wave_Clm(Grid, "hy hd sw1 tt ll bt sw2 sw3")
+    End Sub
+
+    Private Sub Set_Grid_Wave_OkiNami(ByVal Grid As AEC_GRID)      '沿い波
+        Set_Grid_Wave_Clm(Grid, "hy hd sw1 tt ll sw2 sw3")
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '　波のグリッドの列を作る（frmTabGnk の限界状態のグリッドも使う）
+    '   Clm : 列ごとの項目（空白区切り、Set_/Get_Grid_*_Data の列順）
+    '   行数・幅・桁数は呼出し側（Set_Grid_Wave, frmTabGnk.Set_Grid_Wsg/Whg）で設定
+    '-------------------------------------------------------------------------------
+    Friend Shared Sub Set_Grid_Wave_Clm(ByVal Grid As AEC_GRID, ByVal Clm As String)
+        Dim nm() As String = Split(Clm, " ")
+        Grid.AEC_LineMenuFlag = True                     '行の挿入・削除メニューなし
+        Grid.Set_GridofRowCount_TxtAll(nm.Length)
+        For i As Integer = 0 To nm.Length - 1
+            Select Case nm(i)
+                Case "sw4" : Grid.Set_GridofCol_ComboBox(i, "受ける|受けず")
+                Case "sw1" : Grid.Set_GridofCol_ComboBox(i, "直接入力|Ｔ→Ｌ")
+                Case "sw2" : Grid.Set_GridofCol_ComboBox(i, "検討する|検討せず")
+                Case "sw3" : Grid.Set_GridofCol_ComboBox(i, "考慮する|考慮せず")
+                Case "ram12" : Grid.Set_GridofCol_ComboBox(i, "入力値|計算値(通常)|計算値(消波被覆)")
+            End Select
+            Select Case nm(i)
+                Case "sw4" : Grid.Columns(i).HeaderText = "砕波の" & vbCrLf & "影響"
+                Case "hy" : Grid.Columns(i).HeaderText = "有義波高" & vbCrLf & "H1/3(m)"
+                Case "hd" : Grid.Columns(i).HeaderText = "設計波高" & vbCrLf & "H(m)"
+                Case "sw1" : Grid.Columns(i).HeaderText = "波長の" & vbCrLf & "求め方"
+                Case "tt" : Grid.Columns(i).HeaderText = "周期" & vbCrLf & "T(s)"
+                Case "ll" : Grid.Columns(i).HeaderText = "波長" & vbCrLf & "L(m)"
+                Case "bt" : Grid.Columns(i).HeaderText = "入射角" & vbCrLf & "β(°)"
+                Case "sw2" : Grid.Columns(i).HeaderText = "引き波の" & vbCrLf & "検討"
+                Case "sw3" : Grid.Columns(i).HeaderText = "揚圧力の" & vbCrLf & "考慮"
+                Case "hb" : Grid.Columns(i).HeaderText = "Hb地点の" & vbCrLf & "地盤高" & vbCrLf & "(m)"
+                Case "ram0" : Grid.Columns(i).HeaderText = "補正係数" & vbCrLf & "λ0"
+                Case "ram12" : Grid.Columns(i).HeaderText = "λ1・λ2の" & vbCrLf & "求め方"
+                Case "ram1" : Grid.Columns(i).HeaderText = "補正係数" & vbCrLf & "λ1"
+                Case "ram2" : Grid.Columns(i).HeaderText = "補正係数" & vbCrLf & "λ2"
+                Case "Ho" : Grid.Columns(i).HeaderText = "換算沖波" & vbCrLf & "波高" & vbCrLf & "Ho(m)"
+                Case "ni" : Grid.Columns(i).HeaderText = "繰返し回数" & vbCrLf & "n"
+            End Select
+        Next
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '　直接入力（杭に作用する分布荷重）のグリッド：11行 × 4列（上端・下端の位置と荷重）
+    '   空白の行でデータが終わる（Get_Grid_WPow_Data）
+    '-------------------------------------------------------------------------------
+    Private Sub Set_Grid_WPow(ByVal Grid As AEC_GRID)
+        Grid.AEC_LineMenuFlag = False                    '行の挿入・削除メニューを使う
+        Grid.Set_GridofRowCount_TxtAll(4)
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.Columns(0).HeaderText = "上端位置" & vbCrLf & "(m)"
+        Grid.Columns(1).HeaderText = "上端荷重" & vbCrLf & "(kN/m)"
+        Grid.Columns(2).HeaderText = "下端位置" & vbCrLf & "(m)"
+        Grid.Columns(3).HeaderText = "下端荷重" & vbCrLf & "(kN/m)"
+        Grid.ColumnHeadersHeight = 40
+        Grid.RowHeadersWidth = 45
+        Grid.RowCount = 11                               'Kju の配列は (10)
+        For i As Integer = 0 To 3
+            Grid.Columns(i).Width = 75
+            Grid.Set_KetaMoji(i, "##0.000", True)
+        Next
+        For i As Integer = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 18
+        Next
+        ' 45 + 4 × 75 + 2 = 347, 40 + 11 × 18 + 2 = 240
+        Grid.Width = Grid.RowHeadersWidth + 4 * 75 + 2
+        Grid.Height = Grid.ColumnHeadersHeight + 11 * 18 + 2
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
+        Try
+            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell.Selected = False
+            Grid.CurrentRow.Selected = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub Set_Grid_Wave(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
         Dim i As Integer
         Dim clm As Double
