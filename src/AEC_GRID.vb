@@ -72,6 +72,7 @@ Public Class AEC_GRID
         Rows.Clear()
         Columns.Clear()
         KetaFmt.Clear()
+        TValRule.Clear()
         CellState.Clear()
         For i As Integer = 0 To n - 1
             Dim c As New DataGridViewTextBoxColumn()
@@ -136,31 +137,41 @@ Public Class AEC_GRID
     ''' <summary>編集不可規則とボタンの有効状態を全セルに適用し、色を付け直す。</summary>
     Public Sub Set_GridofCellEditData()
         For r As Integer = 0 To Rows.Count - 1
-            Dim ruled As New HashSet(Of Integer)
-            Dim locked As New HashSet(Of Integer)
-            For Each t In TValRule
-                If t.Item1 < Columns.Count AndAlso t.Item2 < Columns.Count Then
-                    ruled.Add(t.Item1)
-                    If CStr(Rows(r).Cells(t.Item2).Value & "") = t.Item3 Then locked.Add(t.Item1)
-                End If
-            Next
-            For c As Integer = 0 To Columns.Count - 1
-                Dim cell As DataGridViewCell = Rows(r).Cells(c)
-                If TypeOf cell Is DataGridViewButtonCell Then
-                    cell.ReadOnly = Not ImgValue(r, c)
-                    cell.Style.ForeColor = If(cell.ReadOnly, SystemColors.GrayText, Color.Empty)
-                    Continue For
-                End If
-                If ruled.Contains(c) Then cell.ReadOnly = locked.Contains(c)
-                If AEC_Cell_Col_Flg AndAlso (cell.ReadOnly Or Me.ReadOnly) Then
-                    cell.Style.BackColor = AEC_CellBackColorNotEdit
-                    cell.Style.ForeColor = AEC_CellForeColorNotEdit
-                Else
-                    cell.Style.BackColor = Color.Empty
-                    cell.Style.ForeColor = Color.Empty
-                End If
-            Next
+            Set_RowEditData(r)
         Next
+    End Sub
+
+    Private Sub Set_RowEditData(ByVal r As Integer)
+        Dim ruled As New HashSet(Of Integer)
+        Dim locked As New HashSet(Of Integer)
+        For Each t In TValRule
+            If t.Item1 < Columns.Count AndAlso t.Item2 < Columns.Count Then
+                ruled.Add(t.Item1)
+                If CStr(Rows(r).Cells(t.Item2).Value & "") = t.Item3 Then locked.Add(t.Item1)
+            End If
+        Next
+        For c As Integer = 0 To Columns.Count - 1
+            Dim cell As DataGridViewCell = Rows(r).Cells(c)
+            If TypeOf cell Is DataGridViewButtonCell Then
+                cell.ReadOnly = Not ImgValue(r, c)
+                cell.Style.ForeColor = If(cell.ReadOnly, SystemColors.GrayText, Color.Empty)
+                Continue For
+            End If
+            If ruled.Contains(c) Then cell.ReadOnly = locked.Contains(c)
+            If AEC_Cell_Col_Flg AndAlso (cell.ReadOnly Or Me.ReadOnly) Then
+                cell.Style.BackColor = AEC_CellBackColorNotEdit
+                cell.Style.ForeColor = AEC_CellForeColorNotEdit
+            Else
+                cell.Style.BackColor = Color.Empty
+                cell.Style.ForeColor = Color.Empty
+            End If
+        Next
+    End Sub
+
+    ''' <summary>キー列（Set_CellTVal）の値が変わった行は、編集不可の規則をその場で掛け直す。</summary>
+    Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellValueChanged(e)
+        If e.RowIndex >= 0 AndAlso TValRule.Exists(Function(t) t.Item2 = e.ColumnIndex) Then Set_RowEditData(e.RowIndex)
     End Sub
 
     ''' <summary>ボタンセルの有効・無効（無効は灰色、押しても何もしない）。</summary>
