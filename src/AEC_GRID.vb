@@ -292,6 +292,23 @@ Public Class AEC_GRID
         Return MyBase.ProcessDataGridViewKey(e)
     End Function
 
+    ''' <summary>
+    ''' 編集中の Enter は編集用コントロールが受け取り、グリッドの ProcessDialogKey まで来ない実行環境
+    ''' （Mono）がある。その時はここで確定し、AEC_EnterFlg なら右へ移る。
+    ''' </summary>
+    Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+        MyBase.OnEditingControlShowing(e)
+        RemoveHandler e.Control.KeyDown, AddressOf EditControl_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf EditControl_KeyDown
+    End Sub
+
+    Private Sub EditControl_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyData <> Keys.Enter Then Exit Sub
+        e.SuppressKeyPress = True
+        EndEdit()
+        If AEC_EnterFlg Then MoveNext()
+    End Sub
+
     Private Function MoveNext() As Boolean
         If CurrentCell Is Nothing Then Return True
         Dim r As Integer = CurrentCell.RowIndex

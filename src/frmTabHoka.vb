@@ -96,9 +96,12 @@ Partial Public Class frmTabHoka
         Grid.Columns(2).HeaderText = "鉛直力 作用力(kN/m)"
         Grid.Columns(3).HeaderText = "水平力 作用位置(m)"
         Grid.Columns(4).HeaderText = "水平力 作用力(kN/m)"
-        Grid.Columns(0).Width = 133
+        ' 列幅・行高は外のラベルの升目に合わせる：デザイナの大きさ 590×177 = (133 + 4×114 + 1)×(8×22 + 1)
+        ' を、フォントによる拡大（AutoScale）後の大きさに比例させる
+        Dim sx As Double = Grid.Width / 590, sy As Double = Grid.Height / 177
+        Grid.Columns(0).Width = CInt(133 * sx)
         For i As Integer = 1 To 4
-            Grid.Columns(i).Width = 114
+            Grid.Columns(i).Width = CInt(114 * sx)
             Grid.Set_KetaMoji(i, "##0.000", True)
         Next
         Grid.Columns(5).Visible = False
@@ -107,11 +110,8 @@ Partial Public Class frmTabHoka
         Next
         Grid.RowCount = 8
         For i As Integer = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 22
+            Grid.Rows(i).Height = CInt(22 * sy)
         Next
-        ' 133 + 4 × 114 + 1 = 590, 8 × 22 + 1 = 177（左・上のラベルの升目に合わせる）
-        Grid.Width = 590
-        Grid.Height = 177
         Grid.AEC_EnterFlg = True
         Try
             Grid.CurrentCell = Grid(0, 0)
