@@ -160,11 +160,11 @@ Public Class frmTabNami
             Grid.Set_KetaMoji(i, "##0.000", True)
         Next
         For i As Integer = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 18
+            Grid.Rows(i).Height = 21
         Next
-        ' 45 + 4 × 75 + 2 = 347, 40 + 11 × 18 + 2 = 240
-        Grid.Width = Grid.RowHeadersWidth + 4 * 75 + 2
-        Grid.Height = Grid.ColumnHeadersHeight + 11 * 18 + 2
+        ' 9行を表示（残りは縦スクロール）: 45 + 4 × 75 + 17 + 2 = 364, 40 + 9 × 21 + 2 = 231
+        Grid.Width = Grid.RowHeadersWidth + 4 * 75 + 17 + 2
+        Grid.Height = Grid.ColumnHeadersHeight + 9 * 21 + 2
         Grid.AEC_LineNoFlag = True
         Grid.AEC_EnterFlg = True
         Try
