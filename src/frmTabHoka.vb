@@ -113,12 +113,6 @@ Partial Public Class frmTabHoka
             Grid.Rows(i).Height = CInt(22 * sy)
         Next
         Grid.AEC_EnterFlg = True
-        Try
-            Grid.CurrentCell = Grid(0, 0)
-            Grid.CurrentCell.Selected = False
-            Grid.CurrentRow.Selected = False
-        Catch ex As Exception
-        End Try
     End Sub
 
     '===================================================================
