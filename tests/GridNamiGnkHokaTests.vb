@@ -6,7 +6,6 @@ Public Class GridNamiGnkHokaTests
     Private Shared Function Forms() As Global.VELNONIA.My.MyProject.MyForms
         StartMain()
         FILE_IO.FileNew()
-        Eltenia.kjk.wnm = "任意"
         Return Global.VELNONIA.My.MyProject.Forms
     End Function
 
@@ -27,8 +26,8 @@ Public Class GridNamiGnkHokaTests
 
     <Fact>
     Public Sub Nami_WaveAndLoadGrids_GiveBackTheirValues()
+        Dim f = Nami(1, {2, -3}, {10, 5})
         Using w As New DialogWatcher()
-            Dim f = Nami(1, {2, -3}, {10, 5})
             With Eltenia.njk
                 .kij = 1
                 .hd = {1.5, 2.25, 3, 4.125, 0} : .tt = {8.5, 9, 10, 11, 0} : .ll = {90.125, 0, 0, 0, 0}
@@ -55,8 +54,8 @@ Public Class GridNamiGnkHokaTests
 
     <Fact>
     Public Sub Gnk_LimitStateGrids_GiveBackTheirValues()
+        Dim f = Forms().frmTabGnk
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabGnk
             f.Set_Control_Gnk()
             Eltenia.njk.swa = 1
             With Eltenia.GNs
@@ -92,8 +91,8 @@ Public Class GridNamiGnkHokaTests
 
     <Fact>
     Public Sub Hoka_LoadGrids_GiveBackTheirValues()
+        Dim f = Forms().frmTabHoka
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabHoka
             f.Set_Control_Gyk()
             With Eltenia.gai(0)
                 .NM(1, 0) = "防舷材" : .xx(1, 0) = 1.5 : .vv(1, 0) = -20 : .yy(1, 0) = 2.25 : .hh(1, 0) = 35.125 : .ny_sw(1) = 1
@@ -122,8 +121,8 @@ Public Class GridNamiGnkHokaTests
 
     <Fact>
     Public Sub WaveGrid_LocksTOrL_ByTheLengthChoice()
+        Dim f = Nami(2, {}, {})
         Using w As New DialogWatcher()
-            Dim f = Nami(2, {}, {})
             Eltenia.njk.sw1 = {2, 1, 2, 2, 0}                   '2:直接入力 1:Ｔ→Ｌ
             f.SetTabData_Hko()
             Dim g = f.GridofWave1
@@ -140,12 +139,13 @@ Public Class GridNamiGnkHokaTests
 
     <Fact>
     Public Sub TypedValue_OutOfRange_IsRefused_InRange_IsFormatted()
+        Dim f = Forms().frmTabHoka
         Using w As New DialogWatcher()
-            Dim fm = Forms()
-            fm.frmTabHoka.Set_Control_Gyk()
+            f.Set_Control_Gyk()
             Eltenia.gai(0).ny_sw(0) = 1                         '「波の山で作用」: 1行目に入力できる
-            fm.frmMain.ToolBt(6).Checked = True                 'ツールバーで他外力の画面を開く
-            Dim g = fm.frmTabHoka.GridofGPow0
+            f.SetTabData_Gyk()
+            f.Tab_C006.Visible = True                           '画面を表示（Set_Tool_Bt_Click と同じ）
+            Dim g = f.GridofGPow0
             g.AEC_Cell_MIN_Value = -100 : g.AEC_Cell_MAX_Value = 100
             g(2, 0).Value = "5.000"
             For Each typed In {"150", "-12.5"}
@@ -155,14 +155,14 @@ Public Class GridNamiGnkHokaTests
                 g.EndEdit()
                 Assert.Equal(If(typed = "150", "5.000", "-12.500"), g(2, 0).Value)
             Next
-            fm.frmMain.ToolBt(0).Checked = True                 '最初の画面へ戻る
+            f.Tab_C006.Visible = False
         End Using
     End Sub
 
     <Fact>
     Public Sub LoadRows_InsertAndDelete_ByTheRowMenu()
+        Dim f = Nami(1, {3, 1, -2}, {10, 20, 30})
         Using w As New DialogWatcher()
-            Dim f = Nami(1, {3, 1, -2}, {10, 20, 30})
             f.SetTabData_Hko()
             Dim g = f.GridofWPow
             Assert.False(g.AEC_LineMenuFlag)
