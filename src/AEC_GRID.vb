@@ -225,14 +225,7 @@ Public Class AEC_GRID
 
     Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
         MyBase.OnRowsAdded(e)
-        For i As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
-            Fit_RowHeight(Rows(i))
-        Next
         Set_LineNo()
-    End Sub
-
-    Protected Overrides Sub OnRowHeightChanged(ByVal e As DataGridViewRowEventArgs)
-        If Not Fit_RowHeight(e.Row) Then MyBase.OnRowHeightChanged(e)
     End Sub
 
     ''' <summary>行を表示・非表示にした後、表示する行を計算し直す（Mono は大きさが変わった時にしか計算しない）。</summary>
@@ -240,14 +233,6 @@ Public Class AEC_GRID
         MyBase.OnRowStateChanged(rowIndex, e)
         If e.StateChanged = DataGridViewElementStates.Visible Then OnResize(EventArgs.Empty)
     End Sub
-
-    ''' <summary>行の高さを文字の高さ＋4 以上にする（Mono では、それより低い行のセルに文字が描かれない）。</summary>
-    Private Function Fit_RowHeight(ByVal r As DataGridViewRow) As Boolean
-        Dim h As Integer = If(DefaultCellStyle.Font, Font).Height + 4
-        If r.Height >= h Then Return False
-        r.Height = h
-        Return True
-    End Function
 
     '===== 入力
     Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
