@@ -11,6 +11,16 @@ Public Class GridInputTests
         Return Global.VELNONIA.My.MyProject.Forms
     End Function
 
+    ''' <summary>腐食の帯 Fsk2(sw, j) を空にして画面を離れ（leave）、グリッドから元どおりに戻ることを確かめる。</summary>
+    Private Shared Sub Fsk_ComesBack(ByVal sw As Integer, ByVal j As Integer, ByVal leave As Action)
+        Dim fsk As New Fushoku_New : fsk.Init() : fsk.Copy(Eltenia.Fsk2(sw, j))
+        Eltenia.Fsk2(sw, j).Init() : Eltenia.Fsk2(sw, j).np = 0
+        leave()
+        Assert.Equal(fsk.np, Eltenia.Fsk2(sw, j).np)
+        Assert.Equal({fsk.StLv, fsk.Dval}, {Eltenia.Fsk2(sw, j).StLv, Eltenia.Fsk2(sw, j).Dval})
+        Assert.Equal(fsk.Bsyk, Eltenia.Fsk2(sw, j).Bsyk)
+    End Sub
+
     Private Shared Function First(ByVal arrs() As Array) As Double()
         Return arrs.Select(Function(a) CDbl(a.GetValue(0))).ToArray()
     End Function
@@ -166,19 +176,13 @@ Public Class GridInputTests
             With Eltenia.Fsk2(0, 1)
                 .np = 2 : .StLv(0) = 2 : .StLv(1) = -3.5 : .Dval(0) = 0.1 : .Dval(1) = 0.35 : .Bsyk(1) = 1
             End With
-            Dim fsk As New Fushoku_New : fsk.Init() : fsk.Copy(Eltenia.Fsk2(0, 1))
 
             fm.frmTabHky.SetTabData_Hky()
             Dim g = fm.frmTabHky.GridofHkyChk
             Assert.Equal({"コンクリート", "1.500", "-8.250", "D22"}, {g(0, 1).Value, g(0, 2).Value, g(0, 3).Value, g(0, 11).Value})
             Assert.Equal({"鉄板", "9", "SM490"}, {g(1, 1).Value, g(1, 12).Value, g(1, 13).Value})
             Assert.False(g.Columns(2).Visible)
-            Eltenia.Fsk2(0, 1).Init() : Eltenia.Fsk2(0, 1).np = 0
-            fm.frmTabHky.GetTabData_Hky()
-
-            Assert.Equal(2, Eltenia.Fsk2(0, 1).np)
-            Assert.Equal({fsk.StLv, fsk.Dval}, {Eltenia.Fsk2(0, 1).StLv, Eltenia.Fsk2(0, 1).Dval})
-            Assert.Equal(fsk.Bsyk, Eltenia.Fsk2(0, 1).Bsyk)
+            Fsk_ComesBack(0, 1, AddressOf fm.frmTabHky.GetTabData_Hky)
         End Using
     End Sub
 
@@ -212,16 +216,10 @@ Public Class GridInputTests
             With Eltenia.Fsk2(1, 0)
                 .np = 3 : .StLv(0) = 2 : .StLv(1) = -1.25 : .StLv(2) = -12 : .Dval(0) = 0.3 : .Dval(1) = 0.2 : .Dval(2) = 0.03 : .Bsyk(1) = 1 : .Bsyk(2) = 1
             End With
-            Dim fsk As New Fushoku_New : fsk.Init() : fsk.Copy(Eltenia.Fsk2(1, 0))
 
             f.SetTabData_Kui()
             Assert.Equal("電気防食", f.GridofFsk10(2, 1).Value)
-            Eltenia.Fsk2(1, 0).Init() : Eltenia.Fsk2(1, 0).np = 0
-            f.GetTabData_Kui()
-
-            Assert.Equal(3, Eltenia.Fsk2(1, 0).np)
-            Assert.Equal({fsk.StLv, fsk.Dval}, {Eltenia.Fsk2(1, 0).StLv, Eltenia.Fsk2(1, 0).Dval})
-            Assert.Equal(fsk.Bsyk, Eltenia.Fsk2(1, 0).Bsyk)
+            Fsk_ComesBack(1, 0, AddressOf f.GetTabData_Kui)
         End Using
     End Sub
 
