@@ -170,7 +170,11 @@ Module Msk_java
                         strx = "scene.add(Cylinder);"
                         writer.WriteLine(strx)
                     Else
-                        strx = "var Cylinder=set_create_Hpile("
+                        ' H, B, t1 (web) and t2 (flange) in mm are divided by 10; sHk is the setting direction.
+                        strx = "var Cylinder=set_create_Hpile(" & String.Join(",", {Eltenia.kus.H(i) / 10.0, Eltenia.kus.B(i) / 10.0, Eltenia.kus.t1(i) / 10.0, Eltenia.kus.t2(i) / 10.0,
+                             Eltenia.kus.sc(i) * 100.0, x * 100.0, xp2}.Select(Function(v) StrTool.ValToStr(v, "##0.000"))) & "," & StrTool.ValToStr(Eltenia.kus.sHk(i), "0") _
+                             & "," & String.Join(",", {ss * 100.0, yp * 100.0, kp * 100.0}.Select(Function(v) StrTool.ValToStr(v, "##0.000"))) & ",1);"
+                        writer.WriteLine(strx)
                         strx = "scene.add(Cylinder);"
                         writer.WriteLine(strx)
                     End If
@@ -295,6 +299,7 @@ Module Msk_java
                 ' The curtain wall is emitted only when both bsw and sw_Cwl are 0. It reads sd(0)
                 ' from the first pile and cwl.sp(0) through sp(6), so those entries must exist. xp
                 ' is lv(1) minus lv(2); for example, 2.0 and 0.5 give 150.000.
+                ' kGx (front face to pile axis) and sa(0) (the first pile's place) put the wall where the 2D view has it.
                 If Eltenia.kjk.bsw = 0 And Eltenia.kjk.sw_Cwl = 0 Then
                     xp = Eltenia.kjk.lv(1) - Eltenia.kjk.lv(2)
                     strx = "var aa = set_create_CurtainWall(" & StrTool.ValToStr(Eltenia.kus.knk * 100.0, "##0.000") _
@@ -309,6 +314,7 @@ Module Msk_java
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(4) * 100.0, "##0.000") _
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(5), "##0.000") _
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(6), "##0.000") _
+                              & "," & StrTool.ValToStr(Eltenia.cwl.kGx * 100.0, "##0.000") & "," & StrTool.ValToStr(Eltenia.kus.sa(0) * 100.0, "##0.000") _
                               & ");"
                     writer.WriteLine(strx)
 

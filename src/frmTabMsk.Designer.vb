@@ -122,7 +122,6 @@ Partial Class frmTabMsk
         Me.Btn_Pic3D.TabIndex = 21
         Me.Btn_Pic3D.Text = "3D表示"
         Me.Btn_Pic3D.UseVisualStyleBackColor = True
-        Me.Btn_Pic3D.Visible = False
         '
         'Bt_Help080
         '
