@@ -3,7 +3,7 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class frmMsgError
-    Inherits System.Windows.Forms.Form
+    Inherits ModalForm
 
     Dim ErMoji As String
     Public ppp As Integer
