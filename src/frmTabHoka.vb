@@ -81,6 +81,41 @@ Partial Public Class frmTabHoka
     End Sub
 
     '===================================================================
+    '　処理内容：分布(波圧)のグリッドの表示設定
+    '　　8行（潮位×波の山/谷）× 6列（名称, 鉛直力の作用位置・作用力, 水平力の作用位置・作用力,
+    '　　隠し列5 = 行の使用 "0"/"1"）。見出しは Panel62 のラベル（グリッドの外）
+    '===================================================================
+    Private Sub Set_Grid_GPow(ByVal Grid As AEC_GRID)
+        Grid.AEC_LineMenuFlag = True                  '行の挿入・削除メニューなし
+        Grid.Set_GridofRowCount_TxtAll(6)
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersVisible = False
+        Grid.BorderStyle = BorderStyle.None
+        Grid.Columns(0).HeaderText = "名称"
+        Grid.Columns(1).HeaderText = "鉛直力 作用位置(m)"
+        Grid.Columns(2).HeaderText = "鉛直力 作用力(kN/m)"
+        Grid.Columns(3).HeaderText = "水平力 作用位置(m)"
+        Grid.Columns(4).HeaderText = "水平力 作用力(kN/m)"
+        ' 列幅・行高は外のラベルの升目に合わせる：デザイナの大きさ 590×177 = (133 + 4×114 + 1)×(8×22 + 1)
+        ' を、フォントによる拡大（AutoScale）後の大きさに比例させる
+        Dim sx As Double = Grid.Width / 590, sy As Double = Grid.Height / 177
+        Grid.Columns(0).Width = CInt(133 * sx)
+        For i As Integer = 1 To 4
+            Grid.Columns(i).Width = CInt(114 * sx)
+            Grid.Set_KetaMoji(i, "##0.000", True)
+        Next
+        Grid.Columns(5).Visible = False
+        For i As Integer = 0 To 4
+            Grid.Set_CellTVal(i, 5, "0")              '使わない行は入力不可
+        Next
+        Grid.RowCount = 8
+        For i As Integer = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = CInt(22 * sy)
+        Next
+        Grid.AEC_EnterFlg = True
+    End Sub
+
+    '===================================================================
     '　処理内容：表示データを表示タブにセット
     '===================================================================
     Public Sub SetTabData_Gyk()
