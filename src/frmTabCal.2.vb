@@ -127,7 +127,8 @@ Partial Public Class frmTabCal
 	''' <summary>断面力算出位置 11行（pD.Dp）× 3列（杭列）。行番号は Set_Grid_D_Pos_Data が付ける。</summary>
 	Private Sub Set_Grid_D_Pos(ByVal Grid As AEC_GRID)
 		Grid.RowHeadersWidth = 45
-		Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {75}, {"#0.000"}, 11, 18)
+		Set_Grid_Cols(Grid, {"1列目", "2列目", "3列目"}, {75}, {"#0.000"}, 11, 20)
+		Grid.Height = Grid.ColumnHeadersHeight + 11 * 20 + 2
 	End Sub
 
 	Private Sub Set_Grid_KuiSeko(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)

@@ -384,7 +384,7 @@ Partial Public Class frmTabKui
     ''' </summary>
     Public Sub Set_Grid_Fsk(ByVal Grid As AEC_GRID, ByVal sw As Integer)
         Grid.RowHeadersWidth = 40
-        Set_Grid_Cols(Grid, {"上限標高 (m)", "腐食速度 (mm/年)", "防食"}, {70, 70, 83}, {"#0.000", "#0.000", ""}, 9, 18)
+        Set_Grid_Cols(Grid, {"上限標高 (m)", "腐食速度 (mm/年)", "防食"}, {70, 70, 83}, {"#0.000", "#0.000", ""}, 9, 20)
         Grid.ColumnHeadersHeight = 40
         Grid.Set_GridofCol_ComboBox(2, "防食なし|電気防食")
         Grid.AEC_LineNoFlag = True
