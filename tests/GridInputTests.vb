@@ -27,8 +27,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Jbk_OutlineGrid_GivesBackItsPoints()
+        Dim f = Forms().frmTabJbko
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabJbko
             Dim xx() As Double = {0, 0, 1.5, 4.25, 4.25}, yy() As Double = {0, 3, 3.5, 3, 0}
             Eltenia.jbk.np = 5 : xx.CopyTo(Eltenia.jbk.xx, 0) : yy.CopyTo(Eltenia.jbk.yy, 0)
 
@@ -45,8 +45,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Dos_SoilGrid_GivesBackItsLayers()
+        Dim f = Forms().frmTabDos
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabDos
             Dim jib As New jiban : jib.Init()
             With jib
                 .ns = 3 : .cokjn = -9.5
@@ -72,8 +72,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Dos_DroppedSoilXml_FillsTheGrid()
+        Dim f = Forms().frmTabDos
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabDos
             f.SetTabData_Dos()
             Dim file As String = Path.Combine(Path.GetTempPath(), "soil_drop.xml")
             IO.File.WriteAllText(file,
@@ -98,8 +98,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Cal_Grids_GiveBackTheirValues()
+        Dim f = Forms().frmTabCal
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabCal
             Dim arrs() As Array
             With Eltenia.kuk
                 arrs = {.u_n1, .u_n2, .u_a1, .nk_kr, .nk_kn, .nk_n1, .nk_n2, .nk_qu, .ng_it, .ng_nn, .nk_kn_29,
@@ -132,8 +132,8 @@ Public Class GridInputTests
     ''' <summary>計算条件の設計震度：画像セル（列1）のクリックで、杭本数のボタン（列2）が押せる・押せないに切り替わる。</summary>
     <Fact>
     Public Sub CalJoken_ImageClick_TogglesThePileCountButton()
+        Dim f = Forms().frmTabCal
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabCal
             f.SetTabData_Cal()
             Dim g = f.GridofCalJoken
             Dim click = Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
@@ -152,8 +152,8 @@ Public Class GridInputTests
     ''' <summary>杭が1列で固有周期による算定を選ぶと、注意を出して直接入力に戻し、算定ボタンは押せないまま。</summary>
     <Fact>
     Public Sub CalJoken_SpectrumWithOnePile_IsRefused()
+        Dim f = Forms().frmTabCal
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabCal
             Eltenia.kjk.ssw = 2
             f.SetTabData_Cal()
             Dim g = f.GridofCalJoken
@@ -166,8 +166,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Hky_SummaryShowsEachPile_CorrosionGridGivesBack()
+        Dim fm = Forms()
         Using w As New DialogWatcher()
-            Dim fm = Forms()
             Eltenia.kjk.k_n = 2
             With Eltenia.Hky
                 .Hky(0) = 1 : .Hyoko(0, 0) = 1.5 : .Hyoko(0, 1) = -8.25 : .sw_C_Kei(0) = 1 : .Kei(0) = 3
@@ -189,8 +189,8 @@ Public Class GridInputTests
     ''' <summary>杭ごとの補強の画面：開いた時（Load）にスタッドとスリットのグリッドに出し、OK で戻す。</summary>
     <Fact>
     Public Sub HkyKui_StudAndSlitGrids_GiveBackTheirValues()
+        Dim f = Forms().frmTabHky_Kui
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabHky_Kui
             HKYKUINO = 0
             Dim tables = Function() New Array() {Eltenia.Hky.TKDan, Eltenia.Hky.TKHon, Eltenia.Hky.Tb_Up, Eltenia.Hky.Tb_Dw, Eltenia.Hky.Slt_N, Eltenia.Hky.Slt_L, Eltenia.Hky.Slt_B}
             Dim v() As Double = {3, 2, 8, 6, 150, 120, 50, 200, 4, 1, 300, 250, 25, 20}
@@ -211,8 +211,8 @@ Public Class GridInputTests
 
     <Fact>
     Public Sub Kui_CorrosionGrid_GivesBackItsBands()
+        Dim f = Forms().frmTabKui
         Using w As New DialogWatcher()
-            Dim f = Forms().frmTabKui
             With Eltenia.Fsk2(1, 0)
                 .np = 3 : .StLv(0) = 2 : .StLv(1) = -1.25 : .StLv(2) = -12 : .Dval(0) = 0.3 : .Dval(1) = 0.2 : .Dval(2) = 0.03 : .Bsyk(1) = 1 : .Bsyk(2) = 1
             End With
@@ -241,8 +241,8 @@ Public Class GridInputTests
     <InlineData("HkyBottom", "次の杭での補強・補修位置下限が土層最上限位置よりも小さな値になっています")>
     <InlineData("HkyOrder", "次の杭での補強・補修位置上限と補強・補修位置下限が正しく入力されておりません")>
     Public Sub ChkData_RefusesBadInput(ByVal bad As String, ByVal msg As String)
+        Dim fm = Forms()
         Using w As New DialogWatcher()
-            Dim fm = Forms()
             Assert.Equal(0, FILE_IO.Chk_Data(0))
             With Eltenia
                 If bad.StartsWith("Hky") Then
