@@ -72,7 +72,9 @@ Public Class HelpTests
         Dim pages = ("000:20 001:22 002:24 010:26 011:32 020:33 030:34 031:36 040:37 041:42 060:43 070:46 071:46 080:66 " &
                      "090:47 091:50 092:52 093:55 100:57 101:59 102:60 110:61 111:65 120:68 130:73 131:74").Split(" "c).
                      ToDictionary(Function(p) "Bt_Help" & p.Substring(0, 3), Function(p) CInt(p.Substring(4)))
-        Dim buttons = HelpButtons(StartMain()).Concat(HelpButtons(Global.VELNONIA.My.MyProject.Forms.frmShindo)).ToList()
+        Dim f = StartMain()
+        f.Opt_gm0009.Checked = True    ' 港湾基準(H30): 部分係数 page with its help button
+        Dim buttons = HelpButtons(f).Concat(HelpButtons(Global.VELNONIA.My.MyProject.Forms.frmShindo)).ToList()
         Assert.Equal(pages.Keys.OrderBy(Function(k) k), buttons.Select(Function(b) b.Name).OrderBy(Function(k) k))
 
         Dim manual = Path.Combine(OutDir, "操作説明.pdf")
