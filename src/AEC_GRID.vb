@@ -72,6 +72,7 @@ Public Class AEC_GRID
         Rows.Clear()
         Columns.Clear()
         KetaFmt.Clear()
+        TValRule.Clear()
         CellState.Clear()
         For i As Integer = 0 To n - 1
             Dim c As New DataGridViewTextBoxColumn()
@@ -136,31 +137,41 @@ Public Class AEC_GRID
     ''' <summary>編集不可規則とボタンの有効状態を全セルに適用し、色を付け直す。</summary>
     Public Sub Set_GridofCellEditData()
         For r As Integer = 0 To Rows.Count - 1
-            Dim ruled As New HashSet(Of Integer)
-            Dim locked As New HashSet(Of Integer)
-            For Each t In TValRule
-                If t.Item1 < Columns.Count AndAlso t.Item2 < Columns.Count Then
-                    ruled.Add(t.Item1)
-                    If CStr(Rows(r).Cells(t.Item2).Value & "") = t.Item3 Then locked.Add(t.Item1)
-                End If
-            Next
-            For c As Integer = 0 To Columns.Count - 1
-                Dim cell As DataGridViewCell = Rows(r).Cells(c)
-                If TypeOf cell Is DataGridViewButtonCell Then
-                    cell.ReadOnly = Not ImgValue(r, c)
-                    cell.Style.ForeColor = If(cell.ReadOnly, SystemColors.GrayText, Color.Empty)
-                    Continue For
-                End If
-                If ruled.Contains(c) Then cell.ReadOnly = locked.Contains(c)
-                If AEC_Cell_Col_Flg AndAlso (cell.ReadOnly Or Me.ReadOnly) Then
-                    cell.Style.BackColor = AEC_CellBackColorNotEdit
-                    cell.Style.ForeColor = AEC_CellForeColorNotEdit
-                Else
-                    cell.Style.BackColor = Color.Empty
-                    cell.Style.ForeColor = Color.Empty
-                End If
-            Next
+            Set_RowEditData(r)
         Next
+    End Sub
+
+    Private Sub Set_RowEditData(ByVal r As Integer)
+        Dim ruled As New HashSet(Of Integer)
+        Dim locked As New HashSet(Of Integer)
+        For Each t In TValRule
+            If t.Item1 < Columns.Count AndAlso t.Item2 < Columns.Count Then
+                ruled.Add(t.Item1)
+                If CStr(Rows(r).Cells(t.Item2).Value & "") = t.Item3 Then locked.Add(t.Item1)
+            End If
+        Next
+        For c As Integer = 0 To Columns.Count - 1
+            Dim cell As DataGridViewCell = Rows(r).Cells(c)
+            If TypeOf cell Is DataGridViewButtonCell Then
+                cell.ReadOnly = Not ImgValue(r, c)
+                cell.Style.ForeColor = If(cell.ReadOnly, SystemColors.GrayText, Color.Empty)
+                Continue For
+            End If
+            If ruled.Contains(c) Then cell.ReadOnly = locked.Contains(c)
+            If AEC_Cell_Col_Flg AndAlso (cell.ReadOnly Or Me.ReadOnly) Then
+                cell.Style.BackColor = AEC_CellBackColorNotEdit
+                cell.Style.ForeColor = AEC_CellForeColorNotEdit
+            Else
+                cell.Style.BackColor = Color.Empty
+                cell.Style.ForeColor = Color.Empty
+            End If
+        Next
+    End Sub
+
+    ''' <summary>キー列（Set_CellTVal）の値が変わった行は、編集不可の規則をその場で掛け直す。</summary>
+    Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellValueChanged(e)
+        If e.RowIndex >= 0 AndAlso TValRule.Exists(Function(t) t.Item2 = e.ColumnIndex) Then Set_RowEditData(e.RowIndex)
     End Sub
 
     ''' <summary>ボタンセルの有効・無効（無効は灰色、押しても何もしない）。</summary>
@@ -215,6 +226,12 @@ Public Class AEC_GRID
     Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
         MyBase.OnRowsAdded(e)
         Set_LineNo()
+    End Sub
+
+    ''' <summary>行を表示・非表示にした後、表示する行を計算し直す（Mono は大きさが変わった時にしか計算しない）。</summary>
+    Protected Overrides Sub OnRowStateChanged(ByVal rowIndex As Integer, ByVal e As DataGridViewRowStateChangedEventArgs)
+        MyBase.OnRowStateChanged(rowIndex, e)
+        If e.StateChanged = DataGridViewElementStates.Visible Then OnResize(EventArgs.Empty)
     End Sub
 
     '===== 入力
@@ -280,6 +297,23 @@ Public Class AEC_GRID
         If AEC_EnterFlg AndAlso e.KeyData = Keys.Enter Then Return MoveNext()
         Return MyBase.ProcessDataGridViewKey(e)
     End Function
+
+    ''' <summary>
+    ''' 編集中の Enter は編集用コントロールが受け取り、グリッドの ProcessDialogKey まで来ない実行環境
+    ''' （Mono）がある。その時はここで確定し、AEC_EnterFlg なら右へ移る。
+    ''' </summary>
+    Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+        MyBase.OnEditingControlShowing(e)
+        RemoveHandler e.Control.KeyDown, AddressOf EditControl_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf EditControl_KeyDown
+    End Sub
+
+    Private Sub EditControl_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyData <> Keys.Enter Then Exit Sub
+        e.SuppressKeyPress = True
+        EndEdit()
+        If AEC_EnterFlg Then MoveNext()
+    End Sub
 
     Private Function MoveNext() As Boolean
         If CurrentCell Is Nothing Then Return True
