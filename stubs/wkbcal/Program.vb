@@ -290,8 +290,8 @@ Module Program
         Return If(ssw <> 2 AndAlso sw_snd = 1, ksu(0) * ksu(1) * ksu(2), khData)
     End Function
     ' 波圧 p = 10.1 H をカーテン版下端（なければ地盤）から min(天端, 潮位 + 1.5H) まで。
-    Function WaveForce(st As Integer, H As Double, ByRef zF As Double) As Double
-        Dim zb As Double = If(HasCwl(), lv(2), lv(4)), zt As Double = Math.Min(lv(0), wtl(st) + 1.5 * H)
+    Function WaveForce(wl As Double, H As Double, ByRef zF As Double) As Double
+        Dim zb As Double = If(HasCwl(), lv(2), lv(4)), zt As Double = Math.Min(lv(0), wl + 1.5 * H)
         zF = (zt + zb) / 2
         Return If(zt > zb, 10.1 * H * (zt - zb), 0)
     End Function
@@ -308,7 +308,7 @@ Module Program
             If {1, 2, 5, 6}.Contains(Ksw(st)) Then
                 For y = 1 To If(sw2(st) <> 2, 0, 1) Step -1
                     Dim c As New LCase With {.ST = st, .HGsw = 0, .YTsw = y}
-                    c.F = WaveForce(st, hd(st), c.zF) * If(ssw = 2, Ga_s, 1) * If(y = 1, 1, -0.5)
+                    c.F = WaveForce(wtl(st), hd(st), c.zF) * If(ssw = 2, Ga_s, 1) * If(y = 1, 1, -0.5)
                     Cs.Add(c)
                 Next
             End If
@@ -421,15 +421,15 @@ Module Program
         If ssw <> 2 OrElse GNs(6) <> 2 Then Return 0
         Dim d As Double = 0, zF As Double
         For i As Integer = 0 To GNmH.Length - 1
-            Dim st As Integer = Array.IndexOf(wtl, GNmWl) : If st < 0 Then st = 1
-            Dim H As Double = WaveForce(st, GNmH(i), zF) * knk * Kp(k) / Kp.Sum()
+            Dim H As Double = WaveForce(GNmWl, GNmH(i), zF) * knk * Kp(k) / Kp.Sum()
             Dim ds As Double = 1.5 * H * (1 + Beta(k) * hF(k)) / (2 * Beta(k)) * 1000000.0# / Zs(k)
             d += GNmN(i) * (ds / (50 * ystT(k))) ^ 3 / 2000000.0#
         Next
         Return d
     End Function
 
-    ' 杭頭部（上部工への埋込み）：垂直支圧・押抜きせん断、埋込長（軸力・モーメント）、水平支圧・水平押抜きせん断
+    ' 杭頭部（上部工への埋込み）：垂直支圧・押抜きせん断、埋込長（軸力・モーメント）、水平支圧・水平押抜きせん断。
+    ' 許容値 σca = 0.3 f'ck、τa = f'ck/60（地震時 1.5 倍）、必要埋込長 la = N/(π D τa)、lb = √(6M/(σca D))
     Sub WritePileHead()
         Dim sb2 As New StringBuilder, gk As Integer = If(ssw = 2, 2, 0)
         Dim r(Cs.Count - 1, k_n - 1)() As Double
