@@ -8,10 +8,10 @@ Imports VELNONIA.FILE_IO
 ''' </summary>
 Module Cal_Main
     ''' <summary>
-    ''' Calsw 0 shows the result and check dialogs. Other values run without them, but errors caught
-    ''' at the end still show a dialog.
+    ''' Calsw 0 shows the result and check dialogs. Other values run without any dialog. Returns 1
+    ''' when the run fails (ErMsgMoji then holds an input error found by the engine, if any), else 0.
     ''' </summary>
-    Public Sub Cal_Main_Exe(ByVal Calsw As Integer)
+    Public Function Cal_Main_Exe(ByVal Calsw As Integer) As Integer
 
         Try
             Dim newProcess As Process
@@ -102,15 +102,16 @@ Module Cal_Main
             End If
         Catch ex As Exception
             ' Any exception ends here, including a failed process start, and it is not rethrown. A
-            ' dialog is shown for each check that reports a non-zero result.
-            If Chk_Read_KUI_ELM() <> 0 Then
+            ' dialog is shown (Calsw 0 only) for each check that reports a non-zero result.
+            Cal_Main_Exe = 1
+            If Chk_Read_KUI_ELM() <> 0 And Calsw = 0 Then
                 frmMsgError.ShowDialog()
             End If
-            If Chk_Read_KUI_KJ() <> 0 Then
+            If Chk_Read_KUI_KJ() <> 0 And Calsw = 0 Then
                 frmMsgError.ShowDialog()
             End If
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Fills rst with ratios of actual to allowed values. Every ratio is passed to

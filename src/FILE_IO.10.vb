@@ -134,11 +134,11 @@ Partial Module FILE_IO
                             Eltenia.Prst.Cs(i).Rst.Frictn2(j) = Val(Mid(dataArray, 25, 8))
                         Next
 
-                        ' ski_sw picks the result layout. With 0 there are Kka_Ptn blocks of
+                        ' ski_sw picks the result layout. With 0 there are Kt_Ptn blocks of
                         ' KuiNum lines with 12 fields each (96 columns). Otherwise there are
                         ' Kt_Ptn blocks with 10 fields each.
                         If Eltenia.Prst.ski_sw = 0 Then
-                            For j = 0 To Eltenia.Prst.Kka_Ptn - 1
+                            For j = 0 To Eltenia.Prst.Kt_Ptn - 1
 
                                 For k = 0 To Eltenia.Prst.KuiNum - 1
                                     dataArray = reader.ReadLine()   '外端条件            内端条件           面内断面力          曲げモーメント                            面外断面力

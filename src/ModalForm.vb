@@ -11,10 +11,11 @@ Public Class ModalForm
         Try
             Return MyBase.ShowDialog()
         Catch ex As ObjectDisposedException When IsDisposed
+            Return DialogResult
+        Finally
             For Each f As Form In others
                 If Not f.IsDisposed Then f.Enabled = True
             Next
-            Return DialogResult
         End Try
     End Function
 End Class

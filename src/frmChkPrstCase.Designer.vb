@@ -351,7 +351,7 @@ Partial Class frmChkPrstCase
         'frmChkPrstCase
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(984, 711)
         Me.ControlBox = False
         Me.Controls.Add(Me.Grp_ChkPrst_Mnual)

@@ -268,7 +268,7 @@ Partial Public Class frmRslt
     ''' <summary>
     ''' Returns 0 when the whole file is read and 1 otherwise; callers test for nonzero.
     ''' </summary>
-    Function Read_Cw_Kekka()
+    Shared Function Read_Cw_Kekka()
         '   計算結果をセットする
         Dim i, j, m As Integer
         Dim FName As String = "CW_KEKKA.DAT"
@@ -488,7 +488,7 @@ Partial Public Class frmRslt
         Read_Cw_Kekka = 0
     End Function
 
-    Function Read_Cw_K_Hni()
+    Shared Function Read_Cw_K_Hni()
         '    フーチング 杭頭変位(引用)  S57.2.25   '
         '---------------------------------------------------
         '
@@ -533,7 +533,7 @@ Partial Public Class frmRslt
         Read_Cw_K_Hni = 0
     End Function
 
-    Function Read_Rslt_KTo()
+    Shared Function Read_Rslt_KTo()
         '    "CW_RST_KT.DAT" を開き、計算結果をｾｯﾄする
         Dim i, j, k As Integer
         Dim FName As String = "CW_RST_KT.DAT"

@@ -1596,7 +1596,7 @@ Public Class frmTabPara
     ''' rescales the superstructure, pile lengths and curtain wall to that diameter. Eltenia.kus,
     ''' Eltenia.jbk, Eltenia.cwl and Ctn.Kaburi1 are overwritten in place.
     ''' </summary>
-    Public Sub Set_Prst_Jkn(ByVal no As Integer)
+    Public Shared Sub Set_Prst_Jkn(ByVal no As Integer)
         Dim cy, tn, sinSd, cosSd As Double
         Dim x As Double
         Dim X_temp As Double
