@@ -17,7 +17,7 @@ Public Class ParaTests
             ps.Cs(i).Init()
             ps.Cs(i).ID = i + 1 : ps.Cs(i).Kei = If(i < 2, 800, 900) : ps.Cs(i).Atsu(0) = If(i Mod 2 = 0, 12, 14)
         Next
-        Eltenia.Prst = ps
+        Eltenia.Prst = ps : Eltenia.blg.Cal_sw = 2    ' 総当たり計算中（Btn_Cal_Para_Click と同じ）
         Dim sg0 As Double = Eltenia.kus.sg(0), ta0 As Double = Eltenia.kus.ta(0)
         Dim t As New Threading.Thread(Sub()
                                           For i As Integer = 0 To 3

@@ -35,23 +35,29 @@ Public Class DialogWatcher
 
     Public ReadOnly Seen As New List(Of String)
     Public Press As String = ""
-    Private WithEvents T As New Timer With {.Interval = 50}
+    ''' <summary>開いている監視は一つのタイマーで見て回り、見つけた画面を全部の監視に記録する。</summary>
+    Private Shared ReadOnly Active As New List(Of DialogWatcher)
+    Private Shared WithEvents T As New Timer With {.Interval = 50}
 
     Public Sub New(Optional ByVal press As String = "")
         Me.Press = press
+        Active.Add(Me)
         T.Start()
     End Sub
 
-    Private Sub T_Tick(sender As Object, e As EventArgs) Handles T.Tick
+    Private Shared Sub T_Tick(sender As Object, e As EventArgs) Handles T.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal Then Continue For
+            Dim key As String = Active.Select(Function(w) w.Press).LastOrDefault(Function(p) p <> "")
             Dim texts As New List(Of String) From {f.Text}
             Dim btn As Button = Nothing
             For Each c As Control In AllControls(f)
                 If TypeOf c Is Label OrElse TypeOf c Is TextBox Then texts.Add(c.Text)
-                If Press <> "" AndAlso TypeOf c Is Button AndAlso c.Text.Contains(Press) Then btn = CType(c, Button)
+                If key <> "" AndAlso TypeOf c Is Button AndAlso c.Text.Contains(key) Then btn = CType(c, Button)
             Next
-            Seen.Add(String.Join(" ", texts))
+            For Each w In Active
+                w.Seen.Add(String.Join(" ", texts))
+            Next
             If btn IsNot Nothing Then btn.PerformClick()
             If f.Visible Then f.Close()
         Next
@@ -67,7 +73,7 @@ Public Class DialogWatcher
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        T.Stop()
-        T.Dispose()
+        Active.Remove(Me)
+        If Active.Count = 0 Then T.Stop()
     End Sub
 End Class
