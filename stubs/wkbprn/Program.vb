@@ -32,7 +32,7 @@ Module Program
     Sub Design(cal() As String, r As List(Of String))
         Dim pile As Integer = 0
         r.Add("■ 設計条件")
-        For i As Integer = 0 To cal.Length - 2
+        For i As Integer = 0 To cal.Length - 1
             Dim ln As String = cal(i)
             If ln = "$業務名称" Then r.Add("  業務名称　" & cal(i + 1).Trim())
             If ln = "$設計震度" Then r.Add("  設計震度（SW, kh）　" & Squeeze(cal(i + 1)))
@@ -47,7 +47,7 @@ Module Program
             End If
             lb = Squeeze(lb)
             If lb.Contains(" 1:") Then lb = lb.Substring(0, lb.IndexOf(" 1:"))
-            r.Add("    " & lb.PadRight(36) & Squeeze(ln.Substring(0, p)))
+            r.Add("    " & lb & Space(Math.Max(1, 36 - SJIS.GetByteCount(lb))) & Squeeze(ln.Substring(0, p)))
         Next
     End Sub
 
