@@ -10,15 +10,15 @@ Public Class PrintTests
 
     ''' <summary>計算（結果画面は閉じる）の後の画面。</summary>
     Private Shared Function Calculated() As frmMain
-        Dim f = StartMain()
         Using w As New DialogWatcher()
+            Dim f = StartMain()
             Menu(f, "MenuItem_CalRun_Click")
+            Return f
         End Using
-        Return f
     End Function
 
     ''' <summary>帳票印刷。ビューアが開いたらその起動行を返して閉じる（開かなければ ""）。</summary>
-    Private Shared Function Print(ByVal f As frmMain, ByVal w As DialogWatcher) As String
+    Private Shared Function Print(ByVal f As frmMain) As String
         Dim viewer As String = ""
         Dim t As New Thread(Sub()
                                 For i = 1 To 300
@@ -48,7 +48,7 @@ Public Class PrintTests
     Public Sub Print_AfterCalculation_ViewerShowsThisDesignAndItsResults()
         Dim f = Calculated()
         Using w As New DialogWatcher()
-            Dim viewer = Print(f, w)
+            Dim viewer = Print(f)
             Assert.Empty(w.Seen)
             Assert.Contains("VIEWAEC2007.EXE /NotEdit /PDTOPEN", viewer)
         End Using
@@ -65,7 +65,7 @@ Public Class PrintTests
         Try
             ' 「計算を行ったデータと現在のデータが異なります…表示しますか？」（題 確認）に No
             Using w As New DialogWatcher("No")
-                Assert.Equal("", Print(f, w))
+                Assert.Equal("", Print(f))
                 Assert.Equal(New String() {"確認"}, w.Seen.ToArray())
             End Using
             Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
@@ -76,10 +76,11 @@ Public Class PrintTests
 
     <Fact>
     Public Sub Print_WithoutCalculation_RefusesAndRunsNothing()
-        Dim f = StartMain()
-        File.Delete(Path.Combine(OutDir, "ELTENIA_WIN_SI.CAL"))
         Using w As New DialogWatcher()
-            Assert.Equal("", Print(f, w))
+            Dim f = StartMain()
+            File.Delete(Path.Combine(OutDir, "ELTENIA_WIN_SI.CAL"))
+            w.Seen.Clear()
+            Assert.Equal("", Print(f))
             Assert.Equal(New String() {"注意"}, w.Seen.ToArray())   ' 「計算が実行されておりません」
         End Using
         Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
