@@ -3,9 +3,7 @@ Public Class ShindoTests
 
     ''' <summary>frmTabCal と同じ既定の画面を開き、周期 0.5 秒・100 Gal の正弦波（照査用の形式）を読み込む。</summary>
     Private Shared Function WithSineSpectrum() As frmShindo
-        Using w As New DialogWatcher()
-            StartMain()
-        End Using
+        StartMain()
         Dim wav = Path.Combine(Path.GetTempPath(), "sine_T0.5.txt")
         File.WriteAllLines(wav, {"sine T=0.5s"}.Concat(Enumerable.Range(0, 3001).Select(Function(i) Format(100 * Math.Sin(2 * Math.PI * i * 0.01 / 0.5), "0.000"))))
         Dim f = Global.VELNONIA.My.MyProject.Forms.frmShindo
