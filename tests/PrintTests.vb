@@ -55,6 +55,7 @@ Public Class PrintTests
         Dim pdt = File.ReadAllText(Path.Combine(OutDir, "ELTENIA_WIN.pdt"), Text.Encoding.GetEncoding("Shift-JIS"))
         Assert.Contains("業務名称　" & Eltenia.kjk.gmn.Trim(), pdt)
         Assert.Contains("ケース 1　", pdt)
+        Assert.DoesNotContain("※", pdt)   ' wkbchk: 計算のファイルが揃っている
     End Sub
 
     <Fact>

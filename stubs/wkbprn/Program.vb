@@ -2,7 +2,8 @@
 ' 帳票印刷 (frmMain.MenuItem_Print_Click) in the working folder after wkbchk.exe: it writes the report
 ' data ELTENIA_WIN.pdt (Shift-JIS text, shown by VIEWAEC2007.EXE) from the design the program has just
 ' saved (ELTENIA_WIN.CAL, the .ws4 layout) and the calculation's results (CW_KEKKA.DAT, TIMEDATE):
-' the design's main inputs, then each load case's per-pile results with their checks.
+' what wkbchk.exe found wrong (PRNCHK.DAT), the design's main inputs, then each load case's per-pile
+' results with their checks.
 Module Program
     ReadOnly SJIS As Text.Encoding = Text.Encoding.GetEncoding("Shift-JIS")
 
@@ -15,6 +16,11 @@ Module Program
         Dim r As New List(Of String)
         r.Add("鋼管式防波堤　計算書")
         If File.Exists("TIMEDATE") Then r.Add("計算日時　" & String.Join(" ", File.ReadAllLines("TIMEDATE", SJIS)))
+        If File.Exists("PRNCHK.DAT") Then
+            For Each ng As String In File.ReadAllLines("PRNCHK.DAT", SJIS)
+                r.Add("※ " & ng)
+            Next
+        End If
         r.Add("")
         Design(File.ReadAllLines("ELTENIA_WIN.CAL", SJIS), r)
         r.Add("")
