@@ -10,12 +10,15 @@ Public Class ShindoTests
         f.Show()
         f.Txt_gm00.Text = "0.05"   ' 減衰定数
         f.Txt_gm01.Text = "0.01"   ' 時間間隔
-        ' ファイルを開く画面にファイル名を入れて「Open」を押す。
+        ' ファイルを開く画面にファイル名を入れて「Open」を押す（ほかの画面は閉じる）。
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
                                    Dim cb = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text = "")
-                                   If cb Is Nothing Then Continue For
+                                   If cb Is Nothing Then
+                                       d.Close()
+                                       Continue For
+                                   End If
                                    cb.Text = wav
                                    d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                                Next
