@@ -8,10 +8,12 @@ Public Class PrintTests
         f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
-    ''' <summary>計算（結果画面は閉じる）の後の画面。</summary>
+    ''' <summary>新規の設計（継手なし）を計算した後の画面（結果画面は閉じる）。</summary>
     Private Shared Function Calculated() As frmMain
         Using w As New DialogWatcher()
             Dim f = StartMain()
+            FileNew()
+            Eltenia.kus.tl(0) = 0
             Menu(f, "MenuItem_CalRun_Click")
             Return f
         End Using
@@ -76,14 +78,21 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Print_WithoutCalculation_RefusesAndRunsNothing()
-        Using w As New DialogWatcher()
-            Dim f = StartMain()
-            File.Delete(Path.Combine(OutDir, "ELTENIA_WIN_SI.CAL"))
-            w.Seen.Clear()
-            Assert.Equal("", Print(f))
-            Assert.Equal(New String() {"注意"}, w.Seen.ToArray())   ' 「計算が実行されておりません」
-        End Using
-        Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
+    Public Sub Print_DesignNeverCalculated_RefusesAndRunsNothing()
+        Dim f = StartMain()
+        Dim dir = Path.Combine(Path.GetTempPath(), "print_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Try
+            Using w As New DialogWatcher()
+                FileNew()
+                SaveFileAs(Path.Combine(dir, "未計算.ws4"), 0)   ' 新しいフォルダに保存しただけの設計
+                Assert.Equal("", Print(f))
+                Assert.Equal(New String() {"注意"}, w.Seen.ToArray())   ' 「計算が実行されておりません」
+            End Using
+            Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
+        Finally
+            FileNew()
+            Directory.Delete(dir, True)
+        End Try
     End Sub
 End Class

@@ -1,9 +1,12 @@
 ' 設計震度の算定（frmShindo）：出力波形読込 → PirERES.exe → spc.dat、固有周期の算定、OK。
 Public Class ShindoTests
 
-    ''' <summary>frmTabCal と同じ既定の画面を開き、周期 0.5 秒・100 Gal の正弦波（照査用の形式）を読み込む。</summary>
+    ''' <summary>新規の設計の計算条件の画面から（frmTabCal と同じ既定の画面を）開き、周期 0.5 秒・100 Gal の正弦波（照査用の形式）を読み込む。</summary>
     Private Shared Function WithSineSpectrum() As frmShindo
         StartMain()
+        FileNew()
+        Eltenia.kus.tl(0) = 0   ' 継手なし
+        Global.VELNONIA.My.MyProject.Forms.frmTabCal.SetTabData_Cal()
         Dim wav = Path.Combine(Path.GetTempPath(), "sine_T0.5.txt")
         File.WriteAllLines(wav, {"sine T=0.5s"}.Concat(Enumerable.Range(0, 3001).Select(Function(i) Format(100 * Math.Sin(2 * Math.PI * i * 0.01 / 0.5), "0.000"))))
         Dim f = Global.VELNONIA.My.MyProject.Forms.frmShindo
