@@ -15,6 +15,7 @@ Partial Public Class frmMain
         Dim Resp As Integer
         Dim Rc As Integer
 
+        Call ChkElteniaData()
         Call Run_ELTENIAFileCreate(1)
 
         '''''''''''''''''''' PDTファイルの有無

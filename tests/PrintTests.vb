@@ -8,11 +8,11 @@ Public Class PrintTests
         f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
-    ''' <summary>新規の設計（継手なし）を計算した後の画面（結果画面は閉じる）。</summary>
+    ''' <summary>ファイル→新規作成の設計（継手なし）を計算した後の画面（結果画面は閉じる）。</summary>
     Private Shared Function Calculated() As frmMain
         Using w As New DialogWatcher()
             Dim f = StartMain()
-            FileNew()
+            f.MenuItem_New.PerformClick()
             Eltenia.kus.tl(0) = 0
             Menu(f, "MenuItem_CalRun_Click")
             Return f
@@ -61,11 +61,10 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Print_AfterInputChanged_AsksAndNoStopsBeforeReport()
+    Public Sub Print_AfterInputChangedOnScreen_AsksAndNoStopsBeforeReport()
         Dim f = Calculated()
-        Dim lv0 = Eltenia.kjk.lv(0)
-        Eltenia.kjk.lv(0) = lv0 + 1
         Try
+            f.Txt_gm0001.Text = Format(Eltenia.kjk.lv(0) + 1, "0.000")   ' 基本条件の上部工天端高
             ' 「計算を行ったデータと現在のデータが異なります…表示しますか？」（題 確認）に No
             Using w As New DialogWatcher("No")
                 Assert.Equal("", Print(f))
@@ -73,7 +72,7 @@ Public Class PrintTests
             End Using
             Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
         Finally
-            Eltenia.kjk.lv(0) = lv0
+            f.MenuItem_New.PerformClick()
         End Try
     End Sub
 
@@ -84,14 +83,14 @@ Public Class PrintTests
         Directory.CreateDirectory(dir)
         Try
             Using w As New DialogWatcher()
-                FileNew()
+                f.MenuItem_New.PerformClick()
                 SaveFileAs(Path.Combine(dir, "未計算.ws4"), 0)   ' 新しいフォルダに保存しただけの設計
                 Assert.Equal("", Print(f))
                 Assert.Equal(New String() {"注意"}, w.Seen.ToArray())   ' 「計算が実行されておりません」
             End Using
             Assert.False(File.Exists(Path.Combine(OutDir, "ELTENIA_WIN.pdt")))
         Finally
-            FileNew()
+            f.MenuItem_New.PerformClick()
             Directory.Delete(dir, True)
         End Try
     End Sub

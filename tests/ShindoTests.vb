@@ -3,8 +3,7 @@ Public Class ShindoTests
 
     ''' <summary>新規の設計の計算条件の画面から（frmTabCal と同じ既定の画面を）開き、周期 0.5 秒・100 Gal の正弦波（照査用の形式）を読み込む。</summary>
     Private Shared Function WithSineSpectrum() As frmShindo
-        StartMain()
-        FileNew()
+        StartMain().MenuItem_New.PerformClick()
         Eltenia.kus.tl(0) = 0   ' 継手なし
         Global.VELNONIA.My.MyProject.Forms.frmTabCal.SetTabData_Cal()
         Dim wav = Path.Combine(Path.GetTempPath(), "sine_T0.5.txt")

@@ -1,24 +1,24 @@
 ' 起動時に最新バージョンをチェック：終了時に保存した設定を次の起動が読む。
 Public Class UpdateTests
+    ''' <summary>別のアプリケーションドメインで起動し、メニューで切り替えて終了する（このテストのメイン画面は閉じない）。</summary>
+    Public Shared Sub ToggleAndClose()
+        Dim f = StartMain()
+        f.MenuItem_NewVer.PerformClick()
+        Using w As New DialogWatcher()
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub VerCheckFlag_ToggledSavedAtCloseAndReadAtStart()
-        Dim before As Boolean
+        Dim before As Boolean = Global.VELNONIA.My.MyApplication.Read_VerCheckFlag()
+        Dim d = AppDomain.CreateDomain("close", Nothing, AppDomain.CurrentDomain.SetupInformation)
         Try
-            Dim f = StartMain()
-            before = g_VerCheckFlag
-            f.MenuItem_NewVer.PerformClick()
-            Assert.Equal(Not before, f.MenuItem_NewVer.Checked)
-            Using w As New DialogWatcher()
-                f.Close()
-            End Using
+            d.DoCallBack(AddressOf ToggleAndClose)
             Assert.Equal(Not before, Global.VELNONIA.My.MyApplication.Read_VerCheckFlag())
         Finally
-            g_VerCheckFlag = before
+            AppDomain.Unload(d)
             SaveSetting("ELTENIA_SI4", "Settings", "VerCheckFlag", CStr(before))
-            Using w As New DialogWatcher()   ' 次のテストのためにメイン画面を開き直す
-                Global.VELNONIA.My.MyProject.Forms.frmMain.Show()
-                Application.DoEvents()
-            End Using
         End Try
     End Sub
 End Class
