@@ -107,6 +107,7 @@ Partial Public Class frmMain
         p1.Dispose()
 
         'VIEWAEC2007.EXE起動
+        Application.DoEvents()  ' 先にメニューを閉じる（Mono では開いたメニューがマウスを握ったままで、ビューアを操作できない）
         Dim p2 As Process = System.Diagnostics.Process.Start("VIEWAEC2007.EXE", "/NotEdit /PDTOPEN")
 
         While p2.HasExited = False '明示的にアプリケーションを終了するまで待機する
@@ -329,6 +330,7 @@ Partial Public Class frmMain
         End If
 
         ' AutoVerUp.exe起動
+        Application.DoEvents()  ' 先にメニューを閉じる（Mono では開いたメニューがマウスを握ったままで、更新プログラムの画面を操作できない）
         Dim p As Process = System.Diagnostics.Process.Start("AutoVerUp.exe")
         p.WaitForExit()
 
