@@ -34,14 +34,14 @@ Module Program
         Return 0
     End Function
 
-    ''' <summary>業務名称、杭本数、設計震度と、Labels に挙げた値の行（杭ごとの値は杭番号の見出しの下）。</summary>
+    ''' <summary>業務名称、杭本数、設計水平震度と、Labels に挙げた値の行（杭ごとの値は杭番号の見出しの下）。</summary>
     Sub Design(cal() As String, r As List(Of String))
         Dim pile As Integer = 0
         r.Add("■ 設計条件")
         For i As Integer = 0 To cal.Length - 1
             Dim ln As String = cal(i)
             If ln = "$業務名称" Then r.Add("  業務名称　" & cal(i + 1).Trim())
-            If ln = "$設計震度" Then r.Add("  設計震度（SW, kh）　" & Squeeze(cal(i + 1)))
+            If ln = "$設計震度" Then r.Add("  設計水平震度 kh　" & Squeeze(cal(i + 1)).Split(" "c).Last())
             Dim p As Integer = ln.IndexOf("$"c)
             If p <= 0 OrElse ln.Substring(0, p).Trim() = "" Then Continue For
             Dim lb As String = ln.Substring(p + 1).Trim()
