@@ -57,6 +57,9 @@ Public Class AEC_GRID
 
     Public Sub New()
         MyBase.New()
+        ' 行の追加・削除はデザイナの設定と同じく行わない（行数はプログラムが決める）
+        AllowUserToAddRows = False
+        AllowUserToDeleteRows = False
         LineMenu = New ContextMenuStrip()
         LineMenu.Items.Add("行挿入", Nothing, AddressOf LineMenu_Insert)
         LineMenu.Items.Add("行削除", Nothing, AddressOf LineMenu_Delete)
