@@ -114,4 +114,46 @@ Public Class ParaTests
             Global.VELNONIA.My.MyProject.Forms.frmTabPara.Del_Prst_File()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' 計算ケースのチェック：総当たり画面で杭径 2 つ・それぞれ肉厚 2 つ・材質 1 つを選ぶと、確認画面は杭径ごとの
+    ''' タブに 2 ケースずつ、合計 4 ケース。何も選ばないと入力エラーが ・杭径 を挙げる。
+    ''' </summary>
+    <Fact>
+    Public Sub CheckCases_OneTabPerDiameter()
+        Dim m = StartMain() : FileNew()
+        Dim p = Global.VELNONIA.My.MyProject.Forms.frmTabPara, dlg = Global.VELNONIA.My.MyProject.Forms.frmChkParaCase
+        Dim Leave = Sub(c As Control) GetType(Control).GetMethod("OnMouseLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Dim Tabs As New List(Of String), Ids As New List(Of String()), Total As String = ""
+        Dim OnShown As EventHandler = Sub(s, e)
+                                          Total = dlg.Lbl_TotalCase.Text
+                                          For Each tp As TabPage In dlg.Controls.OfType(Of TabControl).First().TabPages
+                                              Tabs.Add(tp.Text)
+                                              Dim g = tp.Controls.OfType(Of DataGridView).First()
+                                              Ids.Add(g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                                          Next
+                                      End Sub
+        AddHandler dlg.Shown, OnShown
+        Try
+            Using w As New DialogWatcher()
+                m.MenuItem_Input011.PerformClick()
+                p.ChkList_Kei.SetItemChecked(0, True) : p.ChkList_Kei.SetItemChecked(1, True) : Leave(p.ChkList_Kei)
+                For k As Integer = 0 To 1
+                    p.Cmb_Kei.SelectedIndex = k
+                    p.ChkList_Atsu_Kui0.SetItemChecked(1, True) : p.ChkList_Atsu_Kui0.SetItemChecked(2, True) : Leave(p.ChkList_Atsu_Kui0)
+                Next
+                p.ChkList_Zai_Kokn0.SetItemChecked(0, True) : Leave(p.ChkList_Zai_Kokn0)
+                p.Btn_Chk_Para.PerformClick()
+                Assert.Equal({"φ400.0", "φ500.0"}, Tabs)
+                Assert.Equal({New String() {"1", "2"}, New String() {"3", "4"}}, Ids)
+                Assert.Equal("合計 4ケース", Total)
+                p.ChkList_Kei.SetItemChecked(0, False) : p.ChkList_Kei.SetItemChecked(1, False) : Leave(p.ChkList_Kei)
+                p.Btn_Chk_Para.PerformClick()
+                Assert.Contains("・杭径", w.Seen.Last())
+            End Using
+        Finally
+            RemoveHandler dlg.Shown, OnShown
+            m.MenuItem_Input000.PerformClick()                  ' 基本条件の画面に戻す（起動時と同じ）
+        End Try
+    End Sub
 End Class
