@@ -122,9 +122,6 @@ Public Class ParaTests
     <Fact>
     Public Sub CheckCases_OneTabPerDiameter()
         Dim m = StartMain() : FileNew()
-        ' 杭径表を起動時と同じく読み直す：他のテストの後、メモリ上の表の 2 番目が 1 番目と同じ値になっていることが
-        ' あり（原因未解明、どのコードも書き換えていない）、このジョブの確認とは別の問題なので切り離す。
-        Read_KKui_Data(Path.Combine(OutDir, "Kt_s_jpn.kui"))
         Dim p = Global.VELNONIA.My.MyProject.Forms.frmTabPara, dlg = Global.VELNONIA.My.MyProject.Forms.frmChkParaCase
         Dim Leave = Sub(c As Control) GetType(Control).GetMethod("OnMouseLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
         Dim Tabs As New List(Of String), Ids As New List(Of String()), Total As String = ""
