@@ -87,32 +87,18 @@ Partial Public Class frmTabHoka
     '===================================================================
     Private Sub Set_Grid_GPow(ByVal Grid As AEC_GRID)
         Grid.AEC_LineMenuFlag = True                  '行の挿入・削除メニューなし
-        Grid.Set_GridofRowCount_TxtAll(6)
-        Grid.ColumnHeadersVisible = False
-        Grid.RowHeadersVisible = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.Columns(0).HeaderText = "名称"
-        Grid.Columns(1).HeaderText = "鉛直力 作用位置(m)"
-        Grid.Columns(2).HeaderText = "鉛直力 作用力(kN/m)"
-        Grid.Columns(3).HeaderText = "水平力 作用位置(m)"
-        Grid.Columns(4).HeaderText = "水平力 作用力(kN/m)"
         ' 列幅・行高は外のラベルの升目に合わせる：デザイナの大きさ 590×177 = (133 + 4×114 + 1)×(8×22 + 1)
         ' を、フォントによる拡大（AutoScale）後の大きさに比例させる
         Dim sx As Double = Grid.Width / 590, sy As Double = Grid.Height / 177
-        Grid.Columns(0).Width = CInt(133 * sx)
-        For i As Integer = 1 To 4
-            Grid.Columns(i).Width = CInt(114 * sx)
-            Grid.Set_KetaMoji(i, "##0.000", True)
-        Next
+        Set_Grid_Cols(Grid, {"名称", "鉛直力 作用位置(m)", "鉛直力 作用力(kN/m)", "水平力 作用位置(m)", "水平力 作用力(kN/m)", ""},
+                      {CInt(133 * sx), CInt(114 * sx)}, {"", "##0.000", "##0.000", "##0.000", "##0.000", ""}, 8, CInt(22 * sy))
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersVisible = False
+        Grid.BorderStyle = BorderStyle.None
         Grid.Columns(5).Visible = False
         For i As Integer = 0 To 4
             Grid.Set_CellTVal(i, 5, "0")              '使わない行は入力不可
         Next
-        Grid.RowCount = 8
-        For i As Integer = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = CInt(22 * sy)
-        Next
-        Grid.AEC_EnterFlg = True
     End Sub
 
     '===================================================================

@@ -144,24 +144,12 @@ Public Class frmTabNami
     '-------------------------------------------------------------------------------
     Private Sub Set_Grid_WPow(ByVal Grid As AEC_GRID)
         Grid.AEC_LineMenuFlag = False                    '行の挿入・削除メニューを使う
-        Grid.Set_GridofRowCount_TxtAll(4)
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Set_Grid_Cols(Grid, {"上端位置" & vbCrLf & "(m)", "上端荷重" & vbCrLf & "(kN/m)", "下端位置" & vbCrLf & "(m)", "下端荷重" & vbCrLf & "(kN/m)"},
+                      {75}, {"##0.000"}, 11, 21)       'Kju の配列は (10)
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.Columns(0).HeaderText = "上端位置" & vbCrLf & "(m)"
-        Grid.Columns(1).HeaderText = "上端荷重" & vbCrLf & "(kN/m)"
-        Grid.Columns(2).HeaderText = "下端位置" & vbCrLf & "(m)"
-        Grid.Columns(3).HeaderText = "下端荷重" & vbCrLf & "(kN/m)"
         Grid.ColumnHeadersHeight = 40
         Grid.RowHeadersWidth = 45
-        Grid.RowCount = 11                               'Kju の配列は (10)
-        For i As Integer = 0 To 3
-            Grid.Columns(i).Width = 75
-            Grid.Set_KetaMoji(i, "##0.000", True)
-        Next
-        For i As Integer = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 21
-        Next
         ' 9行を表示（残りは縦スクロール）: 45 + 4 × 75 + 17 + 2 = 364, 40 + 9 × 21 + 2 = 231
         Grid.Width = Grid.RowHeadersWidth + 4 * 75 + 17 + 2
         Grid.Height = Grid.ColumnHeadersHeight + 9 * 21 + 2
