@@ -6,7 +6,6 @@ Option Compare Text
 ''' basSrialChk.funChkSrial.
 ''' </summary>
 Module HaspChk
-    '   Hask Declare
 
     '  const
 

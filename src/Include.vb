@@ -24,8 +24,6 @@ Module Include
     Public ELTENIA_STTLE As String
     Public ELTENIA_BPATH As String
     Public ELTENIA_BTitle As String
-    ''-------------------------------------------------
-    ''-------------------------------------------------
 
     '-------------------------------------------------
     Public Const MAXPRSTKUINUM As Integer = 3

@@ -32,8 +32,8 @@ Module Msg_Lst
 
     ' ヘルプファイル（タイトル、EXE）
     ''' <summary>
-    ''' Returns the full path of the program Windows associates with fileName, or an empty string
-    ''' when there is no association or the lookup fails.
+    ''' Returns the full path of the program that opens fileName (the opener that FindExecutable
+    ''' answers), or an empty string when there is none or the lookup fails.
     ''' </summary>
     Public Function FindExecutableFile(ByVal fileName As String) As String
 

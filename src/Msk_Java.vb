@@ -171,9 +171,19 @@ Module Msk_java
                         writer.WriteLine(strx)
                     Else
                         ' H, B, t1 (web) and t2 (flange) in mm are divided by 10; sHk is the setting direction.
-                        strx = "var Cylinder=set_create_Hpile(" & String.Join(",", {Eltenia.kus.H(i) / 10.0, Eltenia.kus.B(i) / 10.0, Eltenia.kus.t1(i) / 10.0, Eltenia.kus.t2(i) / 10.0,
-                             Eltenia.kus.sc(i) * 100.0, x * 100.0, xp2}.Select(Function(v) StrTool.ValToStr(v, "##0.000"))) & "," & StrTool.ValToStr(Eltenia.kus.sHk(i), "0") _
-                             & "," & String.Join(",", {ss * 100.0, yp * 100.0, kp * 100.0}.Select(Function(v) StrTool.ValToStr(v, "##0.000"))) & ",1);"
+                        strx = "var Cylinder=set_create_Hpile(" & StrTool.ValToStr(Eltenia.kus.H(i) / 10.0, "##0.000") _
+                             & "," & StrTool.ValToStr(Eltenia.kus.B(i) / 10.0, "##0.000") _
+                             & "," & StrTool.ValToStr(Eltenia.kus.t1(i) / 10.0, "##0.000") _
+                             & "," & StrTool.ValToStr(Eltenia.kus.t2(i) / 10.0, "##0.000") _
+                             & "," & StrTool.ValToStr(Eltenia.kus.sc(i) * 100.0, "##0.000") _
+                             & "," & StrTool.ValToStr(x * 100.0, "##0.000") _
+                             & "," & StrTool.ValToStr(xp2, "##0.000") _
+                             & "," & StrTool.ValToStr(Eltenia.kus.sHk(i), "0") _
+                             & "," & StrTool.ValToStr(ss * 100.0, "##0.000") _
+                             & "," & StrTool.ValToStr(yp * 100.0, "##0.000") _
+                             & "," & StrTool.ValToStr(kp * 100.0, "##0.000") _
+                             & "," & StrTool.ValToStr(1, "0") _
+                             & ");"
                         writer.WriteLine(strx)
                         strx = "scene.add(Cylinder);"
                         writer.WriteLine(strx)
