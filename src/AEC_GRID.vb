@@ -92,10 +92,7 @@ Public Class AEC_GRID
         c.FlatStyle = FlatStyle.Flat
         c.DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton
         If col < Columns.Count Then
-            c.HeaderText = Columns(col).HeaderText
-            c.Width = Columns(col).Width
-            Columns.RemoveAt(col)
-            Columns.Insert(col, c)
+            ReplaceColumn(col, c)
         Else
             Columns.Add(c)
         End If

@@ -324,7 +324,8 @@ Module Msk_java
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(4) * 100.0, "##0.000") _
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(5), "##0.000") _
                               & "," & StrTool.ValToStr(Eltenia.cwl.sp(6), "##0.000") _
-                              & "," & StrTool.ValToStr(Eltenia.cwl.kGx * 100.0, "##0.000") & "," & StrTool.ValToStr(Eltenia.kus.sa(0) * 100.0, "##0.000") _
+                              & "," & StrTool.ValToStr(Eltenia.cwl.kGx * 100.0, "##0.000") _
+                              & "," & StrTool.ValToStr(Eltenia.kus.sa(0) * 100.0, "##0.000") _
                               & ");"
                     writer.WriteLine(strx)
 
