@@ -6,7 +6,10 @@ Public Class ShindoTests
         StartMain().MenuItem_New.PerformClick()
         Eltenia.kus.tl(0) = 0   ' 継手なし
         Global.VELNONIA.My.MyProject.Forms.frmTabCal.SetTabData_Cal()
-        Dim wav = Path.Combine(Path.GetTempPath(), "sine_T0.5.txt")
+        ' 波形だけのフォルダから開く（画像のあるフォルダでは、Mono のファイル画面が縮小画像を作る途中で Open を押すと止まる）。
+        Dim fpath = Include.ELTENIA_FPATH
+        Include.ELTENIA_FPATH = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "eltenia_wave")).FullName
+        Dim wav = Path.Combine(Include.ELTENIA_FPATH, "sine_T0.5.txt")
         File.WriteAllLines(wav, {"sine T=0.5s"}.Concat(Enumerable.Range(0, 3001).Select(Function(i) Format(100 * Math.Sin(2 * Math.PI * i * 0.01 / 0.5), "0.000"))))
         Dim f = Global.VELNONIA.My.MyProject.Forms.frmShindo
         f.Show()
@@ -28,6 +31,7 @@ Public Class ShindoTests
         t.Start()
         f.Btn_gm00.PerformClick()
         t.Dispose()
+        Include.ELTENIA_FPATH = fpath
         Return f
     End Function
 

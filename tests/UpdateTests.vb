@@ -17,7 +17,7 @@ Public Class UpdateTests
             d.DoCallBack(AddressOf ToggleAndClose)
             Assert.Equal(Not before, Global.VELNONIA.My.MyApplication.Read_VerCheckFlag())
         Finally
-            AppDomain.Unload(d)
+            ' ドメインは解放しない：その画面部品が X のエラー処理を差し替えており、解放後に X のエラーが起きるとテストのプロセスが落ちる。
             SaveSetting("ELTENIA_SI4", "Settings", "VerCheckFlag", CStr(before))
         End Try
     End Sub
