@@ -546,10 +546,10 @@ Module CalTool
             c21 = K1 * x0 + s1 - (k2 * x0 + s2)
             b1 = K1 * a1 + s1 - (k2 * a1 + s2)
             If c11 * b1 < 0 Then
-                If System.Math.Abs(c11 + b1) < 0.0000001 Then Exit For
+                If System.Math.Abs(b1) < 0.0000001 Then Exit For
                 x0 = a1
             ElseIf c21 * b1 < 0 Then
-                If System.Math.Abs(c21 + b1) < 0.0000001 Then Exit For
+                If System.Math.Abs(b1) < 0.0000001 Then Exit For
                 x3 = a1
 
             End If
@@ -766,7 +766,7 @@ Module CalTool
         Dim myRet, h As Double
         Dim myX As Double = 0.0#
         myRet = 0.0#
-        Dim x1 As Double = rnd455(z * 100.0#, 0.0#, 0)
+        Dim x1 As Double = rnd455(Math.Abs(z) * 100.0#, 0.0#, 0)
         ' The step count is made even because Simpson's rule takes the panels in pairs.
         If Int(x1) Mod 2 = 1 Then
             x1 += 1
