@@ -397,13 +397,12 @@ Module Cal_CWL
 	End Sub
 	Public Sub Cal_CWL_Kyy()
 		Dim i As Int32
-		' CWk and CWg need cw_ccl+1 entries. TKK_cwl only has indices 0 and 1 after Init, so
-		' entered section shapes allow a cw_ccl of 0 or 1 only.
+		' CWk and CWg need cw_ccl+1 entries.
 		For i = 0 To CWL.cw_ccl
 			If CWL.sw_TKK_cwl = 0 Then
 				Call Cal_CWL_Kyy_Kei(CWk(i))
 			Else
-				Call Cal_CWL_Kyy_Kei(CWk(i), CWL.TKK_cwl(i))
+				Call Cal_CWL_Kyy_Kei(CWk(i))
 			End If
 		Next i
 	End Sub
@@ -476,7 +475,7 @@ Module Cal_CWL
 			If CWL.sw_TKK_cwl = 0 Then
 				Call Cal_CWL_Gnk_Kei(CWg(i))
 			Else
-				Call Cal_CWL_Gnk_Kei(CWg(i), CWL.TKK_cwl(i))
+				Call Cal_CWL_Gnk_Kei(CWg(i))
 			End If
 		Next i
 		' Cal_CWL_GKH_Kei reads nn, which G_Mb sets, so the girder checks above must run first.
@@ -830,6 +829,8 @@ Module Cal_CWL
 
         ' The β factors are built as in G_Sa, but from the span's da and pwa.
         gkh.vcd = Marume.rnd455(gkh.btd * gkh.btp * gkh.btn * gkh.fvcd * gkh.bb * gkh.da / gkh.gmbs / 10, 3, 0)
+		gkh.vrd(0) = 0
+		gkh.vrd(1) = 0
 		For i = 0 To gkh.ng - 1
 			For j = 0 To 1
 				gkh.vri(i, j) = System.Math.Abs(gkh.sdg(i, j))
