@@ -286,7 +286,7 @@ Module Cal_Hky
                 If (Std_tk >= Cal_Std_Th(4)) Then
                     tmp = 1
                 Else
-                    tmp = Std_tk / Cal_Std_Th(5)
+                    tmp = Std_tk / Cal_Std_Th(4)
                 End If
                 Std_kd = (Cal_Std_Jh(5) + (Cal_Std_Jh(4) - Cal_Std_Jh(5)) _
                        * (Std_jk - k_std_Kyd(5)) / (k_std_Kyd(4) - k_std_Kyd(5))) * tmp
@@ -1050,35 +1050,56 @@ EXIT_SUB:
         rp = KuiHky(i).Rp
         rt = KuiHky(i).Rt
 
-        emu = Math.Abs(KuiHky(i).Hky(j).md_eg / KuiHky(i).Hky(j).vd_eg)
+        If KuiHky(i).Hky(j).vd_eg = 0 Then
+            ' Pure bending: bisection on the depth at which the total internal force is zero,
+            ' with moments taken about the centre.
+            emu = 0
+            Do Until Math.Abs(eg1 - eg2) < 0.0000001
+                xmu = (eg1 + eg2) / 2.0#
+                Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
+                Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
+                dsum = Mu0 + Mu1
 
-        ' Bisection on the neutral-axis depth in [0, Rc]. It looks for the depth at which the
-        ' internal moment about the load line (dK1 + dK2) is zero. An exact zero ends the loop
-        ' early. The width tolerance is 1e-7.
-        Do Until Math.Abs(eg1 - eg2) < 0.0000001
-            '-----------------------------------------------
-            '   bt-5に関する関数を計算
-            '-----------------------------------------------
-            xmu = (eg1 + eg2) / 2.0#
-            Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
-            Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
-            dsum = dK1 + dK2
+                If dsum > 0 Then
+                    eg2 = xmu
+                ElseIf dsum < 0 Then
+                    eg1 = xmu
+                Else
+                    Exit Do
+                End If
+            Loop
+        Else
+            emu = Math.Abs(KuiHky(i).Hky(j).md_eg / KuiHky(i).Hky(j).vd_eg)
 
-            If dsum > 0 Then
-                eg1 = xmu
-            ElseIf dsum < 0 Then
-                eg2 = xmu
-            Else
-                Exit Do
-            End If
+            ' Bisection on the neutral-axis depth in [0, Rc]. It looks for the depth at which the
+            ' internal moment about the load line (dK1 + dK2) is zero. An exact zero ends the loop
+            ' early. The width tolerance is 1e-7.
+            Do Until Math.Abs(eg1 - eg2) < 0.0000001
+                '-----------------------------------------------
+                '   bt-5に関する関数を計算
+                '-----------------------------------------------
+                xmu = (eg1 + eg2) / 2.0#
+                Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
+                Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
+                dsum = dK1 + dK2
 
-        Loop
+                If dsum > 0 Then
+                    eg1 = xmu
+                ElseIf dsum < 0 Then
+                    eg2 = xmu
+                Else
+                    Exit Do
+                End If
+
+            Loop
+        End If
 
         KuiHky(i).Hky(j).Gnk.xeg = xmu	'
         ' Nu is the total internal force at the balanced depth. Mu then follows as Nu times the
-        ' eccentricity emu.
+        ' eccentricity emu, or for pure bending as the moment about the centre.
         KuiHky(i).Hky(j).Gnk.Nu = Mu0 + Mu1	'
         KuiHky(i).Hky(j).Gnk.Mu = Math.Abs(KuiHky(i).Hky(j).Gnk.Nu * emu)	'[KN}
+        If KuiHky(i).Hky(j).vd_eg = 0 Then KuiHky(i).Hky(j).Gnk.Mu = Math.Abs(dK1 + dK2)
         ' Gb_a and Gi_a are indexed by jsw, so jsw must be 0 or 1 to stay inside the (2, 1)
         ' arrays.
         KuiHky(i).Hky(j).Gnk.Mud = KuiHky(i).Hky(j).Gnk.Mu / HkyKhn.Gb_a(0, tmp)	'
@@ -1229,14 +1250,15 @@ EXIT_SUB:
 
         Dim dK1, dK2 As Double
 
-        Dim M0, M1, Md As Double
+        Dim M0, M1, Md, dsum As Double
         Dim emu, xmu, rc, rp, rt As Double
         Dim eg1, sfx As Double
         rc = KuiHky(i).Rc
         rp = KuiHky(i).Rp
         rt = KuiHky(i).Rt
 
-        emu = Math.Abs(KuiHky(i).Hky(j).md_sg / KuiHky(i).Hky(j).vd_sg)
+        ' Pure bending (no axial force) leaves emu at 0, so the moments are taken about the centre.
+        If KuiHky(i).Hky(j).vd_sg <> 0 Then emu = Math.Abs(KuiHky(i).Hky(j).md_sg / KuiHky(i).Hky(j).vd_sg)
 
         bt5 = 100000.0#
         bt51 = 0.0#
@@ -1270,15 +1292,20 @@ EXIT_SUB:
                 M1 = tmp * ast * bt52 * (0.5 * rt * rt + (rc - xmu) * emu)
                 Md = dK2 + M1
                 dlt1 = dK1 + M0
-                If Md > 0 Then
+                ' For pure bending the depth sought is the one at which the total internal force is
+                ' zero.
+                dsum = If(KuiHky(i).Hky(j).vd_sg = 0, -dlt1, Md)
+                If dsum > 0 Then
                     eg1 = xmu
-                ElseIf Md < 0 Then
+                ElseIf dsum < 0 Then
                     sfx = xmu
                 Else
                     Exit Do
                 End If
             Loop
             dfx = dlt1 - Math.Abs(KuiHky(i).Hky(j).vd_sg)
+            ' For pure bending bt52 is kept whose moment about the centre matches |md_sg|.
+            If KuiHky(i).Hky(j).vd_sg = 0 Then dfx = Md - Math.Abs(KuiHky(i).Hky(j).md_sg)
 
             If dfx > 0 Then
                 bt5 = bt52
