@@ -229,6 +229,10 @@ Module Dsp_GmnPic
         Pic_bm.DrawString("e", Font, Drawing.Brushes.Yellow, 41, 389 - 18)
 
         Font.Dispose()
+        suimenPen.Dispose()
+        senPen.Dispose()
+        myBrushT.Dispose()
+        myBrushM.Dispose()
         ' Only queues a repaint; the drawing appears when the picture box next paints.
         Pic_gm.Invalidate()
 
@@ -828,9 +832,9 @@ Module Dsp_GmnPic
 
         '断面力図の基線位置
         For i = 0 To kly.Length - 1
-            ' Moves each base line to the pile's left face: 15 px for the first pile and 5 px for
-            ' the rest. These are the half-widths of the 30 px and 10 px parts drawn above.
-            If i = 0 Then
+            ' Moves each base line to the pile's left face: 15 px for a 30 px wide first pile and
+            ' 5 px for the rest. These are the half-widths of the 30 px and 10 px parts drawn above.
+            If i = 0 And Eltenia.kjk.bsw = 0 And Eltenia.kjk.sw_Cwl = 0 Then
                 kly(i) -= 15
             Else
                 kly(i) -= 5
@@ -844,12 +848,12 @@ Module Dsp_GmnPic
 
         '検討断面の入力データ
         If sw >= 0 Then
-            ' Rows are read until the first row with an empty level cell. The cells hold top
+            ' Rows are read until the first row with an empty cell. The cells hold top
             ' level, top value, bottom level and bottom value. The arrays stay sized to the rows
             ' read so far, and KLK counts them.
             For i = 0 To Grid.Rows.Count - 1
-                If Grid.Rows(i).Cells(0).Value <> "" And Grid.Rows(i).Cells(0).Value <> "" And Grid.Rows(i).Cells(0).Value <> "" And
-                       Grid.Rows(i).Cells(0).Value <> "" Then
+                If Grid.Rows(i).Cells(0).Value <> "" And Grid.Rows(i).Cells(1).Value <> "" And Grid.Rows(i).Cells(2).Value <> "" And
+                       Grid.Rows(i).Cells(3).Value <> "" Then
                     ReDim Preserve One(i), Two(i), kpi(i), kpj(i), Mmi(i), Mmj(i)
 
                     kpi(i) = Val(Grid.Rows(i).Cells(0).Value)
@@ -888,11 +892,11 @@ Module Dsp_GmnPic
             End If
         Next
 
-        ' The largest magnitude QM sets the horizontal scale. Example: QM=50 gives dh = 80/200 =
-        ' 0.4 px per unit, so the peak is 20 px wide. QM=10 gives 40, which is below 80, so the
+        ' The largest magnitude QM sets the horizontal scale. Example: QM=50 gives dh = 80/50 =
+        ' 1.6 px per unit, so the peak is 80 px wide. QM=10 gives 40, which is below 80, so the
         ' fixed dh=4 applies and the peak is 40 px wide.
         If QM * 4 >= QMmax Then
-            dh = QMmax / (QM * 4)
+            dh = QMmax / QM
         Else
             dh = 4
         End If
@@ -990,6 +994,8 @@ Module Dsp_GmnPic
 
 ' Jump target for the early exit when no levels are set.
 line740:
+        myBrushT.Dispose()
+        myBrushS.Dispose()
 
     End Sub
 
@@ -1056,7 +1062,7 @@ line740:
         Else
             Rmax = r2
         End If
-        dh = CInt(1 / Rmax)
+        dh = Math.Max(1, CInt(1 / Rmax))
         Rmax = 1 / dh
         Pic_bm.Clear(Color.Black)
 
@@ -1064,9 +1070,9 @@ line740:
         ' Every fifth grid line is solid and the rest are dashed.
         For i = Pic_gm.ClientRectangle.Left + dh To Pic_gm.ClientRectangle.Width Step dh
             If n = 0 Then
-                Pic_bm.DrawLine(System.Drawing.Pens.Blue, i, Pic_gm.ClientRectangle.Top + 1, i, (Pic_gm.ClientRectangle.Width - 1))
+                Pic_bm.DrawLine(System.Drawing.Pens.Blue, i, Pic_gm.ClientRectangle.Top + 1, i, (Pic_gm.ClientRectangle.Height - 1))
             Else
-                Pic_bm.DrawLine(pen, i, Pic_gm.ClientRectangle.Top + 1, i, (Pic_gm.ClientRectangle.Width - 1))
+                Pic_bm.DrawLine(pen, i, Pic_gm.ClientRectangle.Top + 1, i, (Pic_gm.ClientRectangle.Height - 1))
             End If
             n += 1
             If n > 4 Then n = 0
@@ -1183,6 +1189,7 @@ line740:
                 nn = 1
             End If
             If nn = 1 Then
+                font.Dispose()
                 Exit Sub
 
             End If
@@ -1202,6 +1209,7 @@ line740:
                 nn = 1
             End If
             If nn = 1 Then
+                font.Dispose()
                 Exit Sub
 
             End If
@@ -1214,6 +1222,7 @@ line740:
                 nn = 1
             End If
             If nn = 1 Then
+                font.Dispose()
                 Exit Sub
 
             End If
@@ -1226,6 +1235,7 @@ line740:
                 nn = 1
             End If
             If nn = 1 Then
+                font.Dispose()
                 Exit Sub
             End If
 
@@ -1472,6 +1482,7 @@ line740:
             Kstr = Format(wkse, "0.000")
             Pic_bm.DrawString(Kstr, font, Drawing.Brushes.Yellow, X(5) + 6, Y(5) - 30)
 
+            font.Dispose()
             Pic_gm.Invalidate()
             Exit Sub
         End If
@@ -1517,6 +1528,7 @@ line740:
 
             Next
 
+            font.Dispose()
             Pic_gm.Invalidate()
             Exit Sub
         End If
@@ -1832,7 +1844,7 @@ line740:
             End If
             Pic_bm.DrawLine(System.Drawing.Pens.Lime, px(kuiNum) + 1, py(1) + 19, 242 + stX - 1, py(1) + 19)
             Draw_Yajirushi(Pic_bm, px(kuiNum - 0) + 1, py(1) + 19, 1, 0, Pen:=Drawing.Pens.Lime)
-            Draw_Yajirushi(Pic_bm, px(kuiNum + 1) - 1, py(1) + 19, 1, 1, Pen:=Drawing.Pens.Lime)
+            Draw_Yajirushi(Pic_bm, 242 + stX - 1, py(1) + 19, 1, 1, Pen:=Drawing.Pens.Lime)
             Str = "a4"
             Pic_bm.DrawString(Str, Font, Drawing.Brushes.Yellow, (px(kuiNum) + (242 + stX)) / 2 - Char_Length(Str, Font.Size), py(1) + 19 - Font.Size * 1.15)
             Pic_bm.DrawLine(System.Drawing.Pens.Lime, 242 + stX - 1, py(1) + 5, 242 + stX - 1, py(1) + 30)
@@ -2375,7 +2387,7 @@ line740:
         Pic_bm.DrawLine(Drawing.Pens.Lime, sx1, sy1, sx1 + ax, sy1 + ay)
         Pic_bm.DrawLine(Drawing.Pens.Lime, sx1, sy1, sx1 - ax, sy1 + ay)
         Pic_bm.DrawLine(Drawing.Pens.Lime, sx1, sy2, sx1 + ax, sy2 - ay)
-        Pic_bm.DrawLine(Drawing.Pens.Lime, sx1, sy2, sx1 + ax, sy2 - ay)
+        Pic_bm.DrawLine(Drawing.Pens.Lime, sx1, sy2, sx1 - ax, sy2 - ay)
 
         Pic_bm.DrawString("プレート長", Font, Drawing.Brushes.Yellow, 7, 238)
 
@@ -2690,6 +2702,7 @@ line740:
         Pic_bm.DrawLine(Drawing.Pens.Cyan, sx2, sy2, sx2 + 7, sy2 - 4)
         Pic_bm.DrawString("スタッド高さ", Font11, Drawing.Brushes.Cyan, yol + 92, tall + 221)
 
+        Font11.Dispose()
         pen.Dispose()
         Pic_gm.Invalidate()
     End Sub
@@ -2897,6 +2910,11 @@ line740:
 
         Pic_bm.DrawString(gouNo(1), Font4, Drawing.Brushes.Cyan, Pic_gm.ClientRectangle.Width - 18 - Char_Length(gouNo(1), Font4.Size) * 4, 12)
         Pic_bm.DrawRectangle(Drawing.Pens.Cyan, Pic_gm.ClientRectangle.Width - 18 - Char_Length(gouNo(1), Font4.Size) * 4 - 1, 10, Char_Length(gouNo(1), Font4.Size) * 4, Char_Length(gouNo(1), Font4.Size) * 4 / Len(gouNo(1)))
+
+        senPen.Dispose()
+        senPenD.Dispose()
+        Font.Dispose()
+        Font4.Dispose()
 
     End Sub
 #End Region
