@@ -94,6 +94,8 @@ Module Dsp_Msk
                     If .kus.sg(ic) <= 0 Then Exit Sub
                 Else
                     If (.kus.H(ic) <= 0) And (.kus.B(ic) <= 0) Then Exit Sub
+                    If (.kus.sHk(ic) = 0) And (.kus.H(ic) <= 0) Then Exit Sub
+                    If (.kus.sHk(ic) <> 0) And (.kus.B(ic) <= 0) Then Exit Sub
                 End If
             Next
 
@@ -331,8 +333,8 @@ Module Dsp_Msk
                             If Eltenia.cwl.tp <> 3 Then
 
                                 ' 吊り上げとき
-                                lx4 = Kzh.x(Kzh.np + 1) - Kzh.x(Kzh.np)
-                                ly4 = Kzh.y(Kzh.np + 1) - Kzh.y(Kzh.np)
+                                lx4 = Math.Cos(lt(k))
+                                ly4 = Math.Sin(lt(k))
                                 lz = .kjk.lv(2) - (.jbk.yy(0) + .kjk.lv(1))
                                 ' This is the point on the axis line at elevation lv(2). Example:
                                 ' at sd 10, lx4 / ly4 is tan 10 = 0.176, so going 5 down moves x
@@ -475,8 +477,8 @@ Module Dsp_Msk
 
                                 ' Same construction as the lifting case, except the band is sp(0)
                                 ' wide and its side lines are solid.
-                                lx4 = Kzh.x(Kzh.np + 1) - Kzh.x(Kzh.np)
-                                ly4 = Kzh.y(Kzh.np + 1) - Kzh.y(Kzh.np)
+                                lx4 = Math.Cos(lt(k))
+                                ly4 = Math.Sin(lt(k))
                                 lz = .kjk.lv(2) - (.jbk.yy(0) + .kjk.lv(1))
                                 Kzh.x(Kzh.np + 12) = Kzh.x(Kzh.np) + lx4 / ly4 * lz
                                 Kzh.y(Kzh.np + 12) = .kjk.lv(2)
@@ -991,12 +993,13 @@ Module Dsp_Msk
                     Pc(0) = New Point(lx1, ly1)
                     lx1 = Kx(k + 1, ii) : ly1 = Ky(k, ii)
                     Pc(1) = New Point(lx1, ly1)
-                    lx1 = Kx(k + 1, ii + 1) : ly1 = Ky(k, ii + 1)
+                    lx1 = If(ii = Eltenia.jib(k).ns - 1, Kx(k + 1, ii), Kx(k + 1, ii + 1)) : ly1 = Ky(k, ii + 1)
                     Pc(2) = New Point(lx1, ly1)
                     lx1 = Kx(k, ii + 1) : ly1 = Ky(k, ii + 1)
                     Pc(3) = New Point(lx1, ly1)
                     Dim ColorR As New SolidBrush(Ds_Color(Eltenia.jib(k).BrushNum(ii)))
                     Pic_bm.FillPolygon(ColorR, Pc, FillMode.Winding)
+                    ColorR.Dispose()
                 Next
             Next
 
@@ -1290,6 +1293,11 @@ Module Dsp_Msk
                 Next k
             End With
         End With
+        Pn_red.Dispose()
+        Pn_limgt_blue.Dispose()
+        Pn_blue.Dispose()
+        Br.Dispose()
+        fnt.Dispose()
     End Sub
     ''' <summary>
     ''' Gives each soil layer a Ds_Color index, so that layers with equal c0, kk, fsw, Ksw, nn, kh
@@ -1331,10 +1339,10 @@ Module Dsp_Msk
                         Next
                     Next
                     ii += 1
-                    ' i_no grows even when a number was reused, so indexes skip. Example: span 0
-                    ' layers A, B and span 1 layers A, C get 0, 1, 0 and 3. The largest index must
+                    ' i_no grows only when the layer kept the fresh number. Example: span 0
+                    ' layers A, B and span 1 layers A, C get 0, 1, 0 and 2. The largest index must
                     ' stay below 50, the size of Ds_Color.
-                    i_no += 1
+                    If jib(k).BrushNum(ii - 1) = i_no Then i_no += 1
                 Else
                     ii += 1
                 End If
