@@ -284,6 +284,7 @@ Module Dsp_SGraph
             Pic_bm.DrawString(10 ^ di, myFont, Brushes.White, _
                               x1s - (j * 10) * myFont.Size / 15 - 1, y1s - 20 * myFont.Size / 15 - 2)
         Next di
+        myFont.Dispose()
 
     End Sub
     Sub Draw_Graph_Point(ByVal Ts As Double, ByVal sw As Integer, _
