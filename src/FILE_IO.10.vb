@@ -88,7 +88,7 @@ Partial Module FILE_IO
                 ' Each case block is laid out as a separator, the case number, KuiNum input lines,
                 ' the result type, the grid line and the NG type. Results or one message line
                 ' follow. The reads must keep this order.
-                For i = 0 To Eltenia.Prst.CalNum - 1
+                For i = 0 To Eltenia.Prst.CalDoNum - 1
 
                     ' The separator line is read only to skip it.
                     dataArray = reader.ReadLine()   '***************************************************
@@ -192,9 +192,10 @@ Partial Module FILE_IO
             End Using
 
         Catch ex As Exception
-            ' Any exception ends the load quietly. Values assigned before the failure stay as
+            ' Any exception ends the load and is passed on to the caller. Values assigned before the failure stay as
             ' read.
             i = 1
+            Throw
         End Try
 
     End Sub
