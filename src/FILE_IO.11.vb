@@ -156,9 +156,10 @@ Partial Module FILE_IO
 
             End Using
         Catch ex As Exception
-            ' Exceptions from opening or writing are not rethrown, so the caller gets no signal.
+            ' Exceptions from opening or writing are rethrown, so the caller is told of the failure.
             ' Lines written before the failure stay in the file.
             i = 1
+            Throw
         End Try
 
 
