@@ -14,9 +14,9 @@ Partial Module FILE_IO
         ' Every F_WriteLine call in this method is given this same p, starting from 0.
         Dim p As Integer = 0
 
-        ' Any exception raised below ends the save at that point. The catch sets only the local k,
-        ' so the companion files, CWs.Copy and the title and Dirty update are all skipped. The
-        ' caller gets no return value saying whether the save was complete.
+        ' Any exception raised below ends the save at that point. The catch sets the local k and
+        ' passes the exception on, so the companion files, CWs.Copy and the title and Dirty update
+        ' are all skipped. The caller receives the exception when the save was not complete.
         Try
             '-----------------------------
             ' WSTファイル書き込み処理
@@ -696,6 +696,7 @@ Partial Module FILE_IO
 
         Catch ex As Exception
             k = 1
+            Throw
         End Try
     End Sub
 
