@@ -170,6 +170,7 @@ Partial Module FILE_IO
 
         Catch ex As Exception
             i = 1
+            Throw
         End Try
 
         Exit Sub
@@ -291,7 +292,7 @@ Partial Module FILE_IO
                 aryStrList = Format(Now, "yy/MM/dd")
                 Writer.WriteLine(aryStrList)
                 '計算実行時間の書き込み
-                aryStrList = Format(Now, "hh:mm:ss")
+                aryStrList = Format(Now, "HH:mm:ss")
                 Writer.WriteLine(aryStrList)
 
                 Writer.Close()
