@@ -104,7 +104,7 @@ Partial Module FILE_IO
                 Fst = sr.ReadLine()      'データ
                 ' When np is zero or less, no level rows are read. Any read or index failure
                 ' leaves the fields read so far with their new values and the rest unchanged, and
-                ' 0 is still returned.
+                ' 1 is returned.
                 Eltenia.YIT.np = CInt(Val(Mid(Fst, 1, 8)))
                 For i = 0 To Eltenia.YIT.np - 1
                     Fst = sr.ReadLine()      'データ
@@ -115,6 +115,7 @@ Partial Module FILE_IO
                 Next
             End Using
         Catch ex As Exception
+            Return 1
         End Try
         Return 0
     End Function
@@ -162,6 +163,7 @@ Partial Module FILE_IO
             End Using
 
         Catch ex As Exception
+            Return 1
         End Try
         Return 0
     End Function
