@@ -14,7 +14,7 @@ Module FILE_IO
     '-----------------------------------------------------------------------
     '　ファイルオープン(Ver 2.00.00以降)
     '（引数）OpenFileName  : ファイル名
-    '（戻値）              :   0
+    '（戻値）              :   0:正常 1:読込エラー
     '-----------------------------------------------------------------------
     Public Function OpenFile_ws4(ByVal OpenFileName As String)
         '   ***** 2.00 *****
@@ -1215,13 +1215,14 @@ Module FILE_IO
             End Using
 
         Catch ex As Exception
-            ' Any exception inside the Using lands here and is only printed to the debug output.
-            ' Fields assigned before the failure stay in the model, and the function still returns
-            ' 0.
+            ' Any exception inside the Using lands here, is printed to the debug output and shown to
+            ' the user. Fields assigned before the failure stay in the model, and the function
+            ' returns 1.
             Debug.Print(ex.Message)
+            MsgBox("ファイルの読み込みに失敗しました。" & Chr(13) & ex.Message, MsgBoxStyle.Critical, "ファイルエラー")
             Ksign = 1
         End Try
-        Return 0
+        Return Ksign
     End Function
 
 #End Region
