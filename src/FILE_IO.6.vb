@@ -15,7 +15,7 @@ Partial Module FILE_IO
         Dim buf As String
         Dim b_bf(10) As Double
 
-        ' The function returns 0 on every path, including when an exception is caught. An
+        ' The function returns 0 on success and 1 when an exception is caught. An
         ' exception stops reading at that point and leaves in Eltenia whatever was read before it.
         Try
 
@@ -1201,7 +1201,9 @@ Partial Module FILE_IO
             End Using
         Catch ex As Exception
             'エラー処理
+            MsgBox("ファイルの読み込みに失敗しました。" & Chr(13) & ex.Message, MsgBoxStyle.Critical, "ファイルエラー")
             i = 1
+            Return 1
         End Try
         Return 0
     End Function
