@@ -1370,11 +1370,12 @@ Partial Module FILE_IO
             End Using
         Catch s As Exception
             ' End ファイルが見つから
+            MsgBox("ファイルの読み込みに失敗しました。" & Chr(13) & s.Message, MsgBoxStyle.Critical, "ファイルエラー")
             bn = 1
+            Return 1
 
         End Try
-        ' The result is 0 on every path, including after an exception, so it does not tell whether
-        ' the file was fully read.
+        ' The result is 0 when the file was fully read, and 1 after an exception.
         Return 0
     End Function
 
