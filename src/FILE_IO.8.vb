@@ -974,9 +974,11 @@ Partial Module FILE_IO
         Catch ex As Exception
             ' Any exception stops the load at that point. Fields read before it keep their new
             ' values, and later ones keep whatever they held.
+            MsgBox("ファイルの読み込みに失敗しました。" & Chr(13) & ex.Message, MsgBoxStyle.Critical, "ファイルエラー")
             i = 1
+            Return i
         End Try
-        ' Returns 0 whether or not the load completed.
+        ' Returns 0 when the load completed, and 1 when it stopped early.
         Return 0
     End Function
 
