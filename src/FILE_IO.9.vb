@@ -681,7 +681,7 @@ Partial Module FILE_IO
                     End If
                     buf = rd.ReadLine
                     Eltenia.kus.Teigen(0) = Val(Mid(buf, 1, 8))
-                    Eltenia.kus.Teigen(1) = Val(Mid(buf, 1, 8))
+                    Eltenia.kus.Teigen(1) = Val(Mid(buf, 1 + 8, 8))
                     buf = rd.ReadLine
                     Eltenia.cal.kuijsw(0) = Val(Mid(buf, 1, 8))
                     Eltenia.cal.kuijsw(1) = Val(Mid(buf, 1 + 8, 8))
@@ -848,13 +848,15 @@ Partial Module FILE_IO
                 End If
             End Using
         Catch ex As Exception
-            ' Any exception ends the load here without being rethrown. Fields assigned before the
+            ' Any exception ends the load here and is shown to the user. Fields assigned before the
             ' failing line keep their new values, and the steps after it (copy, title, conversion)
             ' do not run. Val itself does not throw on non-numeric text.
+            MsgBox("ファイルの読み込みに失敗しました。" & Chr(13) & ex.Message, MsgBoxStyle.Critical, "ファイルエラー")
             i = 1
+            Return 1
         End Try
 
-        ' Returns 0 on every path, whether or not the load completed.
+        ' Returns 0 when the load completed, and 1 when it stopped early.
         Return 0
     End Function
 
