@@ -63,6 +63,7 @@ Module Gaibu_Input
         Dim tmpStr As String
 
         Dim kk As Integer = 0
+        Dim listCleared As Boolean = False
 
         Try
 
@@ -73,6 +74,7 @@ Module Gaibu_Input
                 ' Only 51 entries are allocated, so the sizes across all series together must not
                 ' exceed 51. Beyond that an exception stops reading with the earlier entries kept.
                 ReDim Eltenia.kus.Hk_Kui(50)
+                listCleared = True
 
                 For i = 0 To t5total - 1
                     tmpStr = sr.ReadLine()
@@ -109,13 +111,14 @@ Module Gaibu_Input
                 Next
 
                 sr.Close()
-                ' Hk_Num is set only after every series is read, so a failed read leaves its
-                ' previous value.
+                ' A read that fails before the list is reallocated leaves Hk_Num at its previous
+                ' value; after that, Hk_Num counts only the series read in full.
                 Eltenia.kus.Hk_Num = kk
 
             End Using
 
         Catch ex As Exception
+            If listCleared Then Eltenia.kus.Hk_Num = kk
         End Try
 
     End Sub
