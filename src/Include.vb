@@ -167,7 +167,7 @@ Module Include
             Prst.Init()
         End Sub
         ''' <summary>
-        ''' This writes into arrays that Me must already own (Fsk2, jib, pD, gai, gpw and the nested
+        ''' This writes into arrays that Me must already own (Fsk2, jib, pD, gai, gpw, BK, KK, MK and the nested
         ''' arrays of Prst), so Me.Init has to run first. Otherwise Me.jib(i) and the others are
         ''' Nothing and indexing them throws. The source must be initialised to at least the same
         ''' sizes.
@@ -220,6 +220,13 @@ Module Include
             BKS.KSO.Copy(c_Eltenia.BKS.KSO)
             BKS.KSH.Copy(c_Eltenia.BKS.KSH)
             BKS.KFS.Copy(c_Eltenia.BKS.KFS)
+            For i As Integer = 0 To 2
+                Me.BK(i).Copy(c_Eltenia.BK(i))
+                Me.KK(i).Copy(c_Eltenia.KK(i))
+            Next
+            For i As Integer = 0 To 1
+                Me.MK(i).Copy(c_Eltenia.MK(i))
+            Next
             YIT.Copy(c_Eltenia.YIT)
             ' Runs last and depends on kjk having been copied at the top.
             Prst.Copy(c_Eltenia.Prst)   '//プレストレストコンクリート杭設計ソフト（変更点の添付）
@@ -314,6 +321,9 @@ Module Include
             Me.dbk = c_fsk.dbk
             Me.dbn = c_fsk.dbn
             Me.nen = c_fsk.nen
+            Me.fsk = DirectCast(c_fsk.fsk.Clone(), Double())
+            Me.bgh = c_fsk.bgh
+            Me.csw = c_fsk.csw
         End Sub
     End Structure
 
@@ -691,7 +701,11 @@ Module Include
 
             Me.J_Jiju = DirectCast(c_kus.J_Jiju.Clone, Double())
             Me.m_dEjt = DirectCast(c_kus.m_dEjt.Clone, Double())
-            Me.K_tku = c_kus.K_tku
+            Me.K_tku = DirectCast(c_kus.K_tku.Clone(), Integer())
+            Me.htp = DirectCast(c_kus.htp.Clone(), Integer())
+            Me.htp2 = DirectCast(c_kus.htp2.Clone(), Integer())
+            Me.sw_Jtn = DirectCast(c_kus.sw_Jtn.Clone(), Integer())
+            Me.kyit = c_kus.kyit
         End Sub
 
         Public Sub Copy_Tob(ByVal c_kus As kui_sunpou)
@@ -923,7 +937,8 @@ Module Include
             Me.K_teigen = 0
         End Sub
         Public Sub Copy(ByVal c_Dos As Doso)
-            Me.cs_sw = c_Dos.cs_sw
+            Me.cs_sw = DirectCast(c_Dos.cs_sw.Clone(), Integer())
+            Me.K_teigen = c_Dos.K_teigen
             Me.sw_Nmm = c_Dos.sw_Nmm
             Me.Kcs = c_Dos.Kcs
             Me.N_a = c_Dos.N_a
@@ -974,6 +989,7 @@ Module Include
             Me.kh = DirectCast(c_jib.kh.Clone(), Double())
             Me.ee = DirectCast(c_jib.ee.Clone(), Double())
             Me.cokjn = c_jib.cokjn
+            Me.BrushNum = DirectCast(c_jib.BrushNum.Clone(), Double())
         End Sub
     End Structure
 
@@ -1013,6 +1029,9 @@ Module Include
             Me.yy = DirectCast(c_gyk.yy.Clone(), Double(,))
             Me.ny_sw = DirectCast(c_gyk.ny_sw.Clone(), Integer())
             Me.nt_sw = DirectCast(c_gyk.nt_sw.Clone(), Integer())
+            Me.sw = DirectCast(c_gyk.sw.Clone(), Integer(,))
+            Me.sw_h = c_gyk.sw_h
+            Me.sw_v = c_gyk.sw_v
         End Sub
     End Structure
 
@@ -1081,6 +1100,9 @@ Module Include
 
             ''20120125-----------------
             Me.chk_soh_pic = c_Cal.chk_soh_pic
+            Me.Masi_jiku_sw = c_Cal.Masi_jiku_sw
+            Me.Masi_Mom_sw = c_Cal.Masi_Mom_sw
+            Me.sw_Kui_Spc = c_Cal.sw_Kui_Spc
         End Sub
     End Structure
 
@@ -1164,6 +1186,7 @@ Module Include
         Public Sub Copy(ByVal c_Gmk As GK_nami_jk)
             Me.np = c_Gmk.np
             Me.Wl = c_Gmk.Wl
+            Me.Caln = c_Gmk.Caln
             Me.ni = c_Gmk.ni.Clone()
             Me.hy = c_Gmk.hy.Clone()
             Me.hd = c_Gmk.hd.Clone()
@@ -1271,6 +1294,7 @@ Module Include
             Me.Kk_a = c_Gms.Kk_a
             Me.Ganmasp = c_Gms.Ganmasp
             Me.Ganmacl = c_Gms.Ganmacl
+            Me.SW_Ckval = c_Gms.SW_Ckval
 
             Me.sw_eg = c_Gms.sw_eg.Clone()
             Me.sw_sg = c_Gms.sw_sg.Clone()
@@ -1935,7 +1959,7 @@ Module Include
             ' each entry it visits their own clones, so edits to Me do not reach c_prst.
             Me.khn.Atsu = DirectCast(c_prst.khn.Atsu.Clone(), khn_data.Atsu_data())
 
-            For j = 0 To 39
+            For j = 0 To Include.MAXPRSTKEINUM
                 Me.khn.Atsu(j).slct_n = c_prst.khn.Atsu(j).slct_n
                 Me.khn.Atsu(j).AllSlctFlg = c_prst.khn.Atsu(j).AllSlctFlg
                 Me.khn.Atsu(j).slct_Atsu = DirectCast(c_prst.khn.Atsu(j).slct_Atsu.Clone(), Double())
