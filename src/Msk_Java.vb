@@ -13,7 +13,7 @@ Module Msk_java
     ''' Both file names are relative and resolve against the current working directory.
     ''' </summary>
     Sub Dsp_Web_MSK()
-        Call Save_MSK_JS("ELTENIA_SI4.js")
+        If Save_MSK_JS("ELTENIA_SI4.js") <> 0 Then Exit Sub
         Dim lpFile As String = "index.html"
         Dim hwnd As Integer = GetDesktopWindow()
         ' Show command 5 displays the window in its current size and position.
@@ -22,7 +22,7 @@ Module Msk_java
     End Sub
     ''' <summary>
     ''' Builds the three.js script line by line and writes it to SaveFileName. Every exception is
-    ''' caught, and the function returns 0 whether or not writing succeeded. If a step fails
+    ''' caught and shown, and the function returns 0 on success and 1 if writing failed. If a step fails
     ''' part-way, the Using block still closes the file, so it keeps whatever was already written.
     ''' </summary>
     Private Function Save_MSK_JS(ByVal SaveFileName As String)
@@ -235,9 +235,9 @@ Module Msk_java
                 writer.WriteLine(strx)
                 strx = "var bx = " & StrTool.ValToStr(0, "0") & ";"
                 writer.WriteLine(strx)
-                ' This value is rounded to a whole number, unlike the three-decimal values used
+                ' This value uses three decimals, like the values used
                 ' elsewhere. It must match the yp level passed to the piles.
-                strx = "var by = " & StrTool.ValToStr(Eltenia.kjk.lv(1) * 100.0, "0") & ";"
+                strx = "var by = " & StrTool.ValToStr(Eltenia.kjk.lv(1) * 100.0, "##0.000") & ";"
                 writer.WriteLine(strx)
                 strx = " // startpoint"
                 writer.WriteLine(strx)
@@ -475,6 +475,8 @@ Module Msk_java
 
             End Using
         Catch ie As Exception
+            MsgBox(ie.Message)
+            Return 1
         End Try
         Return 0
     End Function
