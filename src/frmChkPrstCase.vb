@@ -25,6 +25,10 @@ Public Class frmChkPrstCase
         ' before SetTabPrstCase sets the combo index, because that raises SelectedIndexChanged,
         ' which fills and draws with them.
         Set_Read_Prst_Data()                '事例Wst_Dataセット処理
+        If System.IO.File.Exists(ELTENIA_PATH & "\ELTENIA_WIN_BASEPRST.CAL") = False Then
+            Me.Close()
+            Exit Sub
+        End If
         Set_Control_PrstCaseJkn()           '入力条件等のコントロールの位置・色・タッチセンサー設定
         SetTabPrstCase()                    '入力条件等のパラメタリスト・パラメタセット
 
@@ -778,6 +782,26 @@ Public Class frmChkPrstCase
     '/**********************************************************************/
     Private Sub Btn_OK_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmChkPrstCase_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Pic_bm IsNot Nothing Then
+            For i = 0 To Pic_bm.Length - 1
+                If Pic_bm(i) IsNot Nothing Then Pic_bm(i).Dispose()
+                Pic_bm(i) = Nothing
+                If Pic_gm IsNot Nothing AndAlso Pic_gm(i) IsNot Nothing Then
+                    Dim img As Image = Pic_gm(i).Image
+                    Pic_gm(i).Image = Nothing
+                    If img IsNot Nothing Then img.Dispose()
+                End If
+            Next i
+        End If
+        If Bmp_cwl IsNot Nothing Then
+            For i = 0 To Bmp_cwl.Length - 1
+                If Bmp_cwl(i) IsNot Nothing Then Bmp_cwl(i).Dispose()
+                Bmp_cwl(i) = Nothing
+            Next i
+        End If
     End Sub
 
     Private Sub Btn_ChkPrst_Jbk_Click(sender As Object, e As EventArgs) Handles Btn_ChkPrst_JbkR.Click, Btn_ChkPrst_JbkL.Click
