@@ -217,4 +217,9 @@ Public Class frmKuiJuten
     Private Sub Chk_gm00_CheckedChanged(sender As Object, e As EventArgs) Handles Chk_gm00.CheckedChanged
 
     End Sub
+
+    Private Sub frmKuiJuten_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
+    End Sub
 End Class
