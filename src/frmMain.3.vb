@@ -389,8 +389,8 @@ Partial Public Class frmMain
                     RtnCode2 = ChkTabData_Gyk()
                 Case 7
                     RtnCode2 = ChkTabData_Dst()
-                    ' Both checks run for tab 7, and only the second result reaches RtnCode2.
-                    RtnCode2 = ChkTabData_Cal()
+                    ' Both checks run for tab 7, and a change found by either one reaches RtnCode2.
+                    If ChkTabData_Cal() = -1 Then RtnCode2 = -1
                 Case 8      '20221026
                     RtnCode2 = ChkTabData_Gnk()
                 Case 9      '20221026
