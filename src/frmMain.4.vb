@@ -517,6 +517,7 @@ DO_NEXT20:
 DO_NEXT01:
 			' The per-pile copy runs whether or not the np counts matched.
 			Call CWs.Fsk2(0, i).Copy(Eltenia.Fsk2(0, i))
+			Call CWs.Fsk2(1, i).Copy(Eltenia.Fsk2(1, i))
 		Next i
 
 		' The Hky copy is refreshed only after all per-pile comparisons are finished.
