@@ -239,8 +239,8 @@ Partial Public Class frmMain
     Private Sub Opt_gm0005_CheckedChanged(sender As Object, e As EventArgs) Handles Opt_gm0006.CheckedChanged, Opt_gm0005.CheckedChanged
 
         frmTabCal.Gpb_gm0021.Enabled = Opt_gm0005.Checked And (Opt_gm0010.Checked Or Opt_gm0011.Checked)
-        ToolBt(9).Enabled = frmTabCal.Opt_gm0024.Checked And Opt_gm0005.Checked
-        ToolSt(9).Enabled = frmTabCal.Opt_gm0024.Checked And Opt_gm0005.Checked
+        ToolBt(9).Enabled = frmTabCal.Opt_gm0024.Checked And Opt_gm0005.Checked And (Opt_gm0010.Checked Or Opt_gm0011.Checked)
+        ToolSt(9).Enabled = frmTabCal.Opt_gm0024.Checked And Opt_gm0005.Checked And (Opt_gm0010.Checked Or Opt_gm0011.Checked)
 
     End Sub
 
@@ -350,7 +350,7 @@ Partial Public Class frmMain
                 .FileName = Str_File
                 .Filter = "部分係数(*.bkt)|*.bkt"
                 .InitialDirectory = ELTENIA_BPATH
-                .DefaultExt = ".bks"
+                .DefaultExt = ".bkt"
                 .OverwritePrompt = False
             End With
 
@@ -379,7 +379,7 @@ Partial Public Class frmMain
                     Ret01 = 1
                 End If
             Else
-                Ret01 = 1
+                Exit Sub
             End If
 
         Loop

@@ -285,10 +285,10 @@ Partial Public Class frmTabCal
 
     Private Sub Opt_gmHkyo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Opt_gm0023.CheckedChanged, Opt_gm0024.CheckedChanged
         ' Toolbar button 9 and strip item 9 are enabled only while both this option and
-        ' frmMain.Opt_gm0005 are checked.
-        frmMain.ToolBt(9).Enabled = Opt_gm0024.Checked And (frmMain.Opt_gm0005.Checked)
+        ' frmMain.Opt_gm0005 are checked, with frmMain.Opt_gm0010 or Opt_gm0011 chosen.
+        frmMain.ToolBt(9).Enabled = Opt_gm0024.Checked And (frmMain.Opt_gm0005.Checked) And (frmMain.Opt_gm0010.Checked Or frmMain.Opt_gm0011.Checked)
 
-        frmMain.ToolSt(9).Enabled = Opt_gm0024.Checked And (frmMain.Opt_gm0005.Checked)
+        frmMain.ToolSt(9).Enabled = Opt_gm0024.Checked And (frmMain.Opt_gm0005.Checked) And (frmMain.Opt_gm0010.Checked Or frmMain.Opt_gm0011.Checked)
     End Sub
 
     Private Sub GridofCalJoken_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofCalJoken.CellContentClick
