@@ -105,7 +105,7 @@ Public Class frmProgBar
         If e.Cancelled Then
             Me.Text = "総当たり計算を中止しました"
             Lbl_Status.Text = "中止"
-        ElseIf e.Result.ToString <> String.Empty Then
+        ElseIf e.Error Is Nothing AndAlso e.Result.ToString <> String.Empty Then
             Me.Text = "総当たり計算が完了しました"
             Lbl_Status.Text = e.Result.ToString
         Else
