@@ -254,9 +254,9 @@ Partial Public Class frmRslt
                 Lbl_KTk16.Visible = True
                 Lbl_KTk13.Text = Format(KTk(Ptn).lz(n), "#0.000")
                 Lbl_KTk15.Text = Format(KTk(Ptn).la(n), "#0.000")
-                ' This is a strict comparison even though a pass displays "≧". lz = la = 3.000
-                ' shows red with "＜". The lb check below behaves the same way.
-                If KTk(Ptn).lz(n) > KTk(Ptn).la(n) Then
+                ' Equal values pass, matching the "≧" shown. lz = la = 3.000 shows blue with
+                ' "≧". The lb check below behaves the same way.
+                If KTk(Ptn).lz(n) >= KTk(Ptn).la(n) Then
                     Lbl_KTk14.Text = "≧"
                     Lbl_KTk15.ForeColor = Color.Blue
                 Else
@@ -280,7 +280,7 @@ Partial Public Class frmRslt
                 Lbl_KTk21.Visible = True
                 Lbl_KTk18.Text = Format(KTk(Ptn).lz(n), "#0.000")
                 Lbl_KTk20.Text = Format(KTk(Ptn).lb(n), "#0.000")
-                If KTk(Ptn).lz(n) > KTk(Ptn).lb(n) Then
+                If KTk(Ptn).lz(n) >= KTk(Ptn).lb(n) Then
                     Lbl_KTk19.Text = "≧"
                     Lbl_KTk20.ForeColor = Color.Blue
                 Else
