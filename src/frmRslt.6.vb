@@ -72,7 +72,7 @@ Partial Public Class frmRslt
                     Lbl_fsm11.Text = "＞"
                 End If
 
-                If Kek(n).m_SdRd2 < 1 Then    '外加速度による判定
+                If Kek(n).m_SdRd2 <= 1 Then    '外加速度による判定
                     Lbl_fsm12.ForeColor = Color.Blue
                     Lbl_fsm13.Text = "≦"
                 Else
