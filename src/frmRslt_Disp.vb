@@ -151,7 +151,7 @@ Partial Public Class frmRslt
                         End If
                     Next
                     For k = 0 To Kka.N_Ptn - 1
-                        If Not KTk(k).j_sw(j) = 1 Then Sw = 0
+                        If Sw < 0 AndAlso Not KTk(k).j_sw(j) = 1 Then Sw = 0
                     Next
                     For k = 0 To Kka.N_Ptn - 1
                         If Not KTk(k).j_sw(j) = 1 Then
