@@ -207,7 +207,10 @@ Public Class frmShindo
                         Continue While
                     End If
                 End While
-                Call ReadFile_spc(Include.ELTENIA_PATH & "\spc.dat")
+                If ReadFile_spc(Include.ELTENIA_PATH & "\spc.dat") <> 0 Then
+                    Include.cBlg.Cal_Sp = 0
+                    MsgBox(Include.ELTENIA_PATH & "\spc.dat" + "ファイルが正常に開けません")
+                End If
                 Call Dsp_SGraph.Draw_Graph(Pic_gm)
                 Call Dsp_SGraph.Draw_Graph_Line(0, Pic_gm, Pic_bm)
                 Call Draw_Cmb_Point_Data()
@@ -254,8 +257,8 @@ Public Class frmShindo
                 End If
             End While
 
-            ' A nonzero flag jumps to the Catch block, where the error dialog appears only if
-            ' Chk_Read_KUI_ELM also returns nonzero.
+            ' A nonzero flag jumps to the Catch block, where Cal_Fp is cleared and the error dialog
+            ' appears if Chk_Read_KUI_ELM returns nonzero; otherwise a message box is shown.
             If FILE_IO.Read_WKB_FLG() <> 0 Then Throw New System.Exception()  'WKB_FLG
 
             If ReadFile_Tsc() = 0 Then
@@ -268,7 +271,14 @@ Public Class frmShindo
 
         Catch ex As Exception
 
-            If FILE_IO.Chk_Read_KUI_ELM() <> 0 Then Call frmMsgError.ShowDialog()
+            Include.cBlg.Cal_Fp = 0
+            Include.Eltenia.blg.Cal_Fp = 0
+            Call Enabled_Frm(Include.cBlg.Cal_Fp, Include.cBlg.Cal_Sp)
+            If FILE_IO.Chk_Read_KUI_ELM() <> 0 Then
+                Call frmMsgError.ShowDialog()
+            Else
+                MsgBox("固有値解析が正常に終了しませんでした" & vbCr & ex.Message)
+            End If
 
         End Try
         Pic_gm.Invalidate()
@@ -457,7 +467,7 @@ Public Class frmShindo
         Dim i As Integer                     'FileOpen
         Dim rdf As String
         ' np is cleared before the read, so a missing spc.dat leaves an empty spectrum; read
-        ' errors are caught and 0 is returned in every case.
+        ' errors are caught, the spectrum is emptied and 1 is returned.
         gzh.np = 0
         Try
             Using sr As New System.IO.StreamReader(OpenFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
@@ -484,6 +494,9 @@ Public Class frmShindo
             End Using
         Catch ex As Exception
             i = 1
+            gzh.np = 0
+            gln.nl = 0
+            Return 1
         End Try
         Return 0
     End Function
@@ -712,6 +725,8 @@ Public Class frmShindo
 
         ' The bitmap is sized to the picture box and Pic_bm draws into it; it must exist before
         ' SetFrmData draws the graph.
+        If (Pic_bm IsNot Nothing) Then Pic_bm.Dispose()
+        If (Pic_gm.Image IsNot Nothing) Then Pic_gm.Image.Dispose()
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
         Pic_bm = Graphics.FromImage(Pic_gm.Image)
         For i = 0 To 6
@@ -830,7 +845,7 @@ Public Class frmShindo
     Private Sub Pic_gm_MouseMove(sender As Object, e As MouseEventArgs) Handles Pic_gm.MouseMove
 
         If (Mse_sw <> 1) Then Exit Sub
-        If (Mse_xb = e.X) And Mse_kx And (Mse_yb = e.Y) Then Exit Sub
+        If (Mse_xb = e.X) And (Mse_yb = e.Y) Then Exit Sub
         Mse_xb = e.X
         Mse_yb = e.Y
         Pic_gm.Invalidate()
