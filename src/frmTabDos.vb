@@ -5,6 +5,7 @@ Public Class frmTabDos
     Dim Txt_gm060() As TextBox              'TextBoxコントロールへの参照を格納
     Dim opt_gmNcs() As RadioButton          'RadioButtonコントロールへの参照を格納
     Dim Txt_gmNcs() As TextBox              'TextBoxコントロールへの参照を格納
+    Dim Xml_Imported As Boolean             'XMLデータの取込完了
 
     ''' <summary>
     ''' This must run before SetTabData_Dos or any option change, because the handlers index
@@ -83,8 +84,8 @@ Public Class frmTabDos
     ' ドロップされたときのイベント処理
     Private Sub GridofDoso_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
 
-        ' ProcessXmlDataToDoso catches and shows its own warnings and errors, so the success
-        ' message below follows every return from it. An empty file list leaves xmlString Nothing
+        ' ProcessXmlDataToDoso catches and shows its own warnings and errors, and the success
+        ' message below follows only a completed import. An empty file list leaves xmlString Nothing
         ' and ends at the empty-data warning.
         Try
             Dim xmlString As String = Nothing
@@ -131,8 +132,10 @@ Public Class frmTabDos
                 ProcessXmlDataToDoso(xmlString)
 
                 ' 成功メッセージ表示（確認用）
-                MessageBox.Show("XMLデータを正常に受け取りました。", "成功",
+                If Xml_Imported Then
+                    MessageBox.Show("XMLデータを正常に受け取りました。", "成功",
                            MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
             Else
                 ' データが取得できなかった場合
                 MessageBox.Show("XMLデータが空です。", "警告",
@@ -149,6 +152,7 @@ Public Class frmTabDos
 
     ' XMLデータを処理する
     Private Sub ProcessXmlDataToDoso(xmlData As String)
+        Xml_Imported = False
         ' ここでXMLデータをデシリアライズして、ASSoilDataオブジェクトに変換
         Try
 
@@ -247,6 +251,7 @@ Public Class frmTabDos
                 End If
 
                 Set_Grid_Doso_Data(GridofDoso, mi)
+                Xml_Imported = True
 
             End Using
 
@@ -384,6 +389,8 @@ Public Class frmTabDos
                 Grid.Rows(i).Cells(3).Value = "支×負×"
             ElseIf Include.Eltenia.jib(Index).fsw(i) = 5 Then
                 Grid.Rows(i).Cells(3).Value = "支×負○"
+            Else
+                Grid.Rows(i).Cells(3).Value = ""
             End If
             ' This writes into the pile data, not only the grid: a stored Ksw of 0 becomes 1.
             If Include.Eltenia.jib(Index).Ksw(i) = 0 Then Include.Eltenia.jib(Index).Ksw(i) = 1
