@@ -32,6 +32,22 @@ Public Class frmTabHky_Kui
 
     End Sub
 
+    Private Sub frmTabHkyKui_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        Call Release_Pic()
+    End Sub
+
+    Private Sub Release_Pic()
+        If Pic_bm Is Nothing OrElse Pic_gm Is Nothing Then Return
+        For i = 0 To Pic_bm.Length - 1
+            If Pic_bm(i) IsNot Nothing Then Pic_bm(i).Dispose()
+            If Pic_gm(i) IsNot Nothing AndAlso Pic_gm(i).Image IsNot Nothing Then
+                Dim img = Pic_gm(i).Image
+                Pic_gm(i).Image = Nothing
+                img.Dispose()
+            End If
+        Next i
+    End Sub
+
     '---------------------------------------------
     '■杭諸元モジュール■
     Public Sub Set_Control_KuiHky()
@@ -78,6 +94,7 @@ Public Class frmTabHky_Kui
 
 
         '「杭モデル寸法」用
+        Call Release_Pic()
         ReDim Pic_gm(1 - 1)
         ReDim Pic_bm(1 - 1)
 
