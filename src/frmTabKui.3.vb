@@ -204,10 +204,10 @@ Partial Public Class frmTabKui
                 End If
             End If
 
-            If Eltenia.kjk.Kei_sw = 0 Then
+            If KOM = 0 Then
                 'セット杭種
-                If Eltenia.kus.tp(i) <= 0 Or Eltenia.kus.tp(i) >= 3 Then Eltenia.kus.tp(i) = 1
-                If Eltenia.kus.tp2(i) <= 0 Or Eltenia.kus.tp2(i) >= 3 Then Eltenia.kus.tp2(i) = 1
+                If Eltenia.kus.tp(i) <= 0 Or Eltenia.kus.tp(i) > Cmb_gm040(i * 12 + 0).Items.Count Then Eltenia.kus.tp(i) = 1
+                If Eltenia.kus.tp2(i) <= 0 Or Eltenia.kus.tp2(i) > Cmb_gm040(i * 12 + 4).Items.Count Then Eltenia.kus.tp2(i) = 1
                 Cmb_gm040(i * 12 + 0).SelectedIndex = Eltenia.kus.tp(i) - 1
             Else    'SC杭
                 ' Only a lower bound is enforced here. Zero or negative becomes 1.

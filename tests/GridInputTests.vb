@@ -223,6 +223,18 @@ Public Class GridInputTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Kui_ThirdSteelGrade_IsKept()
+        Dim f = Forms().frmTabKui
+        Using w As New DialogWatcher()
+            Eltenia.kus.tp(0) = 3 : Eltenia.kus.tp2(0) = 4      ' SM490Y相当、継手 SM570相当
+            f.SetTabData_Kui()
+            Assert.Equal("SM490Y相当", f.Cmb_gm0400.Text)
+            f.GetTabData_Kui()
+            Assert.Equal({3, 4}, {Eltenia.kus.tp(0), Eltenia.kus.tp2(0)})
+        End Using
+    End Sub
+
     ''' <summary>計算の前のチェック（Chk_Data）が、上部工・杭・計算条件・腐食・土質・補強の誤った入力を断り、エラー画面に出す。</summary>
     <Theory>
     <InlineData("Jbk", "上部工構成点と原点位置が一致しません")>
