@@ -402,7 +402,7 @@ Public Class frmTabNami
         ' Column layout is changed only when ELTENIA_SW(2) is non-zero.
         If ELTENIA_SW(2) <> 0 Then
             Dim clmn As Integer
-            If Eltenia.njk.kij = 1 Then
+            If kij_hHk Then
                 clmn = 13
             Else
                 clmn = 11
@@ -642,9 +642,9 @@ Public Class frmTabNami
         End If
         n_wv = k
 
-        ' Whether the list is rebuilt depends only on sw. SetTabData_Hko passes 1 and the tab
-        ' switch passes 0.
-        chk_Flg(0) = sw
+        ' The list is rebuilt when sw is non-zero or when the entries differ from the list shown.
+        ' SetTabData_Hko passes 1 and the tab switch passes 0.
+        If sw <> 0 Then chk_Flg(0) = 1
         If chk_Flg(0) <> 0 Then
             Cmb.Items.Clear()
             For i = 0 To k - 1
@@ -670,7 +670,7 @@ Public Class frmTabNami
         ' -1 here means nothing selected, which every later use of Cmb_n checks before indexing.
         Cmb_n(0) = Cmb.SelectedIndex
         If Cmb_n(0) >= 0 And Cmb_n(1) >= 0 Then
-            Get_Grid_WPow_Data(GridofWPow, Cmb_wv_sv(Cmb_n(0)), Cmb_n(1))
+            Get_Grid_WPow_Data(GridofWPow, Cmb_wv(Cmb_n(0)), Cmb_n(1))
         End If
     End Sub
 
