@@ -71,9 +71,17 @@ Public Class frmTabPara
             ChkList_Zai(0).Items.Add("SM570相当")
         End If
 
+        Dim old_img As Image = Pic_Ktn_Type.Image
         Pic_Ktn_Type.Image = New Bitmap(Pic_Ktn_Type.ClientRectangle.Width, Pic_Ktn_Type.ClientRectangle.Height)
+        If old_img IsNot Nothing Then old_img.Dispose()
+        If Me.Pic_Cwl_bm IsNot Nothing Then Me.Pic_Cwl_bm.Dispose()
         Me.Pic_Cwl_bm = Graphics.FromImage(Pic_Ktn_Type.Image)
 
+        If Bmp_prcwl IsNot Nothing Then
+            For Each bm As Bitmap In Bmp_prcwl
+                If bm IsNot Nothing Then bm.Dispose()
+            Next
+        End If
         ReDim Bmp_prcwl(4)
         ' New Bitmap throws if the file is missing from ELTENIA_PATH.
         Bmp_prcwl(0) = New Bitmap(IO.Path.Combine(ELTENIA_PATH, "prcwl12.png"))    'プレテン版1自動調節図
@@ -348,6 +356,7 @@ Public Class frmTabPara
             Grp_Shp_Ktn.Enabled = True
         End If
 
+        If Pic_Cwl_bm IsNot Nothing Then Pic_Cwl_bm.Dispose()
         Pic_Cwl_bm = Graphics.FromImage(Pic_Ktn_Type.Image)
         ' Images are indexed by tp − 1, so tp must be 1 to 5. Types 1 and 2 share one picture.
         Pic_Cwl_bm.DrawImage(Bmp_prcwl(Eltenia.cwl.tp - 1), 0, 0, Bmp_prcwl(Eltenia.cwl.tp - 1).Width, Bmp_prcwl(Eltenia.cwl.tp - 1).Height)
@@ -612,19 +621,19 @@ Public Class frmTabPara
             Eltenia.Prst.khn.BziAutoFlg = 0
         End If
         ReDim Eltenia.Prst.Std.Jbk.ksu_a(3)
-        ' CDbl throws on empty or non-numeric text. The Leave handlers rewrite these boxes through
-        ' Val, so they hold a number once focus has left.
-        Eltenia.Prst.Std.Jbk.ksu_a(0) = CDbl(Txt_Jbk_a1.Text)
-        Eltenia.Prst.Std.Jbk.ksu_a(1) = CDbl(Txt_Jbk_a2.Text)
-        Eltenia.Prst.Std.Jbk.ksu_a(2) = CDbl(Txt_Jbk_a3.Text)
-        Eltenia.Prst.Std.Jbk.ksu_a(3) = CDbl(Txt_Jbk_a4.Text)
+        ' Val reads empty or non-numeric text as 0, the same way the Leave handlers rewrite these
+        ' boxes.
+        Eltenia.Prst.Std.Jbk.ksu_a(0) = Val(Txt_Jbk_a1.Text)
+        Eltenia.Prst.Std.Jbk.ksu_a(1) = Val(Txt_Jbk_a2.Text)
+        Eltenia.Prst.Std.Jbk.ksu_a(2) = Val(Txt_Jbk_a3.Text)
+        Eltenia.Prst.Std.Jbk.ksu_a(3) = Val(Txt_Jbk_a4.Text)
 
-        Eltenia.Prst.Std.Kui.ksu_d = CDbl(Txt_Kui_Ume.Text)
-        Eltenia.Prst.Std.Kui.marume = CDbl(Txt_Kui_Marume.Text)
+        Eltenia.Prst.Std.Kui.ksu_d = Val(Txt_Kui_Ume.Text)
+        Eltenia.Prst.Std.Kui.marume = Val(Txt_Kui_Marume.Text)
 
-        Eltenia.Prst.Std.Ctn.Kaburi1 = CDbl(Txt_Ktn_Kaburi1.Text)
-        Eltenia.Prst.Std.Ctn.Kaburi2 = CDbl(Txt_Ktn_Kaburi2.Text)
-        Eltenia.Prst.Std.Ctn.Slope = CDbl(Txt_Ktn_Slope.Text)
+        Eltenia.Prst.Std.Ctn.Kaburi1 = Val(Txt_Ktn_Kaburi1.Text)
+        Eltenia.Prst.Std.Ctn.Kaburi2 = Val(Txt_Ktn_Kaburi2.Text)
+        Eltenia.Prst.Std.Ctn.Slope = Val(Txt_Ktn_Slope.Text)
 
         If Chk_Ktn_Kaburi.Checked = True Then
             Eltenia.Prst.Std.Ctn.IchiFlg = 1
@@ -905,7 +914,7 @@ Public Class frmTabPara
             tab_ptn = OpenFileAs_CHK(ELTENIA_PATH & "\ELTENIA_WIN_CASEPRST.CAL", ELTENIA_PATH & "\ELTENIA_WIN_NOW.INP")
             If (tab_ptn_base = 3 And tab_ptn = 4) Or tab_ptn = 3 Then
                 Dim msg As String = "現在のデータと総当たり計算を行ったデータが異なります" & Chr(13) & Chr(13) & "計算結果を表示しますか？"
-                Dim style As MsgBoxStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
+                Dim style As MsgBoxStyle = MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2
                 Dim title As String = "確認"
                 Dim result As MsgBoxResult = MsgBox(msg, style, title)
                 If result = MsgBoxResult.No Then
@@ -940,8 +949,8 @@ Public Class frmTabPara
         Y_temp = e.Y
         ' Inverts the metre-to-pixel mapping of Disp_Zahyo_No with fixed pixel offsets. The pick
         ' radius is 10 pixels converted to metres.
-        gr_x = (X_temp + 2.5 * 2 - sd.scl) / sd.scl
-        gr_y = (Pic_Para_Jbk.ClientRectangle.Height - sd.scl * 0.5 - (Y_temp + 7.5)) / sd.scl
+        gr_x = (X_temp + 2.5 * 2 - sd.scl) / sd.scl + x_min
+        gr_y = (Pic_Para_Jbk.ClientRectangle.Height - sd.scl * 0.5 - (Y_temp + 7.5)) / sd.scl + y_min
         ' 左クリックでのオプション (1)
 
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
@@ -1408,6 +1417,7 @@ Public Class frmTabPara
             ErNumber = 6
             ErMsgMoji = "総当たり計算のパラメータの内、材質が設定されておりません。"
             ErMsgMoji &= (Chr(13) & "「総当たり－基本条件－パラメータ設定」")
+            ErMsgTitl = "入力エラー"
             Return (1)
 
         ElseIf Eltenia.Prst.khn.BziAutoFlg = 1 Then
@@ -1907,7 +1917,7 @@ Public Class frmTabPara
 
 
         ' Val reads the leading number and gives 0 for text without one, so "1.5abc" becomes
-        ' "1.50" and the CDbl calls in GetTabData_Para see numeric text.
+        ' "1.50" and GetTabData_Para reads the same value.
         TxtBx_Sender.Text = Format(Val(TxtBx_Sender.Text), "0.00")
 
     End Sub
