@@ -275,7 +275,7 @@ Module Program
 #End Region
 
 #Region "荷重ケースと断面力"
-    ' 荷重ケース：Set_Hko_WPow（FILE_IO.14.vb）と同じ順。
+    ' 荷重ケース：Set_Hko_WPow（FILE_IO.CalFiles.vb）と同じ順。
     Structure LCase
         Dim ST, HGsw, YTsw As Integer
         Dim F, zF As Double       ' 水平力 (kN/m、港内向き正) と作用高さ
