@@ -1050,49 +1050,32 @@ EXIT_SUB:
         rp = KuiHky(i).Rp
         rt = KuiHky(i).Rt
 
-        If KuiHky(i).Hky(j).vd_eg = 0 Then
-            ' Pure bending: bisection on the depth at which the total internal force is zero,
-            ' with moments taken about the centre.
-            emu = 0
-            Do Until Math.Abs(eg1 - eg2) < 0.0000001
-                xmu = (eg1 + eg2) / 2.0#
-                Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
-                Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
-                dsum = Mu0 + Mu1
+        ' Pure bending (no axial force) leaves emu at 0, so the moments are taken about the centre.
+        If KuiHky(i).Hky(j).vd_eg <> 0 Then emu = Math.Abs(KuiHky(i).Hky(j).md_eg / KuiHky(i).Hky(j).vd_eg)
 
-                If dsum > 0 Then
-                    eg2 = xmu
-                ElseIf dsum < 0 Then
-                    eg1 = xmu
-                Else
-                    Exit Do
-                End If
-            Loop
-        Else
-            emu = Math.Abs(KuiHky(i).Hky(j).md_eg / KuiHky(i).Hky(j).vd_eg)
+        ' Bisection on the neutral-axis depth in [0, Rc]. It looks for the depth at which the
+        ' internal moment about the load line (dK1 + dK2) is zero. An exact zero ends the loop
+        ' early. The width tolerance is 1e-7.
+        Do Until Math.Abs(eg1 - eg2) < 0.0000001
+            '-----------------------------------------------
+            '   bt-5に関する関数を計算
+            '-----------------------------------------------
+            xmu = (eg1 + eg2) / 2.0#
+            Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
+            Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
+            ' For pure bending the depth sought is the one at which the total internal force is
+            ' zero.
+            dsum = If(KuiHky(i).Hky(j).vd_eg = 0, -(Mu0 + Mu1), dK1 + dK2)
 
-            ' Bisection on the neutral-axis depth in [0, Rc]. It looks for the depth at which the
-            ' internal moment about the load line (dK1 + dK2) is zero. An exact zero ends the loop
-            ' early. The width tolerance is 1e-7.
-            Do Until Math.Abs(eg1 - eg2) < 0.0000001
-                '-----------------------------------------------
-                '   bt-5に関する関数を計算
-                '-----------------------------------------------
-                xmu = (eg1 + eg2) / 2.0#
-                Call CoNc(100, rc, rp, emu, xmu, 0.85, 0.002, 0.0035, bc, Mu0, dK1)
-                Call RbAr(100, rc, rt, emu, xmu, 0.0035, 200000000.0#, ecy, fyd, ass, Mu1, dK2)
-                dsum = dK1 + dK2
+            If dsum > 0 Then
+                eg1 = xmu
+            ElseIf dsum < 0 Then
+                eg2 = xmu
+            Else
+                Exit Do
+            End If
 
-                If dsum > 0 Then
-                    eg1 = xmu
-                ElseIf dsum < 0 Then
-                    eg2 = xmu
-                Else
-                    Exit Do
-                End If
-
-            Loop
-        End If
+        Loop
 
         KuiHky(i).Hky(j).Gnk.xeg = xmu	'
         ' Nu is the total internal force at the balanced depth. Mu then follows as Nu times the
