@@ -276,6 +276,8 @@ Check_Gaiya1:
             ErNumber = 1
             ErMsgMoji = "潮位が検討されていません"
             ErMsgTitl = "入力エラー"
+            ChkYit_Data = 1
+            Exit Function
         Else
             ChkYit_Data = 0
         End If
@@ -626,8 +628,8 @@ FileNee:
     End Function
 
     ''' <summary>
-    ''' Dirty = -1 marks unsaved changes. Returns 2 only when the user cancels; callers abort on 2
-    ''' and go on for 0 or 1.
+    ''' Dirty = -1 marks unsaved changes. Returns 2 when the user cancels, at the prompt or in the
+    ''' Save As dialog; callers abort on 2 and go on for 0 or 1.
     ''' </summary>
     Function SaveCheck() As Integer
         If FState.Dirty <> -1 Then SaveCheck = 0 : Exit Function
@@ -638,7 +640,7 @@ FileNee:
         frmMsgSaveChk.ShowDialog()
         If hozon.Yes = True Then
             If File_Save() = 0 Then
-                SaveCheck = 1
+                SaveCheck = 2
             Else
                 SaveCheck = 0
             End If
@@ -661,7 +663,7 @@ FileNee:
         Dim ok As Integer
         ' An untitled project always goes through Save As.
         If frmMain.Text = eltenia_newName Then
-            Call File_SaveAs()
+            File_Save = File_SaveAs()
         Else
             ' The file title is whatever follows the frmMainName prefix in the window caption.
             ' Example: a 10-character prefix in a 15-character caption leaves the last 5

@@ -547,7 +547,7 @@ Partial Public Class frmMain
 
             Call ChkElteniaData()
 
-            ' Only Cancel keeps the window open. Yes or No both let it close.
+            ' Cancel, or Yes with the Save As dialog left unsaved, keeps the window open.
             If SaveCheck() = vbCancel Then
                 e.Cancel = True
             Else

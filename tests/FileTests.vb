@@ -75,6 +75,16 @@ Public Class FileTests
         Assert.True(hozon.Yes AndAlso Not hozon.No AndAlso Not hozon.Cancel)
         Assert.True(File.Exists(F("a.ws4")))
         Assert.Equal(0, FState.Dirty)
+
+        ' 無題で「はい」を押し、名前を付けて保存の画面を閉じた：保存していないので取り消し
+        FileNew()
+        SP_MODE = 1
+        Try
+            Assert.Equal(2, ask("はい"))
+        Finally
+            SP_MODE = -1
+        End Try
+        Assert.Equal(-1, FState.Dirty)
     End Sub
 
     <Fact>
